@@ -1,0 +1,55 @@
+Partial Class FrmGame_120Cards
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TbResult52 As TextBox
+    Friend WithEvents LbResultTime52 As Label
+    Friend WithEvents TbResult47 As TextBox
+    Friend WithEvents LbResultTime47 As Label
+    Friend WithEvents TbResult42 As TextBox
+    Friend WithEvents LbResultTime42 As Label
+    Friend WithEvents TbResult37 As TextBox
+    Friend WithEvents LbResultTime37 As Label
+    Friend WithEvents TbResult32 As TextBox
+    Friend WithEvents LbResultTime32 As Label
+    Friend WithEvents TbResult56 As TextBox
+    Friend WithEvents LbResultTime56 As Label
+    Friend WithEvents TbResult51 As TextBox
+    Friend WithEvents LbResultTime51 As Label
+    Friend WithEvents TbResult46 As TextBox
+    Friend WithEvents LbResultTime46 As Label
+    Friend WithEvents TbResult41 As TextBox
+    Friend WithEvents LbResultTime41 As Label
+    Friend WithEvents TbResult36 As TextBox
+    Friend WithEvents LbResultTime36 As Label
+    Friend WithEvents TbResult31 As TextBox
+    Friend WithEvents LbResultTime31 As Label
+    Friend WithEvents ImgLst1 As ImageList
+    Friend WithEvents TbSpades04 As TextBox
+    Friend WithEvents TbSpades03 As TextBox
+    Friend WithEvents TbSpades02 As TextBox
+    Friend WithEvents TbSpades05 As TextBox
+    Friend WithEvents TbSpades00 As TextBox
+    Friend WithEvents TbSpades01 As TextBox
+    Friend WithEvents Lb0 As Label
+    Friend WithEvents PnlSpades As Panel
+    Friend WithEvents Lb1 As Label
+    Friend WithEvents Lb30 As Label
+    Friend WithEvents Lb29 As Label
+    Friend WithEvents Lb28 As Label
+    Friend WithEvents Lb27 As Label
+    Friend WithEvents Lb26 As Label
+    Friend WithEvents Lb25 As Label
+    Friend WithEvents TbSpades25 As TextBox
+    Friend WithEvents TbSpades24 As TextBox
+    Friend WithEvents TbSpades29 As TextBox
+    Friend WithEvents TbSpades26 As TextBox
+    Friend WithEvents TbSpades27 As TextBox
+    Friend WithEvents TbSpades28 As TextBox
+    Friend WithEvents Lb24 As Label
+    Friend WithEvents Lb23 As Label
+    Friend WithEvents Lb22 As Label
+    Friend WithEvents Lb21 As Label
+    Friend WithEvents Lb20 As Label
+    Friend WithEvents Lb19 As Label
+    Friend WithEvents TbSpades19 As TextBox
+End Class
