@@ -32,7 +32,7 @@ Public Class ClsAPI_DJL
     Private ReadOnly AppID As String = "YOUR_APP_ID"
 
     ' Verifies status and other responses.
-    Public Function Validate_API_Response(JSON As Newtonsoft.Json.Linq.JObject) As Boolean
+    Public Overloads Function Validate_API_Response(JSON As Newtonsoft.Json.Linq.JObject) As Boolean
         Try
             If Not Prp_LastError = "" Then
                 MsgBox(Prp_LastError, MsgBoxStyle.Critical, Application.ProductName)

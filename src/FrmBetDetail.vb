@@ -208,7 +208,7 @@ Public Class FrmBetDetail
                         FrmGame_120Digits.PrintBuyReceipt(Bets, Barcode, ModGlobal_120Digit.Digit_120Digit, Points.Length.ToString, TotalAmount, Points.Length * 2, Date_Renamed, BarcodeID, ClaimedText, GameMessage)
                     End If
                     If CbGame.SelectedIndex = 3 Then         ' PICK3
-                        FrmGame_Pick3.PrintBuyReceipt(Bets, Barcode, ModGlobal_Pick3t.Digit_Pick3, Points.Length.ToString, TotalAmount, Points.Length * 2, Date_Renamed, BarcodeID, ClaimedText, GameMessage)
+                        FrmGame_Pick3.PrintBuyReceipt(Bets, Barcode, ModGlobal_Pick3.Digit_Pick3, Points.Length.ToString, TotalAmount, Points.Length * 2, Date_Renamed, BarcodeID, ClaimedText, GameMessage)
                     End If
                     If CbGame.SelectedIndex = 4 Then         ' DICE
                         ' The dice reply is "codes-amount". The letter codes are turned into suit

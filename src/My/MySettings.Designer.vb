@@ -33,5 +33,34 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        ''' <summary>
+        ''' Scheme, host and port that replace those of every API address when set (the stand-in
+        ''' draw server on this machine, e.g. http://127.0.0.1:8123); empty keeps the addresses.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public ReadOnly Property API_Host() As String
+            Get
+                Return CType(Me("API_Host"), String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.Ralnotro.My.MySettings
+            Get
+                Return Global.Ralnotro.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
