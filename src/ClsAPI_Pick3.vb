@@ -46,6 +46,7 @@ Public Class ClsAPI_Pick3
                     Prp_LastError = "System Error, Error Code CAGGO:00000300"
                     Return False
                 End If
+                WinAmount_Pick3 = JResponse.SelectToken("prize_value")
 
                 If JResponse.SelectToken("next_draw_time_ut") Is Nothing Then
                     Prp_LastError = "System Error, Error Code CAGGO:00000400"

@@ -338,7 +338,7 @@ Partial Class FrmBetDetail
         Me.CbGame.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CbGame.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
         Me.CbGame.FormattingEnabled = True
-        Me.CbGame.Items.AddRange(New Object() {"Ralnotro"})
+        Me.CbGame.Items.AddRange(New Object() {"Ralnotro", "120Cards", "120Digits", "Pick3", "Dice", "DJL"})
         Me.CbGame.Location = New System.Drawing.Point(1, 5)
         Me.CbGame.Name = "CbGame"
         Me.CbGame.Size = New System.Drawing.Size(134, 32)

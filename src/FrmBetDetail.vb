@@ -101,7 +101,7 @@ Public Class FrmBetDetail
                 DgvBetDetail.Columns.Item(6).Visible = False
                 DgvBetDetail.Columns.Item(7).Visible = False
             Case Else
-                DgvBetDetail.Columns.Item(5).Visible = Not (auto_claim)
+                DgvBetDetail.Columns.Item(5).Visible = Not (auto_claim_Ralnotro)
                 DgvBetDetail.Columns.Item(6).Visible = True
                 DgvBetDetail.Columns.Item(7).Visible = False
         End Select
@@ -144,7 +144,7 @@ Public Class FrmBetDetail
 
         If Not APIBetDetailDJL.Statement(DtpDate.Text, Response) Then
             If APIBetDetailDJL.GetLastError = "No Data" Then
-                DgvBetDetail.Rows.Clear()
+                DgvBetDetail_DJL.Rows.Clear()
                 LbMsg.Text = "No Bet Details Found"
             Else
                 MsgBox("Retrieving Bet Details Failed! " & APIBetDetailDJL.GetLastError, vbExclamation)

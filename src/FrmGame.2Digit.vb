@@ -62,10 +62,9 @@ Partial Public Class FrmGame_2Digit
         Me.Text = Title_2Digit
         If File.Exists("Images/Jlogo.png") Then
             PbLogo.ImageLocation = "Images/Jlogo.png"
+            ' Load reads the image synchronously, so the logo is final before the form is shown.
+            PbLogo.Load()
         End If
-        ' Load reads the image synchronously and runs even when Jlogo.png is missing, so the logo
-        ' is final before the form is shown.
-        PbLogo.Load()
         LbPhone.Text = ContactPhone_2Digit
         If IO.File.Exists("Images/background.png") Then
             Me.BackgroundImage = Image.FromFile("Images/background.png")
@@ -120,10 +119,10 @@ Partial Public Class FrmGame_2Digit
             If Logout() = True Then
                 IsLogin = False
                 If GAME_120_CARDS_LOADED Then
-                    FrmGame_120Digits.Prp_StopCurrentTime = True
-                    FrmGame_120Digits.Prp_StopNextDrawLeftTime = True
-                    FrmGame_120Digits.DoUntilProcessGetGameOptions = True
-                    FrmGame_120Digits.Close()
+                    FrmGame_120Cards.Prp_StopCurrentTime = True
+                    FrmGame_120Cards.Prp_StopNextDrawLeftTime = True
+                    FrmGame_120Cards.DoUntilProcessGetGameOptions = True
+                    FrmGame_120Cards.Close()
                 End If
                 If GAME_120_DIGITS_LOADED = True Then
                     FrmGame_120Digits.Prp_StopCurrentTime = True
@@ -155,7 +154,7 @@ Partial Public Class FrmGame_2Digit
         FrmLogin.Show()
     End Sub
 
-    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
         If MsgBox("Do you want exit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then
             Exit Sub
         End If
@@ -170,7 +169,7 @@ Partial Public Class FrmGame_2Digit
         BtnExit.Enabled = True
     End Sub
 
-    Private Sub BtnUpdateResult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnUpdateResult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateResult.Click
         Dim Prp_API As New ClsAPI_2Digit
         Dim lCounter As Integer
         ' The button stays disabled while the result list is fetched, so overlapping requests
@@ -190,16 +189,16 @@ Partial Public Class FrmGame_2Digit
         BtnUpdateResult.Enabled = True
     End Sub
 
-    Private Sub BtnBetDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBetDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBetDetails.Click
         ' ShowDialog is modal, so this screen waits until the bet detail window is closed.
         FrmBetDetail.ShowDialog()
     End Sub
 
-    Private Sub BtnResult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnResult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResult.Click
         FrmResult.ShowDialog()
     End Sub
 
-    Private Sub BtnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReport.Click
         FrmReport.ShowDialog()
     End Sub
 End Class

@@ -10,7 +10,7 @@ Partial Public Class FrmGame_120Cards
 
 #Region " CONTROL EVENT HANDLERS SUBROUTINES  "
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         MsgBox("This is a Demo Only!", MsgBoxStyle.Exclamation)
 
@@ -20,7 +20,7 @@ Partial Public Class FrmGame_120Cards
     ''' Only Backspace and the digits 0 to 9 reach the ticket box; every other key is discarded by
     ''' marking it handled.
     ''' </summary>
-    Private Sub TbTSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TbTSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TbTSN.KeyPress
 
 
         ' Code 8 is Backspace, which must pass so the user can still erase digits.
@@ -41,7 +41,7 @@ Partial Public Class FrmGame_120Cards
     ''' <summary>
     ''' Test entry point that opens the result screen with fixed values, without a real draw.
     ''' </summary>
-    Private Sub BtnDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDebug.Click
 
         Dim tester As String = "Ticket has been cancelled successfully." & vbNewLine & vbNewLine & "---------------------------------------------------------" & vbNewLine & _
                                    "Terminal Id : " & UserName & vbNewLine & vbNewLine & _

@@ -86,7 +86,7 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub BtnExit_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnExit_Click(sender As System.Object, e As System.EventArgs) Handles BtnExit.Click
 
         If MsgBox("Do you want exit?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.No Then Exit Sub
 
@@ -147,7 +147,7 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub BtnUpdateResult_Click(sender As Object, e As System.EventArgs)
+    Private Sub BtnUpdateResult_Click(sender As Object, e As System.EventArgs) Handles BtnUpdateResult.Click
 
         Dim api As New ClsAPI_120Cards
 
@@ -168,25 +168,25 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub BtnBetDetails_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnBetDetails_Click(sender As System.Object, e As System.EventArgs) Handles BtnBetDetails.Click
 
         Call FrmBetDetail.ShowDialog()
 
     End Sub
 
-    Private Sub BtnResult_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnResult_Click(sender As System.Object, e As System.EventArgs) Handles BtnResult.Click
 
         Call FrmResult.ShowDialog()
 
     End Sub
 
-    Private Sub BtnReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnReport_Click(sender As System.Object, e As System.EventArgs) Handles BtnReport.Click
 
         Call FrmReport.ShowDialog()
 
     End Sub
 
-    Private Sub BtnPrint_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnPrint_Click(sender As System.Object, e As System.EventArgs) Handles BtnPrint.Click
 
         If NoInternet Then
             MsgBox("Check your Internet", MsgBoxStyle.Exclamation, System.Windows.Forms.Application.ProductName)

@@ -277,7 +277,7 @@ Partial Public Class FrmGame_120Cards
 
 #Region "Buttons"
 
-    Private Sub BtnClear_Click(sender As Object, e As EventArgs)
+    Private Sub BtnClear_Click(sender As Object, e As EventArgs) Handles BtnClear.Click
         ClearDigitsValues()
     End Sub
 

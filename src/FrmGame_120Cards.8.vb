@@ -167,7 +167,7 @@ Partial Public Class FrmGame_120Cards
     End Sub
 
 
-    Private Sub LbTicket_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LbTicket_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LbTicket.TextChanged
         ' Val reads only leading digits and gives 0 for text that is not a number. Example: price
         ' "200", count "3" and 2 draws give "1200".
         TbTsnResult.Text = (Val(Lb200.Text) * Val(LbTicket.Text) * Prp_AdvanceDraw).ToString

@@ -187,7 +187,7 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub LbPhone_Click(sender As Object, e As EventArgs)
+    Private Sub LbPhone_Click(sender As Object, e As EventArgs) Handles LbPhone.Click
         Dim LbInfo As Label = sender
 
         If LbInfo.Text = ContactPhone_120Cards Then
@@ -239,7 +239,7 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub CbDrawTime_TextChanged(sender As Object, e As EventArgs)
+    Private Sub CbDrawTime_TextChanged(sender As Object, e As EventArgs) Handles CbDrawTime.TextChanged
 
         ' Texts must match the item strings exactly, including the two spaces in "Next  5". A time
         ' slot or any typed text counts as a single draw.
@@ -284,7 +284,7 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub BtnAnyDesk_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAnyDesk_Click(sender As Object, e As EventArgs) Handles BtnAnyDesk.Click
         Dim ID As Integer
 
         Try
@@ -305,7 +305,7 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub BtnLP_Click(sender As Object, e As EventArgs)
+    Private Sub BtnLP_Click(sender As Object, e As EventArgs) Handles BtnLP.Click
 
         Dim rnd As New Random
         Dim nLP As Integer = Val(TbLP.Text)
@@ -384,7 +384,7 @@ Partial Public Class FrmGame_120Cards
         End Select
     End Sub
 
-    Private Sub Tb0009_9099_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Tb0009_9099_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TbSpades0005.KeyPress, TbSpades0611.KeyPress, TbSpades1217.KeyPress, TbSpades1823.KeyPress, TbSpades2429.KeyPress, TbDiamonds0005.KeyPress, TbDiamonds0611.KeyPress, TbDiamonds1217.KeyPress, TbDiamonds1823.KeyPress, TbDiamonds2429.KeyPress, TbHearts0005.KeyPress, TbHearts0611.KeyPress, TbHearts1217.KeyPress, TbHearts1823.KeyPress, TbHearts2429.KeyPress, TbClubs0005.KeyPress, TbClubs0611.KeyPress, TbClubs1217.KeyPress, TbClubs1823.KeyPress, TbClubs2429.KeyPress
         ' Control characters such as Backspace and digits pass through, and every other typed
         ' character is dropped.
         If Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar) Then
@@ -399,14 +399,14 @@ Partial Public Class FrmGame_120Cards
         End If
     End Sub
 
-    Private Sub TbLP_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TbLP_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TbLP.KeyPress
         If Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar) Then
             'Supress responding to the key-press event.
             e.Handled = True
         End If
     End Sub
 
-    Private Sub TbTSN_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TbTSN_KeyDown(sender As Object, e As KeyEventArgs) Handles TbTSN.KeyDown
         Dim TbInfo As TextBox = sender
 
         If e.KeyCode = Keys.Enter Then

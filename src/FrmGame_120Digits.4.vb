@@ -96,7 +96,7 @@ Partial Public Class FrmGame_120Digits
     ''' <summary>
     ''' Exit Button
     ''' </summary>
-    Private Sub BtnExit_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnExit_Click(sender As System.Object, e As System.EventArgs) Handles BtnExit.Click
         If MsgBox("Do you want exit?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.No Then Exit Sub
         ' Disabled while logging out so a second click cannot start another logout. It is
         ' re-enabled if logout fails.
@@ -142,7 +142,7 @@ Partial Public Class FrmGame_120Digits
         BtnExit.Enabled = True
     End Sub
 
-    Private Sub BtnUpdateResult_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnUpdateResult_Click(sender As System.Object, e As System.EventArgs) Handles BtnUpdateResult.Click
         Dim Clsapi As New ClsAPI_120Digit
         BtnUpdateResult.Enabled = False
         If Clsapi.ResultList(Prp_ResultLists) Then
@@ -158,19 +158,19 @@ Partial Public Class FrmGame_120Digits
         BtnUpdateResult.Enabled = True
     End Sub
 
-    Private Sub BtnBetDetails_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnBetDetails_Click(sender As System.Object, e As System.EventArgs) Handles BtnBetDetails.Click
         FrmBetDetail.ShowDialog()
     End Sub
 
-    Private Sub BtnResult_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnResult_Click(sender As System.Object, e As System.EventArgs) Handles BtnResult.Click
         FrmResult.ShowDialog()
     End Sub
 
-    Private Sub BtnReport_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnReport_Click(sender As System.Object, e As System.EventArgs) Handles BtnReport.Click
         FrmReport.ShowDialog()
     End Sub
 
-    Private Sub BtnPrint_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnPrint_Click(sender As System.Object, e As System.EventArgs) Handles BtnPrint.Click
         BtnPrint.Enabled = False
         Dim DigitsValuesArr() As Integer
         Dim DrawNumber As Integer = 1

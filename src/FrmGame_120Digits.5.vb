@@ -271,7 +271,7 @@ Partial Public Class FrmGame_120Digits
 
     Private Sub StartProcessCurrentTime()
 
-        Prp_StopNextDrawLeftTime = False
+        Prp_StopCurrentTime = False
 
         Dim Process As New Threading.Thread(AddressOf ProcessCurrentTime)
         Process.Start()
@@ -796,7 +796,7 @@ Partial Public Class FrmGame_120Digits
 
     End Sub
 
-    Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
 
         ClearDigitsValues()
 

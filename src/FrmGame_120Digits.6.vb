@@ -136,7 +136,7 @@ Partial Public Class FrmGame_120Digits
     ''' Stake total is the unit price times the tickets times the advance draws, e.g. 2 × 10 × 3 =
     ''' 60. Val returns 0 for non-numeric text, and Prp_AdvanceDraw starts at 0, so either gives 0.
     ''' </summary>
-    Private Sub LbTicket_TextChanged(sender As System.Object, e As EventArgs)
+    Private Sub LbTicket_TextChanged(sender As System.Object, e As EventArgs) Handles LbTicket.TextChanged
         TbTsnResult.Text = (Val(Lb200.Text) * Val(LbTicket.Text) * Prp_AdvanceDraw).ToString()
     End Sub
     ''' <summary>
@@ -321,7 +321,7 @@ Partial Public Class FrmGame_120Digits
     ''' Toggles the label between the contact number and the balance. The flag lets
     ''' UpdateBalanceInformation overwrite the label only while the balance is shown.
     ''' </summary>
-    Private Sub LbPhone_Click(sender As System.Object, e As EventArgs)
+    Private Sub LbPhone_Click(sender As System.Object, e As EventArgs) Handles LbPhone.Click
         Dim lb As Label = CType(sender, Label)
         If lb.Text = ContactPhone_120Digit Then
             lb.Text = Format(Balance, "0.00")
@@ -384,7 +384,7 @@ Partial Public Class FrmGame_120Digits
         FrmResultAnim_120Digits.Show()
         FrmResultAnim_120Digits.Refresh()
     End Sub
-    Private Sub BtnAnyDesk_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAnyDesk_Click(sender As Object, e As EventArgs) Handles BtnAnyDesk.Click
         Try
             ' Cleared so the launched tool's window is not kept behind this form.
             TopMost = False

@@ -11,7 +11,7 @@ Partial Public Class FrmGame_120Digits
     Private Delegate Sub GetResultListDelegate()
     Private Delegate Sub GetGameOptionsDelegate()
 
-    Private Sub BtnLP_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnLP_Click(sender As System.Object, e As System.EventArgs) Handles BtnLP.Click
         Dim Tb As TextBox
         Dim Aa As Object
         Dim TextField() As Control
@@ -118,7 +118,7 @@ Partial Public Class FrmGame_120Digits
 
     End Sub
 
-    Private Sub Tb0009_9099_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tb0009_9099_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TbRed0005.KeyPress, TbRed0611.KeyPress, TbRed1217.KeyPress, TbRed1823.KeyPress, TbRed2429.KeyPress, TbRed3035.KeyPress, TbRed3641.KeyPress, TbRed4247.KeyPress, TbRed4853.KeyPress, TbRed5459.KeyPress, TbBlack0005.KeyPress, TbBlack0611.KeyPress, TbBlack1217.KeyPress, TbBlack1823.KeyPress, TbBlack2429.KeyPress, TbBlack3035.KeyPress, TbBlack3641.KeyPress, TbBlack4247.KeyPress, TbBlack4853.KeyPress, TbBlack5459.KeyPress
 
         ' Control characters pass so Backspace and clipboard shortcuts still work. Char.IsDigit
         ' also accepts non-ASCII digits, unlike the barcode box.
@@ -139,7 +139,7 @@ Partial Public Class FrmGame_120Digits
 
     End Sub
 
-    Private Sub TbLP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TbLP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TbLP.KeyPress
 
         If Not Char.IsControl(e.KeyChar) AndAlso
             Not Char.IsDigit(e.KeyChar) Then
@@ -152,7 +152,7 @@ Partial Public Class FrmGame_120Digits
     ''' Enter submits the barcode. An empty box is ignored silently. Fewer than eight characters is
     ''' rejected, while longer input still goes to the server.
     ''' </summary>
-    Private Sub TbTSN_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TbTSN_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles TbTSN.KeyDown
         Dim Tb As TextBox = sender
         If e.KeyCode = Keys.Enter Then
             If Tb.Text = "" Then
@@ -180,11 +180,11 @@ Partial Public Class FrmGame_120Digits
         Exit Sub
     End Sub
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         MsgBox("This is a Demo Only!", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub TbTSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TbTSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TbTSN.KeyPress
 
         ' Only Backspace (8) and ASCII digits 0 to 9 (48 to 57) get through. Enter is dropped
         ' here, but the Enter claim still runs because KeyDown fires first.
@@ -196,7 +196,7 @@ Partial Public Class FrmGame_120Digits
 
     End Sub
 
-    Private Sub BtnDebug_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnDebug_Click(sender As System.Object, e As System.EventArgs) Handles BtnDebug.Click
 
         Dim Print As String
 
@@ -286,7 +286,7 @@ Partial Public Class FrmGame_120Digits
             FrmGame_2Digit.Hide()
         End If
         If GAME_120_CARDS_LOADED = True Then
-            Me.Hide()
+            FrmGame_120Cards.Hide()
         End If
         If GAME_PICK3_LOADED = True Then
             FrmGame_Pick3.Hide()
@@ -303,7 +303,7 @@ Partial Public Class FrmGame_120Digits
             FrmGame_2Digit.Hide()
         End If
         If GAME_120_CARDS_LOADED = True Then
-            Me.Hide()
+            FrmGame_120Cards.Hide()
         End If
         If GAME_PICK3_LOADED = True Then
             FrmGame_Pick3.Hide()
@@ -320,7 +320,7 @@ Partial Public Class FrmGame_120Digits
             FrmGame_2Digit.Hide()
         End If
         If GAME_120_CARDS_LOADED = True Then
-            Me.Hide()
+            FrmGame_120Cards.Hide()
         End If
         If GAME_PICK3_LOADED = True Then
             FrmGame_Pick3.Hide()

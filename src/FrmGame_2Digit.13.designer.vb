@@ -530,7 +530,7 @@ Partial Class FrmGame_2Digit
         Me.Label83LbThirdResult_50.ForeColor = System.Drawing.Color.White
         Me.Label83LbThirdResult_50.Image = My.Resources.Resources.third_result
         Me.Label83LbThirdResult_50.Location = New System.Drawing.Point(312, 793)
-        Me.Label83LbThirdResult_50.Name = "Label83LbThirdResult_50"
+        Me.Label83LbThirdResult_50.Name = "LbThirdResult_50"
         Me.Label83LbThirdResult_50.Size = New System.Drawing.Size(20, 20)
         Me.Label83LbThirdResult_50.TabIndex = 489
         Me.Label83LbThirdResult_50.Text = "0"

@@ -15,7 +15,7 @@ Partial Public Class FrmGame_2Digit
     Private Prp_NextDrawLeftTime As Date
     Private Prp_CurrentTime As Date
 
-    Private Sub BtnPrint_Click(sender As Object, e As EventArgs)
+    Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
         Dim API As New ClsAPI_2Digit
         Dim i As Integer
         If NoInternet Then
@@ -457,7 +457,7 @@ Partial Public Class FrmGame_2Digit
     End Sub
 
     Private Sub StartProcessCurrentTime()
-        Prp_StopNextDrawLeftTime = False
+        Prp_StopCurrentTime = False
         Dim th As New Thread(AddressOf ProcessCurrentTime)
         th.Start()
     End Sub

@@ -16,7 +16,7 @@ Partial Public Class FrmGame_2Digit
     Private Delegate Sub WriteLoginLifeTimeDelegate(ByVal DoLogout As Boolean)
     Private Delegate Sub WriteNextDrawLeftTimeDelegate(ByVal TimeLeft As String, ByVal SetResultValue As Boolean)
 
-    Private Sub Tb00_99_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tb09.KeyPress, _
+    Private Sub Tb00_99_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tb00.KeyPress, Tb01.KeyPress, Tb02.KeyPress, Tb03.KeyPress, Tb04.KeyPress, Tb05.KeyPress, Tb06.KeyPress, Tb07.KeyPress, Tb08.KeyPress, Tb09.KeyPress, _
     Tb10.KeyPress, Tb11.KeyPress, Tb12.KeyPress, Tb13.KeyPress, Tb14.KeyPress, Tb15.KeyPress, Tb16.KeyPress, Tb17.KeyPress, Tb18.KeyPress, Tb19.KeyPress, _
     Tb20.KeyPress, Tb21.KeyPress, Tb22.KeyPress, Tb23.KeyPress, Tb24.KeyPress, Tb25.KeyPress, Tb26.KeyPress, Tb27.KeyPress, Tb28.KeyPress, Tb29.KeyPress, _
     Tb30.KeyPress, Tb31.KeyPress, Tb32.KeyPress, Tb33.KeyPress, Tb34.KeyPress, Tb35.KeyPress, Tb36.KeyPress, Tb37.KeyPress, Tb38.KeyPress, Tb39.KeyPress, _
@@ -38,14 +38,14 @@ Partial Public Class FrmGame_2Digit
         End If
     End Sub
 
-    Private Sub LbTicket_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LbTicket_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LbTicket.TextChanged
         ' Total = stake × tickets × draws: Lb200 of 2, LbTicket of 15 and "Next  5" give 150. Val
         ' reads non-numeric text as 0. Prp_AdvanceDraw stays 0 until CbDrawTime first raises
         ' TextChanged.
         TbTsnResult.Text = (Val(Lb200.Text) * Val(LbTicket.Text) * Prp_AdvanceDraw).ToString()
     End Sub
 
-    Private Sub Tb_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tb09.KeyUp, _
+    Private Sub Tb_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tb00.KeyUp, Tb01.KeyUp, Tb02.KeyUp, Tb03.KeyUp, Tb04.KeyUp, Tb05.KeyUp, Tb06.KeyUp, Tb07.KeyUp, Tb08.KeyUp, Tb09.KeyUp, _
     Tb10.KeyUp, Tb11.KeyUp, Tb12.KeyUp, Tb13.KeyUp, Tb14.KeyUp, Tb15.KeyUp, Tb16.KeyUp, Tb17.KeyUp, Tb18.KeyUp, Tb19.KeyUp, _
     Tb20.KeyUp, Tb21.KeyUp, Tb22.KeyUp, Tb23.KeyUp, Tb24.KeyUp, Tb25.KeyUp, Tb26.KeyUp, Tb27.KeyUp, Tb28.KeyUp, Tb29.KeyUp, _
     Tb30.KeyUp, Tb31.KeyUp, Tb32.KeyUp, Tb33.KeyUp, Tb34.KeyUp, Tb35.KeyUp, Tb36.KeyUp, Tb37.KeyUp, Tb38.KeyUp, Tb39.KeyUp, _
@@ -62,7 +62,7 @@ Partial Public Class FrmGame_2Digit
         End If
     End Sub
 
-    Private Sub Tb_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tb09.KeyDown, _
+    Private Sub Tb_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tb00.KeyDown, Tb01.KeyDown, Tb02.KeyDown, Tb03.KeyDown, Tb04.KeyDown, Tb05.KeyDown, Tb06.KeyDown, Tb07.KeyDown, Tb08.KeyDown, Tb09.KeyDown, _
         Tb10.KeyDown, Tb11.KeyDown, Tb12.KeyDown, Tb13.KeyDown, Tb14.KeyDown, Tb15.KeyDown, Tb16.KeyDown, Tb17.KeyDown, Tb18.KeyDown, Tb19.KeyDown, _
         Tb20.KeyDown, Tb21.KeyDown, Tb22.KeyDown, Tb23.KeyDown, Tb24.KeyDown, Tb25.KeyDown, Tb26.KeyDown, Tb27.KeyDown, Tb28.KeyDown, Tb29.KeyDown, _
         Tb30.KeyDown, Tb31.KeyDown, Tb32.KeyDown, Tb33.KeyDown, Tb34.KeyDown, Tb35.KeyDown, Tb36.KeyDown, Tb37.KeyDown, Tb38.KeyDown, Tb39.KeyDown, _
@@ -170,7 +170,7 @@ Partial Public Class FrmGame_2Digit
         End If
     End Sub
 
-    Private Sub Tb_KeyDown_OBSL(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tb09.KeyDown, _
+    Private Sub Tb_KeyDown_OBSL(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tb00.KeyDown, Tb01.KeyDown, Tb02.KeyDown, Tb03.KeyDown, Tb04.KeyDown, Tb05.KeyDown, Tb06.KeyDown, Tb07.KeyDown, Tb08.KeyDown, Tb09.KeyDown, _
         Tb10.KeyDown, Tb11.KeyDown, Tb12.KeyDown, Tb13.KeyDown, Tb14.KeyDown, Tb15.KeyDown, Tb16.KeyDown, Tb17.KeyDown, Tb18.KeyDown, Tb19.KeyDown, _
         Tb20.KeyDown, Tb21.KeyDown, Tb22.KeyDown, Tb23.KeyDown, Tb24.KeyDown, Tb25.KeyDown, Tb26.KeyDown, Tb27.KeyDown, Tb28.KeyDown, Tb29.KeyDown, _
         Tb30.KeyDown, Tb31.KeyDown, Tb32.KeyDown, Tb33.KeyDown, Tb34.KeyDown, Tb35.KeyDown, Tb36.KeyDown, Tb37.KeyDown, Tb38.KeyDown, Tb39.KeyDown, _
@@ -184,7 +184,7 @@ Partial Public Class FrmGame_2Digit
         Dim TbInp As TextBox = CType(sender, System.Windows.Forms.TextBox)
     End Sub
 
-    Private Sub LbPhone_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LbPhone_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LbPhone.Click
         Dim LbPhone As Label = CType(sender, Label)
         ' The label toggles between the contact number and the balance. The flag keeps
         ' UpdateBalanceInformation refreshing only while the balance is shown.
@@ -295,7 +295,7 @@ Partial Public Class FrmGame_2Digit
         FrmResultAnim_2Digit.Refresh()
     End Sub
 
-    Private Sub BtnAnyDesk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnAnyDesk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAnyDesk.Click
         Try
             ' Cleared so the launched program's window can come above this form.
             Me.TopMost = False
@@ -383,7 +383,7 @@ Partial Public Class FrmGame_2Digit
             e.Handled = True
         End If
     End Sub
-    Private Sub TbTSN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TbTSN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TbTSN.KeyDown
         Dim TbInp As TextBox = CType(sender, System.Windows.Forms.TextBox)
         If e.KeyCode = Keys.Enter Then
             If TbInp.Text = "" Then Exit Sub
@@ -414,7 +414,7 @@ Partial Public Class FrmGame_2Digit
         MsgBox("This is a Demo Only!", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub TbTSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TbTSN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TbTSN.KeyPress
         ' Backspace passes, and every other character outside 0–9 is swallowed, Enter included.
         ' Enter still reaches KeyDown, which fires before KeyPress.
         If Asc(e.KeyChar) = 8 Then Exit Sub
@@ -433,11 +433,11 @@ Partial Public Class FrmGame_2Digit
         FrmResultAnim_2Digit.Refresh()
     End Sub
 
-    Private Sub CkbNoAnimation_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CkbNoAnimation_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkbNoAnimation.CheckedChanged
 
     End Sub
 
-    Private Sub Tb00_99_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tb09.LostFocus, _
+    Private Sub Tb00_99_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tb00.LostFocus, Tb01.LostFocus, Tb02.LostFocus, Tb03.LostFocus, Tb04.LostFocus, Tb05.LostFocus, Tb06.LostFocus, Tb07.LostFocus, Tb08.LostFocus, Tb09.LostFocus, _
         Tb10.LostFocus, Tb11.LostFocus, Tb12.LostFocus, Tb13.LostFocus, Tb14.LostFocus, Tb15.LostFocus, Tb16.LostFocus, Tb17.LostFocus, Tb18.LostFocus, Tb19.LostFocus, _
         Tb20.LostFocus, Tb21.LostFocus, Tb22.LostFocus, Tb23.LostFocus, Tb24.LostFocus, Tb25.LostFocus, Tb26.LostFocus, Tb27.LostFocus, Tb28.LostFocus, Tb29.LostFocus, _
         Tb30.LostFocus, Tb31.LostFocus, Tb32.LostFocus, Tb33.LostFocus, Tb34.LostFocus, Tb35.LostFocus, Tb36.LostFocus, Tb37.LostFocus, Tb38.LostFocus, Tb39.LostFocus, _
@@ -458,7 +458,7 @@ Partial Public Class FrmGame_2Digit
         Me.Enabled = True
         Me.Show()
         Me.Focus()
-        If GAME_120_CARDS_LOADED Then FrmGame_120Digits.Hide()
+        If GAME_120_CARDS_LOADED Then FrmGame_120Cards.Hide()
     End Sub
 
     Private Sub BtnStart_120Cards_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_120Cards.Click

@@ -47,8 +47,8 @@ Public Class FrmGame_DJL
         Me.Text = Title_DJL
         If System.IO.File.Exists("Images/Jlogo.png") Then
             Me.PbLogo.ImageLocation = "Images/Jlogo.png"
+            Me.PbLogo.Load()
         End If
-        Me.PbLogo.Load()
         Me.LbPhone.Text = ContactPhone_DJL
 
         If System.IO.File.Exists("Images/background.png") Then
@@ -362,10 +362,10 @@ Public Class FrmGame_DJL
             If Logout() Then
                 IsLogin = False
                 If GAME_120_CARDS_LOADED Then
-                    FrmGame_120Digits.Prp_StopCurrentTime = True
-                    FrmGame_120Digits.Prp_StopNextDrawLeftTime = True
-                    FrmGame_120Digits.DoUntilProcessGetGameOptions = True
-                    FrmGame_120Digits.Close()
+                    FrmGame_120Cards.Prp_StopCurrentTime = True
+                    FrmGame_120Cards.Prp_StopNextDrawLeftTime = True
+                    FrmGame_120Cards.DoUntilProcessGetGameOptions = True
+                    FrmGame_120Cards.Close()
                 End If
                 If GAME_120_DIGITS_LOADED Then
                     FrmGame_120Digits.Prp_StopCurrentTime = True
@@ -956,7 +956,7 @@ Public Class FrmGame_DJL
         Me.Enabled = True
         Me.Show()
         Me.Focus()
-        If GAME_120_CARDS_LOADED Then FrmGame_120Digits.Hide()
+        If GAME_120_CARDS_LOADED Then FrmGame_120Cards.Hide()
     End Sub
     Private Sub BtnStart_120Cards_Click(sender As Object, e As EventArgs) Handles BtnStart_120Cards.Click
         ' This form is disabled and hidden while the other game is in front; the other form is
@@ -1021,7 +1021,7 @@ Public Class FrmGame_DJL
     Private Sub BtnStart_2Digit_Click_1(sender As Object, e As EventArgs) Handles BtnStart_2Digit.Click
         Me.Enabled = False
         If GAME_2DIGIT_LOADED Then FrmGame_2Digit.Hide()
-        If GAME_120_CARDS_LOADED Then Me.Hide()
+        If GAME_120_CARDS_LOADED Then FrmGame_120Cards.Hide()
         If GAME_PICK3_LOADED Then FrmGame_Pick3.Hide()
         FrmGame_2Digit.Show()
         FrmGame_2Digit.Focus()
@@ -1109,6 +1109,9 @@ Public Class FrmGame_DJL
         If remaining.TotalSeconds <= 0 Then
             LbTimeLeft.Text = "00:00:00"
             TimerTimeLeft.Stop()
+            ' The draw has passed: its result is played, as the other games do.
+            Dim API As New ClsAPI_DJL
+            If Me.Visible AndAlso API.ResultList(Prp_ResultLists) Then ShowResultAnimation()
         Else
             ' Hours leaves out whole days, which is enough because the target is always less than
             ' a day ahead. At 11:30:15 towards 13:00 this shows 01:29:45.

@@ -81,10 +81,10 @@ Public Class FrmGame_Dice
                 FrmGame_2Digit.Close()
             End If
             If GAME_120_CARDS_LOADED Then
-                FrmGame_120Digits.Prp_StopCurrentTime = True
-                FrmGame_120Digits.Prp_StopNextDrawLeftTime = True
-                FrmGame_120Digits.DoUntilProcessGetGameOptions = True
-                FrmGame_120Digits.Close()
+                FrmGame_120Cards.Prp_StopCurrentTime = True
+                FrmGame_120Cards.Prp_StopNextDrawLeftTime = True
+                FrmGame_120Cards.DoUntilProcessGetGameOptions = True
+                FrmGame_120Cards.Close()
             End If
             If GAME_120_DIGITS_LOADED Then
                 FrmGame_120Digits.Prp_StopCurrentTime = True
@@ -551,7 +551,7 @@ Public Class FrmGame_Dice
     End Sub
 
     Private Sub StartProcessCurrentTime()
-        Prp_StopNextDrawLeftTime = False
+        Prp_StopCurrentTime = False
 
         Dim trdLoginLifeLine As New Threading.Thread(AddressOf ProcessCurrentTime)
         trdLoginLifeLine.Start()
@@ -909,7 +909,7 @@ Public Class FrmGame_Dice
         Me.Show()
         Me.Focus()
 
-        If GAME_120_CARDS_LOADED = True Then FrmGame_120Digits.Hide()
+        If GAME_120_CARDS_LOADED = True Then FrmGame_120Cards.Hide()
 
     End Sub
 

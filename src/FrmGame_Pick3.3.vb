@@ -169,15 +169,15 @@ Partial Public Class FrmGame_Pick3
 
     End Sub
 
-    Private Sub BtnBetDetails_Click(sender As Object, e As EventArgs)
+    Private Sub BtnBetDetails_Click(sender As Object, e As EventArgs) Handles BtnBetDetails.Click
         FrmBetDetail.ShowDialog()
     End Sub
 
-    Private Sub BtnResult_Click(sender As Object, e As EventArgs)
+    Private Sub BtnResult_Click(sender As Object, e As EventArgs) Handles BtnResult.Click
         FrmResult.ShowDialog()
     End Sub
 
-    Private Sub BtnReport_Click(sender As Object, e As EventArgs)
+    Private Sub BtnReport_Click(sender As Object, e As EventArgs) Handles BtnReport.Click
         FrmReport.ShowDialog()
     End Sub
 
@@ -288,6 +288,104 @@ Partial Public Class FrmGame_Pick3
         LbAgentId.Text = UserName
         LbAgentName.Text = RetailerName_Pick3
         UpdateBalanceInformation()
+    End Sub
+
+    Private Sub BtnStart_Dice_Click(sender As Object, e As EventArgs) Handles BtnStart_Dice.Click
+
+        Me.Enabled = False
+        FrmGame_Dice.Show()
+        FrmGame_Dice.Focus()
+        FrmGame_Dice.Enabled = True
+        Me.Hide()
+
+    End Sub
+
+    Private Sub FrmGame_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+
+        Select Case e.KeyCode
+            Case Keys.B
+                BtnBetDetails.PerformClick()
+
+            Case Keys.C
+                BtnClear.PerformClick()
+
+            Case Keys.L
+                BtnLPAll.PerformClick()
+
+            Case Keys.R
+                BtnReport.PerformClick()
+
+            Case Keys.X
+                BtnExit.PerformClick()
+
+            Case Keys.F12
+                BtnPrint.PerformClick()
+
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Quick pick: the Tag reads "first,last,row" and fills the digit boxes first to last with
+    ''' random digits 0 to 9. The row "All" fills every box from Tb00 to the last.
+    ''' </summary>
+    Private Sub BtnLP_Click(sender As Object, e As EventArgs) Handles BtnLP1.Click, BtnLP2.Click, BtnLP3.Click, BtnLP4.Click, BtnLPAll.Click
+
+        Dim rnd As New Random
+        Dim Tags() As String = CType(sender, Button).Tag.ToString.Split(",")
+        Dim First As Integer = CInt(Tags(0))
+        Dim Matchs() As Control
+
+        If Tags(2) = "All" Then First = 0
+
+        For j As Integer = First To CInt(Tags(1))
+            Matchs = PnlGame.Controls.Find("Tb" & Format(j, "00"), False)
+            If Matchs.Length > 0 Then Matchs(0).Text = rnd.Next(0, 10).ToString
+        Next
+
+        CalTotalTickets()
+
+    End Sub
+
+    Private Sub Tb_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tb00.KeyPress, Tb02.KeyPress, Tb03.KeyPress, Tb04.KeyPress, Tb05.KeyPress
+        Prp_CalDigitValue = True
+        Dim Tb As TextBox = sender
+        If e.KeyChar = Convert.ToChar(Keys.Back) Then Tb.SelectAll()
+        ' Only digits 0 to 9 and control keys reach the box.
+        If Char.IsControl(e.KeyChar) = False AndAlso Char.IsDigit(e.KeyChar) = False Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub Tb_KeyUp(sender As Object, e As KeyEventArgs) Handles Tb00.KeyUp, Tb02.KeyUp, Tb03.KeyUp, Tb04.KeyUp, Tb05.KeyUp
+        If Prp_CalDigitValue Then
+            CalDigitValue(sender)
+            Prp_CalDigitValue = False
+        End If
+    End Sub
+
+    Private Sub Tb_LostFocus(sender As Object, e As EventArgs) Handles Tb00.LostFocus, Tb02.LostFocus, Tb03.LostFocus, Tb04.LostFocus, Tb05.LostFocus
+        Dim Tb As TextBox = sender
+        Tb.BackColor = Color.White
+    End Sub
+
+    Private Sub Tb_TextChanged(sender As Object, e As EventArgs) Handles Tb00.TextChanged, Tb02.TextChanged, Tb03.TextChanged, Tb04.TextChanged, Tb05.TextChanged
+        Dim Tb As TextBox = sender
+        ' A digit box holds one digit 0 to 9, so 0 stays; anything else is blanked.
+        If IsNumeric(Tb.Text) = False Then Tb.Text = ""
+    End Sub
+
+    Private Sub TbQtyAll_KeyUp(sender As Object, e As KeyEventArgs) Handles TbQtyAll.KeyUp
+        CalTotalTickets()
+    End Sub
+
+    ''' <summary>
+    ''' The quantity for all rows is copied into each row's quantity box.
+    ''' </summary>
+    Private Sub TbQtyAll_TextChanged(sender As Object, e As EventArgs) Handles TbQtyAll.TextChanged
+        TbQty012.Text = TbQtyAll.Text
+        TbQty345.Text = TbQtyAll.Text
+        TbQty678.Text = TbQtyAll.Text
+        TbQty91011.Text = TbQtyAll.Text
     End Sub
 
 End Class

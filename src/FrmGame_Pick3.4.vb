@@ -51,69 +51,71 @@ Partial Public Class FrmGame_Pick3
 
         If URL Is Nothing Then URL = Fallback_URL_Pick3
 
-        ReDim PrintBuyReceipt(4)
+        Dim PrintBuffer(4) As String
         If Prp_AdvanceDraw > 1 Then
             ' Each comma-separated barcode is paired by position with a time slot. DrawTimeSlot
             ' must have at least as many items as Barcode.
             Dim DrawDateSplit() As String = Barcode.Split(",")
             Dim DrawTimeSlotSplit() As String = DrawTimeSlot.Split(",")
-            ReDim PrintBuyReceipt(1)
-            PrintBuyReceipt(0) = "Jackpot : " & UserName
+            ReDim PrintBuffer(1)
+            PrintBuffer(0) = "Jackpot : " & UserName
             ' With 3 barcodes the array becomes 4 entries: the header plus one line per draw. Each
             ' later resize is sized so every new slot is filled. The last Res entry is not copied
             ' in this branch.
-            ReDim Preserve PrintBuyReceipt(UBound(PrintBuyReceipt) + UBound(DrawDateSplit))
+            ReDim Preserve PrintBuffer(UBound(PrintBuffer) + UBound(DrawDateSplit))
             For i As Integer = 0 To UBound(DrawDateSplit)
-                PrintBuyReceipt(i + 1) = DrawTimeSlotSplit(i) & " : " & DrawDateSplit(i)
+                PrintBuffer(i + 1) = DrawTimeSlotSplit(i) & " : " & DrawDateSplit(i)
             Next
 
 
-            ReDim Preserve PrintBuyReceipt(PrintBuyReceipt.Length + 2)
-            PrintBuyReceipt(PrintBuyReceipt.Length - 3) = Digit
-            PrintBuyReceipt(PrintBuyReceipt.Length - 2) = DrawDate & " Draw " & DrawTimeSlotSplit(0)
-            PrintBuyReceipt(PrintBuyReceipt.Length - 1) = "--------------------------------------------------"
-            ReDim Preserve PrintBuyReceipt(PrintBuyReceipt.Length + Res.Length - 2)
+            ReDim Preserve PrintBuffer(PrintBuffer.Length + 2)
+            PrintBuffer(PrintBuffer.Length - 3) = Digit
+            PrintBuffer(PrintBuffer.Length - 2) = DrawDate & " Draw " & DrawTimeSlotSplit(0)
+            PrintBuffer(PrintBuffer.Length - 1) = "--------------------------------------------------"
+            ReDim Preserve PrintBuffer(PrintBuffer.Length + Res.Length - 2)
             For eachline As Integer = 0 To UBound(Res) - 1
-                PrintBuyReceipt(UBound(PrintBuyReceipt) - Res.Length + eachline + 2) = Res(eachline)
+                PrintBuffer(UBound(PrintBuffer) - Res.Length + eachline + 2) = Res(eachline)
             Next
 
-            ReDim Preserve PrintBuyReceipt(PrintBuyReceipt.Length + 3)
-            PrintBuyReceipt(UBound(PrintBuyReceipt) - 3) = "--------------------------------------------------"
-            PrintBuyReceipt(UBound(PrintBuyReceipt) - 2) = "Qty : " & Qty.ToString & " Total : " & TotalAmt.ToString
-            PrintBuyReceipt(UBound(PrintBuyReceipt) - 1) = drawTimeStamp
+            ReDim Preserve PrintBuffer(PrintBuffer.Length + 3)
+            PrintBuffer(UBound(PrintBuffer) - 3) = "--------------------------------------------------"
+            PrintBuffer(UBound(PrintBuffer) - 2) = "Qty : " & Qty.ToString & " Total : " & TotalAmt.ToString
+            PrintBuffer(UBound(PrintBuffer) - 1) = drawTimeStamp
 
-            PrintBuyReceipt(UBound(PrintBuyReceipt)) = URL
+            PrintBuffer(UBound(PrintBuffer)) = URL
 
 
         Else
 
-            PrintBuyReceipt(0) = "Jackpot : " & UserName
-            PrintBuyReceipt(1) = "Barcode : " & Barcode
-            PrintBuyReceipt(2) = Digit
-            PrintBuyReceipt(3) = DrawDate & " Draw " & DrawTimeSlot
-            PrintBuyReceipt(4) = "--------------------------------------------------"
-            ReDim Preserve PrintBuyReceipt(PrintBuyReceipt.Length + Res.Length - 1)
-            For eachline As Integer = 5 To UBound(PrintBuyReceipt)
-                PrintBuyReceipt(eachline) = ReversValue & Res(eachline - 5)
+            PrintBuffer(0) = "Jackpot : " & UserName
+            PrintBuffer(1) = "Barcode : " & Barcode
+            PrintBuffer(2) = Digit
+            PrintBuffer(3) = DrawDate & " Draw " & DrawTimeSlot
+            PrintBuffer(4) = "--------------------------------------------------"
+            ReDim Preserve PrintBuffer(PrintBuffer.Length + Res.Length - 1)
+            For eachline As Integer = 5 To UBound(PrintBuffer)
+                PrintBuffer(eachline) = ReversValue & Res(eachline - 5)
             Next
-            ReDim Preserve PrintBuyReceipt(PrintBuyReceipt.Length + 2)
-            PrintBuyReceipt(UBound(PrintBuyReceipt) - 3) = ReversValue & "--------------------------------------------------"
-            PrintBuyReceipt(UBound(PrintBuyReceipt) - 2) = ReversValue & "Qty : " & Qty.ToString & " Total : " & TotalAmt.ToString
+            ReDim Preserve PrintBuffer(PrintBuffer.Length + 2)
+            PrintBuffer(UBound(PrintBuffer) - 3) = ReversValue & "--------------------------------------------------"
+            PrintBuffer(UBound(PrintBuffer) - 2) = ReversValue & "Qty : " & Qty.ToString & " Total : " & TotalAmt.ToString
 
             ' A value without ':' is taken as Unix seconds and shown as hh:mm:ss. The advance-draw
             ' branch prints the stamp unchanged.
             If drawTimeStamp.Contains(":") = False Then
                 drawTimeStamp = Format(GetDateTimeFromUnix(drawTimeStamp), "hh:mm:ss")
             End If
-            PrintBuyReceipt(UBound(PrintBuyReceipt) - 1) = ReversValue & drawTimeStamp
+            PrintBuffer(UBound(PrintBuffer) - 1) = ReversValue & drawTimeStamp
 
-            PrintBuyReceipt(UBound(PrintBuyReceipt)) = ReversValue & URL
+            PrintBuffer(UBound(PrintBuffer)) = ReversValue & URL
 
         End If
 
         ' Printing starts immediately at 8 pt bold. The returned array is the same set of lines.
-        FrmPrint.Intializaton(PrintBuyReceipt, 8, FontStyle.Bold)
+        FrmPrint.Intializaton(PrintBuffer, 8, FontStyle.Bold)
         FrmPrint.BtnPrint_Click(Nothing, Nothing)
+
+        Return PrintBuffer
 
     End Function
     Private Sub WriteNextDrawLeftTime(TimeLeft As String, SetResultValue As Boolean)
@@ -308,7 +310,7 @@ Partial Public Class FrmGame_Pick3
     End Sub
     Private Sub StartProcessCurrentTime()
 
-        Prp_StopNextDrawLeftTime = False
+        Prp_StopCurrentTime = False
         Dim myThread As System.Threading.Thread
         myThread = New System.Threading.Thread(AddressOf ProcessCurrentTime)
         myThread.Start()
@@ -643,6 +645,66 @@ Partial Public Class FrmGame_Pick3
         CalTotalTickets()
 
         Exit Sub
+
+    End Sub
+
+    Private Delegate Sub WriteNextDrawLeftTimeDelegate(ByVal TimeLeft As String, ByVal SetResultValue As Boolean)
+    Private Delegate Sub WriteCurrentTimeDelegate(ByVal CurrentTime As String)
+
+    Public Sub UpdateBalanceInformation()
+        If Prp_UpdateBalanceInfo Then LbPhone.Text = Format(Balance, "0.00")
+    End Sub
+
+    Private Sub EnableDisableTextBoxes(ByVal Enable As Boolean)
+        Dim obj() As Control
+
+        TextBoxesEnabled = Enable
+        For j = 0 To 11
+            obj = PnlGame.Controls.Find("Tb" & Format(j, "00"), False)
+            If obj.Length > 0 Then obj(0).Enabled = Enable
+        Next
+    End Sub
+
+    Private Sub GetWinAmount()
+        Lbresulttm.Text = GameMessage
+        LbWinRs.Text = "RS. " & WinAmount_Pick3.ToString
+    End Sub
+
+    Private Sub CollectAdvanceDrawTime()
+
+        If Prp_NextDrawTime < Now Then Exit Sub
+
+        CbDrawTime.Items.Clear()
+        ' The "Next N" entries come first, so BtnPrint_Click reads index 0 as 5 draws and index 5
+        ' as 30. The draw times follow every 5 minutes up to 11:59 PM today.
+        CbDrawTime.Items.AddRange(New Object() {"Next  5", "Next 10", "Next 15", "Next 20", "Next 25", "Next 30"})
+        Dim I As Date = Prp_NextDrawTime
+        Dim LastDrawTime As Date = CDate(Format(Now, "dd-MMM-yy") & " 11:59:00 PM")
+
+        While I <= LastDrawTime
+            CbDrawTime.Items.Add(Format(I, "hh:mm tt"))
+            I = I.AddMinutes(5)
+        End While
+
+        CbDrawTime.Text = Format(Prp_NextDrawTime, "hh:mm tt")
+        CbDrawTime.Enabled = True
+
+        Prp_CollectedAdvanceDrawTime = True
+
+    End Sub
+
+    Private Sub ShowResultAmimation()
+
+        If CkbNoAnimation.Checked Then Exit Sub
+
+        With FrmResultAnim_120Digits
+            .DrawNumber = Prp_ResultLists(ResultsCount_Pick3).datanumber
+            .DrawColor = Color.FromName(Prp_ResultLists(ResultsCount_Pick3).color)
+            .DrawTime = Prp_ResultLists(ResultsCount_Pick3).timeslot
+            .DrawBonus = Prp_ResultLists(ResultsCount_Pick3).datax
+            .Show()
+            .Refresh()
+        End With
 
     End Sub
 

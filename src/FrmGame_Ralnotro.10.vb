@@ -694,6 +694,64 @@ Partial Public Class FrmGame_Ralnotro
     Private Sub BtnHeeraStones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHeeraStones.Click
         MsgBox("MINOR Stones Product codes", MsgBoxStyle.Information)
     End Sub
+
+    ''' <summary>
+    ''' Game switches: this form is disabled and hidden while the chosen game is in front.
+    ''' </summary>
+    Private Sub BtnStart_Ralnotro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_Ralnotro.Click
+        Me.Enabled = True
+        Me.Show()
+        Me.Focus()
+    End Sub
+
+    Private Sub BtnStart_2Digit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_2Digit.Click
+        Me.Enabled = False
+        FrmGame_2Digit.Show()
+        FrmGame_2Digit.Focus()
+        FrmGame_2Digit.Enabled = True
+        Me.Hide()
+    End Sub
+
+    Private Sub BtnStart_120Cards_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_120Cards.Click
+        Me.Enabled = False
+        FrmGame_120Cards.Show()
+        FrmGame_120Cards.Focus()
+        FrmGame_120Cards.Enabled = True
+        Me.Hide()
+    End Sub
+
+    Private Sub BtnStart_120Digit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_120Digits.Click
+        Me.Enabled = False
+        FrmGame_120Digits.Show()
+        FrmGame_120Digits.Focus()
+        FrmGame_120Digits.Enabled = True
+        Me.Hide()
+    End Sub
+
+    Private Sub BtnStart_Pick3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_Pick3.Click
+        Me.Enabled = False
+        FrmGame_Pick3.Show()
+        FrmGame_Pick3.Focus()
+        FrmGame_Pick3.Enabled = True
+        Me.Hide()
+    End Sub
+
+    Private Sub BtnStart_Dice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_Dice.Click
+        Me.Enabled = False
+        FrmGame_Dice.Show()
+        FrmGame_Dice.Focus()
+        FrmGame_Dice.Enabled = True
+        Me.Hide()
+    End Sub
+
+    Private Sub BtnStart_DJL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnStart_DJL.Click
+        Me.Enabled = False
+        FrmGame_DJL.Show()
+        FrmGame_DJL.Focus()
+        FrmGame_DJL.Enabled = True
+        Me.Hide()
+    End Sub
+
     Private Sub BtnDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDebug.Click
         Debug.Print("Debug clicked")
     End Sub

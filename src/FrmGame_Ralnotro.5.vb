@@ -18,8 +18,8 @@ Partial Public Class FrmGame_Ralnotro
         Text = Title_Ralnotro
         If IO.File.Exists("Images/Online.png") Then
             PbLogo.ImageLocation = "Images/Online.png"
+            PbLogo.Load()
         End If
-        PbLogo.Load()
         LbPhone.Text = ContactPhone_Ralnotro
         If IO.File.Exists("Images/stone_door.png") Then
             PbStoneDoor.ImageLocation = "Images/stone_door.png"
@@ -98,7 +98,7 @@ Partial Public Class FrmGame_Ralnotro
         MultiOPT = Nothing
 
         If NoInternet = True Then
-            MsgBox("Check your Internet", MsgBoxStyle.Exclamation, Application.ProductName)
+            MsgBox("Check your Internet", MsgBoxStyle.Exclamation, System.Windows.Forms.Application.ProductName)
             Exit Sub
         End If
         If win_block_Ralnotro = 1 Then Exit Sub
@@ -222,10 +222,10 @@ Partial Public Class FrmGame_Ralnotro
     Private Sub EnableDisableTextBoxes(Enable As Boolean)
 
         TextBoxesEnabled = Enable
-        ' Controls.Find with False searches only the form's direct children. A box placed inside a
-        ' panel is not found, and a missing name is skipped.
+        ' Controls.Find with True also searches inside panels (Tb00 sits in PnlMainGrid); a
+        ' missing name is skipped.
         For i As Integer = 0 To 99 Step 1
-            Dim Controls As Control() = Me.Controls.Find("Tb" & Format(i, "00"), False)
+            Dim Controls As Control() = Me.Controls.Find("Tb" & Format(i, "00"), True)
             If Controls.Length > 0 Then
                 Dim TextBox As TextBox = DirectCast(Controls(0), TextBox)
                 TextBox.Enabled = Enable

@@ -297,7 +297,7 @@ Partial Public Class FrmGame_Ralnotro
     End Sub
 
     Private Sub StartProcessCurrentTime()
-        Prp_StopNextDrawLeftTime = False
+        Prp_StopCurrentTime = False
         Dim CTSThread As New Threading.Thread(AddressOf ProcessCurrentTime)
         CTSThread.Start()
     End Sub
@@ -404,7 +404,7 @@ Partial Public Class FrmGame_Ralnotro
         Dim TextBoxes() As Control
 
         For num = 0 To 99
-            TextBoxes = Me.Controls.Find("Tb" & Format(num, "00"), False)
+            TextBoxes = Me.Controls.Find("Tb" & Format(num, "00"), True)
 
             If TextBoxes.Length > 0 Then
                 Dim TextBox As TextBox = TextBoxes(0)
@@ -440,7 +440,7 @@ Partial Public Class FrmGame_Ralnotro
         '[{#title#:#00#,#value#:#1#},{#title#:#01#,#value#:#1#}]
 
         For num = 0 To 99
-            TextBoxes = Me.Controls.Find("Tb" & Format(num, "00"), False)
+            TextBoxes = Me.Controls.Find("Tb" & Format(num, "00"), True)
 
             If TextBoxes.Length > 0 Then
                 Dim TextBox As TextBox = TextBoxes(0)
@@ -476,7 +476,7 @@ Partial Public Class FrmGame_Ralnotro
         Dim TextBoxes() As Control
 
         For num = 0 To 99
-            TextBoxes = Me.Controls.Find("Tb" & Format(num, "00"), False)
+            TextBoxes = Me.Controls.Find("Tb" & Format(num, "00"), True)
 
             If TextBoxes.Length > 0 Then
                 Dim TextBox As TextBox = TextBoxes(0)

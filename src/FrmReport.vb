@@ -75,7 +75,7 @@ Public Class FrmReport
         Dim status5 As Boolean = api.Report("5", sFromDate, sToDate, sDice)
 
         ' The summary is built only when all five requests succeed. On any failure the box stays
-        ' empty from the clear above, and Print then refuses.
+        ' empty from the clear above, the failure's message is shown, and Print then refuses.
         If status1 And status2 And status3 And status4 And status5 Then
             TbReport.Text = "JACKPOT" & vbCrLf & vbCrLf
             TbReport.AppendText("Agent Id: " & UserName & vbCrLf)
@@ -143,6 +143,8 @@ Public Class FrmReport
             ' commission 5 gives 55.
             TbReport.AppendText("Net To Pay        : " & RSet(Format(((net2dprofit + net120cardprofit + net120digitprofit + netpick3providprofit + netdiceprofit) - ((s2Digit(0).Commission + s120Cards(0).Commission + s120Digits(0).Commission + sPick3(0).Commission + sDice(0).Commission))), "0.00"), intWidth) & vbCrLf)
             TbReport.AppendText(Bar & vbCrLf)
+        Else
+            MsgBox("Report Failed! " & api.GetLastError, vbExclamation)
         End If
     End Sub
 

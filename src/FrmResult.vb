@@ -134,9 +134,7 @@ Public Class FrmResult
                     ' shows as "07".
                     DgvResult_2Digit.Item(1, i).Value = CInt(resp(i).ResultVal.ToString()).ToString("D2")
                     DgvResult_2Digit.Item(2, i).Value = resp(i).Bonus.ToString()
-                    ' The Bonus column is hidden in the designer, so the bonus also goes to the
-                    ' visible Double Result column.
-                    DgvResult_2Digit.Item(3, i).Value = resp(i).Bonus.ToString()
+                    DgvResult_2Digit.Item(3, i).Value = resp(i).double_result
                 Next
             End If
         ElseIf (CbGame.SelectedIndex = 1) Then  '120Cards
@@ -277,6 +275,7 @@ Public Class FrmResult
                 Dim arr_img() As Image = {My.Resources.CHIRI_min_16x16, My.Resources.MUKUT_min_16x16, My.Resources.VOTAY_min_16x16, My.Resources.ETTA_min_16x16, My.Resources.JHANDI_min_16x16, My.Resources.PANNA_min_16x16}
                 For i As Integer = LBound(resp) To UBound(resp)
                     count = 0
+                    ReDim arr_image(5)
                     DgvResult_Dice.Item(0, i).Value = resp(i).TimeStamp
                     ' ResultVal is a comma-separated list of 1-based faces. For example, "3,1,6"
                     ' selects arr_img(2), arr_img(0) and arr_img(5). Each face must be 1 to 6, and

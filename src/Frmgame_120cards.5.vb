@@ -214,7 +214,7 @@ Partial Public Class FrmGame_120Cards
     End Sub
     Private Sub StartProcessCurrentTime()
 
-        Prp_StopNextDrawLeftTime = False
+        Prp_StopCurrentTime = False
         Dim ClsThread As New Thread(AddressOf ProcessCurrentTime)
         ClsThread.Start()
 

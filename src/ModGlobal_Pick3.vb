@@ -28,5 +28,6 @@ Module ModGlobal_Pick3
     Public LastResultFromServer_Pick3 As String = ""
     Public ResultsCount_Pick3 As Integer = 0
     Public ServerResultsCount_Pick3 As Integer = 0
+    Public WinAmount_Pick3 As Double = 0
 
 End Module

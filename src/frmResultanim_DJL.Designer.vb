@@ -23,7 +23,7 @@ Partial Class FrmResultAnim_DJL
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmResultAnim_2Digit))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmResultAnim_DJL))
         Me.LbDrawTime = New System.Windows.Forms.Label()
         Me.LbDrawNum = New System.Windows.Forms.Label()
         Me.LbDrawBonus = New System.Windows.Forms.Label()
@@ -82,9 +82,9 @@ Partial Class FrmResultAnim_DJL
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(176, 63)
         Me.Label1.TabIndex = 7
-        Me.Label1.Text = "2Digit"
+        Me.Label1.Text = "Jackpot"
         '
-        'FrmResultAnim_2Digit
+        'FrmResultAnim_DJL
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -95,7 +95,7 @@ Partial Class FrmResultAnim_DJL
         Me.Controls.Add(Me.LbDrawNum)
         Me.Controls.Add(Me.LbDrawTime)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.Name = "FrmResultAnim_2Digit"
+        Me.Name = "FrmResultAnim_DJL"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "FrmResultAnim"
         Me.ResumeLayout(False)
