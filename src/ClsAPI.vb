@@ -190,7 +190,9 @@ Public Class ClsAPI
                          ByRef DrawDate As String, ByRef SaleTime As String, Optional ByRef SaleMaxed As Boolean = False) As Boolean
         SaleMaxed = False
         Try
-            Dim Response As String = CallAPI(API_DOMAIN & "sale", HTTP_Methods.POST_Method,
+            ' Ralnotro sells on its own server, where game 1 is Ralnotro rather than 2 Digit.
+            Dim Domain As String = If(TypeOf Me Is ClsAPI_Ralnotro, "http://game-server.example/service_api/", API_DOMAIN)
+            Dim Response As String = CallAPI(Domain & "sale", HTTP_Methods.POST_Method,
                                              "game_id=" & Game_ID & "&ret_id=" & TerminalSessID & "&bets=" & Uri.EscapeDataString(Bets) & "&draws=" & Uri.EscapeDataString(Draws))
             Dim JSON As JObject = JObject.Parse(Response)
             API_Reponse_Valid = Validate_API_Response(Response, JSON)

@@ -2,7 +2,7 @@ Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 Imports System.Security.Cryptography
 ''' <summary>
-''' Client for game 3 (120 Digits) of the draw-results service, on the model of ClsAPI_120Digit;
+''' Client for game 3 (120 Digits) of the draw-results service, on the model of ClsAPI_120Cards;
 ''' each result carries its colour, red or black.
 ''' </summary>
 Public Class ClsAPI_120Digit

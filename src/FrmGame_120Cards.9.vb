@@ -239,7 +239,7 @@ Partial Public Class FrmGame_120Cards
 
     End Sub
 
-    Private Sub CbDrawTime_TextChanged(sender As Object, e As EventArgs) Handles CbDrawTime.TextChanged
+    Private Sub CbDrawTime_TextChanged(sender As Object, e As EventArgs) Handles CbDrawTime.TextChanged, CbDrawTime.SelectedIndexChanged
 
         ' Texts must match the item strings exactly, including the two spaces in "Next  5". A time
         ' slot or any typed text counts as a single draw.

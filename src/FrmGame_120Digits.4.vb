@@ -108,24 +108,29 @@ Partial Public Class FrmGame_120Digits
                     FrmGame_2Digit.Prp_StopCurrentTime = True
                     FrmGame_2Digit.Prp_StopNextDrawLeftTime = True
                     FrmGame_2Digit.DoUntilProcessGetGameOptions = True
+                    ' A game left by a switch is disabled, and Mono closes no disabled form.
+                    FrmGame_2Digit.Enabled = True
                     FrmGame_2Digit.Close()
                 End If
                 If GAME_120_CARDS_LOADED Then
                     FrmGame_120Cards.Prp_StopCurrentTime = True
                     FrmGame_120Cards.Prp_StopNextDrawLeftTime = True
                     FrmGame_120Cards.DoUntilProcessGetGameOptions = True
+                    FrmGame_120Cards.Enabled = True
                     FrmGame_120Cards.Close()
                 End If
                 If GAME_PICK3_LOADED Then
                     FrmGame_Pick3.Prp_StopCurrentTime = True
                     FrmGame_Pick3.Prp_StopNextDrawLeftTime = True
                     FrmGame_Pick3.DoUntilProcessGetGameOptions = True
+                    FrmGame_Pick3.Enabled = True
                     FrmGame_Pick3.Close()
                 End If
                 If GAME_DICE_LOADED Then
                     FrmGame_Dice.Prp_StopCurrentTime = True
                     FrmGame_Dice.Prp_StopNextDrawLeftTime = True
                     FrmGame_Dice.DoUntilProcessGetGameOptions = True
+                    FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Close()
                 End If
                 Me.Close()
@@ -228,11 +233,13 @@ Partial Public Class FrmGame_120Digits
             Dim DrawTime As Integer = CInt(Math.Ceiling(150 - (DrawTimeRemain / 360)))
             ' Only a negative result is replaced; a result of exactly 0 is kept.
             If DrawTime < 0 Then DrawTime = 1
+            ' From index 7 the list holds the later draw times; index 7 is one draw after the next.
+            If CbDrawTime.SelectedIndex >= 7 Then DrawTime += CbDrawTime.SelectedIndex - 6
 
             If CbDrawTime.Text.Contains("Next ") Then
-                ' The "Next" choices sell blocks of five draws. Index 0 gives 5 consecutive draws,
-                ' and index 2 gives 15.
-                DrawNumber = (CbDrawTime.SelectedIndex + 1) * 5
+                ' The "Next" choices sell blocks of five draws. Index 1 gives 5 consecutive draws,
+                ' and index 3 gives 15.
+                DrawNumber = CbDrawTime.SelectedIndex * 5
             End If
 
             For i = 1 To DrawNumber

@@ -249,7 +249,7 @@ Partial Public Class FrmGame_2Digit
         Prp_CollectedAdvanceDrawTime = True
     End Sub
 
-    Private Sub CbDrawTime_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CbDrawTime.TextChanged
+    Private Sub CbDrawTime_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CbDrawTime.TextChanged, CbDrawTime.SelectedIndexChanged
         ' These strings must match the items added in CollectAdvanceDrawTime exactly, including
         ' the two spaces in "Next  5".
         If CbDrawTime.Text = "Next  5" Then

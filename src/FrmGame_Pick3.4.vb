@@ -558,6 +558,7 @@ Partial Public Class FrmGame_Pick3
                             If Val(Tb.Text) = 0 Then
                                 Return "-1"
                             End If
+                            qty = Val(Tb.Text)
                             ' Placeholders are turned into quotes after the string is built, so no
                             ' escaping is done here. Example:
                             ' [{"title":"123","value":"01","pick3_type":"<type>"}]. A '#' in the

@@ -509,7 +509,7 @@ Partial Public Class FrmGame_Ralnotro
     ''' Maps the shown text to Prp_AdvanceDraw: the number of draws for "NEXT n", -1 for all draws,
     ''' and 1 for anything else, including any single time picked from the list.
     ''' </summary>
-    Private Sub CbDrawTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbDrawTime.TextChanged
+    Private Sub CbDrawTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbDrawTime.TextChanged, CbDrawTime.SelectionChangeCommitted
         Dim x As String = CbDrawTime.Text
         Select Case x
             Case "NEXT 5"

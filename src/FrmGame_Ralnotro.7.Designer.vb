@@ -114,7 +114,7 @@ Partial Class FrmGame_Ralnotro
         'FrmGame_Ralnotro
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Yellow
         Me.ClientSize = New System.Drawing.Size(RALNOTRO_DESIGN_WIDTH, RALNOTRO_DESIGN_HEIGHT)
         Me.Controls.Add(Me.CbDrawTime)

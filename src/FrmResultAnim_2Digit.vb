@@ -41,6 +41,8 @@ Public Class FrmResultAnim_2Digit
     End Sub
 
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DoubleResult As String, ByVal ThirdResult As String, ByVal FourthResult As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
+        ' Mono still runs the frames queued before Close (Windows drops them with the window).
+        If IsDisposed Then Exit Sub
         Me.Refresh()
         If Val(LbDrawNum.Text) >= 99 Then
             LbDrawNum.Text = "00"

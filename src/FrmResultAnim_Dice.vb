@@ -156,8 +156,9 @@ Public Class FrmResultAnim_Dice
 
 
         ' Top starts at 160 and falls 16 per tick: 160 - 38 * 16 = -448. The UI thread then blocks
-        ' for 4 s before closing.
-        If PictureBox2.Top = -448 Then
+        ' for 4 s before closing. Where the form's font scales the layout (Mono), the start moves
+        ' off that step, so the test is "at or past".
+        If PictureBox2.Top <= -448 Then
             Timer2.Enabled = False
             Me.Refresh()
             Thread.Sleep(4000)
@@ -168,7 +169,9 @@ Public Class FrmResultAnim_Dice
     End Sub
     Private Function RotateImage(ByVal img As Image, ByVal angle As Single) As Bitmap
         Dim bmp As New Bitmap(img.Width, img.Height)
-        bmp.SetResolution(img.HorizontalResolution, img.VerticalResolution)
+        ' Mono's libgdiplus gives a new Bitmap 0 dpi, which SetResolution refuses; such a copy keeps
+        ' the resolution it has.
+        If img.HorizontalResolution > 0 Then bmp.SetResolution(img.HorizontalResolution, img.VerticalResolution)
 
         ' Declared As Object, so these calls are late-bound under Option Strict Off.
         Using gr As Object = Graphics.FromImage(CType(bmp, Image))

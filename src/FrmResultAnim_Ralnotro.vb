@@ -47,7 +47,9 @@ Public Class FrmResultAnim_Ralnotro
         LbDrawTime.Font = New Font("Microsoft Sans Serif", CSng(30 * ScaleCombined), FontStyle.Bold)
         LbDrawTime.Location = New Point((ClientSize.Width - LbDrawTime.Width) \ 2, CInt(93 * ScaleY))
         Dim numW As Integer = CInt(503 * ScaleCombined)
-        Dim numH As Integer = CInt(302 * ScaleCombined)
+        ' A little taller than the designer's 302, so the 200 pt line fits whole: Mono draws no text
+        ' whose line would be clipped.
+        Dim numH As Integer = CInt(320 * ScaleCombined)
         LbDrawNum.Font = New Font("Microsoft Sans Serif", CSng(200 * ScaleCombined), FontStyle.Bold)
         LbDrawNum.Size = New Size(numW, numH)
         LbDrawNum.Location = New Point((ClientSize.Width - numW) \ 2, (ClientSize.Height - numH) \ 2)
@@ -84,6 +86,9 @@ Public Class FrmResultAnim_Ralnotro
     End Sub
 
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DoubleResult As String, ByVal ThirdResult As String, ByVal FourthResult As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
+        ' Windows drops the ticks still queued when the form closes; Mono runs them, and each would
+        ' wait five more seconds.
+        If IsDisposed Then Exit Sub
         Refresh()
         If Val(LbDrawNum.Text) >= 99 Then LbDrawNum.Text = "00"
         If Val(LbDrawBonus.Text) >= 9 Then LbDrawBonus.Text = 0

@@ -60,6 +60,30 @@ Public Module TheProgram
         Run(Sub() Application.DoEvents())
     End Sub
 
+    ''' <summary>
+    ''' Clicks a control as PerformClick does, also on a form that is hidden at that moment (PerformClick
+    ''' then does nothing); the control's Click handlers run as the program joined them.
+    ''' </summary>
+    Public Sub Click(Target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Signs retailer 1001 in through the home screen and FrmLogin, as a person would, unless a
+    ''' retailer is signed in already; the sign-in opens FrmGame_Ralnotro.
+    ''' </summary>
+    Public Sub SignIn()
+        If Run(Function() Ralnotro.IsLogin) Then Exit Sub
+        Run(Sub()
+                Dim Forms = Ralnotro.My.MyProject.Forms
+                If Forms.FrmHome.BtnConnect.Text = "Connect" Then Click(Forms.FrmHome.BtnConnect)
+                Click(Forms.FrmHome.BtnLogin)
+                Forms.FrmLogin.TbUserName.Text = "1001"
+                Forms.FrmLogin.TbPassword.Text = "pass1001"
+                Click(Forms.FrmLogin.BtnLogin)
+            End Sub)
+    End Sub
+
     Public Function LastMessage() As String
         SyncLock Messages
             Return Messages.LastOrDefault
