@@ -89,7 +89,7 @@ Public Class FrmBetDetail
         DgvBetDetail.Rows.Clear()
 
         ' Column 4 is Print, 5 Claim, 6 Cancel and 7 Claimed. Type 2 shows the Claimed column,
-        ' type 3 hides all four, and the others hide Claim when auto_claim is set.
+        ' type 3 hides all four, and the others hide Claim when auto_claim_Ralnotro is set.
         Select Case CbBetTypes.SelectedIndex
             Case 2
                 DgvBetDetail.Columns.Item(5).Visible = False

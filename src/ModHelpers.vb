@@ -12,10 +12,11 @@ Module ModHelpers
     End Function
 
     ''' <summary>
-    ''' Every game of the terminal can be played by a signed-in retailer, so each game button of the
-    ''' panel is shown and enabled.
+    ''' Every game of the terminal can be played by a signed-in retailer, so the games panel and each
+    ''' of its game buttons are shown and enabled.
     ''' </summary>
     Public Sub EnableDisableGames(ByVal GamesList As Panel)
+        GamesList.Visible = True
         For Each ctrl As Control In GamesList.Controls
             If ctrl.Name.StartsWith("BtnStart_") Then
                 ctrl.Visible = True

@@ -234,6 +234,7 @@ Module DrawServer
     ''' <summary>Every slot of the day: drawn ones with their result, the others with status 0.
     ''' result_count is the index of today's last drawn slot (-1 before the first).</summary>
     Function ResultList(G As Game, Day As Date) As JObject
+        If Day > Today Then Return Refuse("No result found for " & Format(Day, "yyyy-MM-dd"))
         Dim Data As New JArray
         For Slot = 1 To G.Times.Length
             Dim Res = Result(G, Day, Slot)
