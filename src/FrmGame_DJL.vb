@@ -844,7 +844,8 @@ Public Class FrmGame_DJL
         LbCurrentDraw.Text = "Current Draw " & CbDrawTime.Text
     End Sub
 
-    Private Sub CbDrawTime_TextChanged(sender As Object, e As EventArgs) Handles CbDrawTime.TextChanged
+    ' Mono raises no TextChanged when a DropDownList's selection changes, only SelectedIndexChanged.
+    Private Sub CbDrawTime_TextChanged(sender As Object, e As EventArgs) Handles CbDrawTime.TextChanged, CbDrawTime.SelectedIndexChanged
         If Not Prp_CollectedAdvanceDrawTime Then Return
         ' The grids are rebuilt from the cached TicketData; the service is not asked again.
         DgvSeries5.Rows.Clear()

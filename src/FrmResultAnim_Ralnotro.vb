@@ -110,6 +110,9 @@ Public Class FrmResultAnim_Ralnotro
             If FourthResult = "X" Then LbDrawFourthResult.Text = "X" Else If Not String.IsNullOrEmpty(FourthResult) Then LbDrawFourthResult.Text = CInt(FourthResult).ToString("D2")
             LbDrawBonus.Text = DrawBonus.ToString
             Refresh()
+            ' Mono paints only from the message loop, so without this the drawn number never shows
+            ' before the wait.
+            Application.DoEvents()
             Thread.Sleep(5000)
             Try
                 AnimationThread.Abort()

@@ -46,7 +46,7 @@ Partial Class FrmResultAnim_DJL
         'LbDrawNum
         '
         Me.LbDrawNum.BackColor = System.Drawing.Color.Transparent
-        Me.LbDrawNum.Font = New System.Drawing.Font("Microsoft Sans Serif", 200.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LbDrawNum.Font = New System.Drawing.Font("Microsoft Sans Serif", 110.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LbDrawNum.ForeColor = System.Drawing.Color.Black
         Me.LbDrawNum.Location = New System.Drawing.Point(242, 158)
         Me.LbDrawNum.Name = "LbDrawNum"

@@ -48,6 +48,11 @@ Public Class FrmResultAnim_DJL
             LbDrawNum.Text = DrawNumber.ToString("D2") 'display 2 digit number with leading zeros
             LbDrawBonus.Text = DrawBonus.ToString()
             Me.Refresh()
+            ' Under Mono, Refresh of the form paints none of its labels and a paint reaches the
+            ' screen only with the next one, so the result labels are painted here, before the wait.
+            LbDrawNum.Refresh()
+            LbDrawBonus.Refresh()
+            LbDrawTime.Refresh()
 
             System.Threading.Thread.Sleep(5000)
 
