@@ -14,6 +14,8 @@ Partial Public Class FrmGame_Ralnotro
             _nabBoundsInitialized = True
             NabResizeAllControls()
             InitVideoPlayer()
+            ' Mono stacks Tb01, added just after the hidden CbDrawTime, under PnlMainGrid.
+            Tb01.BringToFront()
         End If
         Text = Title_Ralnotro
         If IO.File.Exists("Images/Online.png") Then

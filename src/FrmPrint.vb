@@ -336,9 +336,11 @@ Public Class FrmPrint
 
             ' String Formats
             Dim sF As New StringFormat
+            ' NoClip: Mono's printing drops text laid out in a rectangle otherwise.
             With sF
                 .Alignment = StringAlignment.Center
                 .LineAlignment = StringAlignment.Center
+                .FormatFlags = StringFormatFlags.NoClip
             End With
 
 
@@ -346,6 +348,7 @@ Public Class FrmPrint
             With sf2
                 .Alignment = StringAlignment.Near
                 .LineAlignment = StringAlignment.Center
+                .FormatFlags = StringFormatFlags.NoClip
             End With
 
             ' Start Printing from here

@@ -65,6 +65,9 @@ Public Class FrmResultAnim_120Cards
     End Sub
 
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DrawCard As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
+        ' Frames still queued when the form closed reach here after it (Mono runs them); each would hold
+        ' the screen five seconds more.
+        If IsDisposed Then Exit Sub
         Me.Refresh()
 
         If Val(LbDrawNum.Text) >= 99 Then

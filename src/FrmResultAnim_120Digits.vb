@@ -55,6 +55,9 @@ Public Class FrmResultAnim_120Digits
 
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DrawTime As Date,
                                    ByVal DrawBonus As Integer)
+        ' Frames still queued when the form closed reach here after it (Mono runs them); each would hold
+        ' the screen five seconds more.
+        If IsDisposed Then Exit Sub
         Me.Refresh()
 
         If Val(LbDrawNum.Text) >= 60 Then LbDrawNum.Text = "00"

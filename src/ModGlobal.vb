@@ -35,6 +35,6 @@ Module ModGlobal
     Public GAME_DJL_LOADED As Boolean = False
     Public GAME_RALNOTRO_LOADED As Boolean = False
 
-    Public ANIMATION_DURATION_MS As Integer = 5000
+    Public ANIMATION_DURATION_MS As Integer = 15000
     Public ANIMATION_REFRESH_MS As Integer = 100
 End Module

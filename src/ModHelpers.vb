@@ -32,7 +32,17 @@ Module ModHelpers
         FrmPrint.BtnPrint_Click(Nothing, Nothing)
     End Sub
 
+    ''' <summary>
+    ''' Cancels the ticket on the server (Ralnotro's service, game 1) and prints its cancel receipt; a
+    ''' refusal is shown instead.
+    ''' </summary>
     Public Sub PrintCancelReceipt(ByVal Barcode As String, ByVal Game As String)
+        Dim Api As New ClsAPI_Ralnotro
+        Dim Response() As ClsAPI.StructBarcode = Nothing
+        If Not Api.Cancel(Barcode, "1", ClsAPI.TypeOfBets.All_Bets, Response) Then
+            MsgBox(Api.GetLastError, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         Dim Lines() As String = {Title_2Digit, "CANCEL RECEIPT", "Game     : " & Game, "Agent Id : " & UserName,
                                  "Barcode  : " & Barcode, "Date     : " & Format(Now, "dd-MM-yyyy hh:mm:ss tt")}
         FrmPrint.Intializaton(Lines, 8, FontStyle.Bold)

@@ -133,6 +133,7 @@ Module DrawServer
             Case "service_api/get_today_transaction" : Return New JArray(Transactions(P))
             Case "service_api/get_bet_details" : Return BetDetails(P("barcode"))
             Case "service_api/cancle_ticket" : Return New JArray(Cancel(P("ord_id")))
+            Case "api/getResultbydate" : Return ResultList(DJL, ParseDay(P("todatee")))
             Case "api/check_user.php"
                 Dim R = Find(P("jset_terminal"))
                 If R Is Nothing Then Return DJLRefuse("Unknown terminal")
