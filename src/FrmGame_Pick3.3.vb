@@ -300,6 +300,22 @@ Partial Public Class FrmGame_Pick3
 
     End Sub
 
+    ''' <summary>
+    ''' The other game buttons switch games as BtnStart_Dice does.
+    ''' </summary>
+    Private Sub BtnStart_Game_Click(sender As Object, e As EventArgs) Handles BtnStart_2Digit.Click, BtnStart_120Cards.Click, BtnStart_120Digits.Click
+        Dim Game As Form = If(sender Is BtnStart_2Digit, FrmGame_2Digit, If(sender Is BtnStart_120Cards, CType(FrmGame_120Cards, Form), FrmGame_120Digits))
+        Me.Enabled = False
+        Game.Show()
+        Game.Focus()
+        Game.Enabled = True
+        Me.Hide()
+    End Sub
+
+    Private Sub BtnClear_Click(sender As Object, e As EventArgs) Handles BtnClear.Click
+        ClearDigitsValues()
+    End Sub
+
     Private Sub FrmGame_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
         Select Case e.KeyCode
