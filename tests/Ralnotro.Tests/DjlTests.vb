@@ -43,6 +43,7 @@ Public Class DjlTests
 
     ''' <summary>Opens a dialog with Button (on a later turn of the UI thread, as it is modal) and returns it.</summary>
     Private Shared Function Dialog(Button As Button) As Form
+        AfterDrawAnimations()
         Dim Before = Run(Function() Application.OpenForms.Cast(Of Form).ToList)
         Run(Sub() Button.BeginInvoke(Sub() Button.PerformClick()))
         Pump(1500)
@@ -110,10 +111,9 @@ Public Class DjlTests
         If Now.TimeOfDay > New TimeSpan(19, 44, 0) Then Exit Sub
         Run(Sub() Raise(F, "OnKeyDown", New KeyEventArgs(Keys.F12)))
         Assert.Contains("Please place your Bet.", LastMessage())
-        Dim Folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim Pdfs = Function() If(IO.Directory.Exists(Folder), IO.Directory.GetFiles(Folder, "*.pdf"), {})
-        Dim Before = Pdfs(), Balance As Double, Rows As Integer
-        Run(Sub()
+        Dim Balance As Double, Rows As Integer
+        ' The ticket's PDF is the one that holds its barcode.
+        Dim Pdf As String = Printed(Sub()
                 Call New Ralnotro.ClsAPI_DJL().CheckUser()
                 Balance = Ralnotro.Balance
                 Rows = F.DgvSeries5.RowCount
@@ -126,14 +126,8 @@ Public Class DjlTests
                 Dim Lines = Forms.FrmPrint.LsbBill.Items.Cast(Of Object).Select(Function(L) CStr(L)).ToList
                 Assert.Equal({"Jackpot : 1001", "DEAR SUPER"}, Lines.Take(2))
                 Assert.Equal({"Barcode " & Ralnotro.SaleBarcode, "Total : 90"}, Lines.Skip(7).Take(2))
-            End Sub)
-        For i = 1 To 100
-            If Pdfs().Except(Before).Any Then Exit For
-            Threading.Thread.Sleep(200)
-        Next
-        Threading.Thread.Sleep(500)
-        Dim P = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdfs().Except(Before).Single & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Assert.Contains("Jackpot : 1001", P.StandardOutput.ReadToEnd)
+            End Sub, Function() Ralnotro.SaleBarcode)
+        Assert.Contains("Jackpot : 1001", Pdf)
     End Sub
 
     <Fact>

@@ -81,6 +81,7 @@ Public Class OneTwentyTests
 
     ''' <summary>Does Act (a click or key that opens a dialog) and closes the dialog once it shows.</summary>
     Private Shared Sub Opens(Of T As Form)(F As Form, Act As Action)
+        AfterDrawAnimations()
         Run(Sub() F.BeginInvoke(Act))
         WaitFor(Function() Application.OpenForms.OfType(Of T).Any(Function(X) X.Visible))
         Run(Sub() Application.OpenForms.OfType(Of T).First.Close())

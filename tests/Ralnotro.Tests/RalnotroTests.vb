@@ -51,9 +51,14 @@ Public Class RalnotroTests
         Return Run(Function() String.Join("|", Forms.FrmPrint.LsbBill.Items.Cast(Of String)))
     End Function
 
+    ''' <summary>The seconds the countdown shows to the next draw.</summary>
+    Private Shared Function SecondsLeft(G As FrmGame_Ralnotro) As Integer
+        Return G.LbTimeLeft.Text.Split(":"c).Aggregate(0, Function(Sum, Part) Sum * 60 + CInt(Part))
+    End Function
+
     ''' <summary>Clears the grid, bets Number on Box and buys (F6) once buying is not locked before a draw.</summary>
     Private Shared Function Buy(G As FrmGame_Ralnotro, Box As TextBox, Number As String) As String
-        WaitFor(Function() G.LbTimeLeft.Text.Split(":"c).Aggregate(0, Function(Sum, Part) Sum * 60 + CInt(Part)) > 15, 30)
+        WaitFor(Function() SecondsLeft(G) > 15, 30)
         Run(Sub()
                 Key(G, Keys.F5)
                 Type(Box, Number)
@@ -69,6 +74,16 @@ Public Class RalnotroTests
 
     <Fact>
     Public Sub ScreenOpensWithClockCountdownResultsAgentAndBalance()
+        ' The screen shows the balance it opens with (and after its own sales, not other games'): a
+        ' screen open already is brought to the front and left by its Exit; the sign-in opens it anew.
+        Dim Open As FrmGame_Ralnotro = Run(Function() Application.OpenForms.OfType(Of FrmGame_Ralnotro).FirstOrDefault)
+        If Open IsNot Nothing Then
+            Run(Sub()
+                    Click(Open.BtnStart_Ralnotro)
+                    Click(Open.BtnExit)
+                End Sub)
+            WaitFor(Function() Open.IsDisposed AndAlso Not IsLogin)
+        End If
         Dim G = Game()
         Run(Sub()
                 Assert.Matches("^\d\d:\d\d:\d\d [AP]M$", G.LbTime.Text)
@@ -206,6 +221,7 @@ Public Class RalnotroTests
     <Fact>
     Public Sub PurchaseDetailsHeeraStonesAndThePhoneLabel()
         Dim G = Game()
+        AfterDrawAnimations()
         Run(Sub() G.BeginInvoke(Sub() Click(G.BtnPurchaseDetails)))
         WaitFor(Function() Application.OpenForms.OfType(Of FrmBetDetail).Any(Function(f) f.Visible))
         Run(Sub()
@@ -222,6 +238,9 @@ Public Class RalnotroTests
     <Fact>
     Public Sub ANewResultFillsThePanelAndTheDrawAnimationShowsIt()
         Dim G = Game()
+        ' The animation shown is this test's alone: that of an earlier draw has closed, and no draw
+        ' comes before it shows the number (the screen learns of a draw up to 10 seconds late).
+        WaitFor(Function() Not Application.OpenForms.OfType(Of FrmResultAnim_Ralnotro).Any AndAlso SecondsLeft(G) > 25, 60)
         ' After a draw the server counts one result more than the screen, which fetches the list again.
         Run(Sub()
                 G.PnlResultPanel.Controls("TbResult" & (ResultsCount_Ralnotro + 1)).Text = ""

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Threading
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
@@ -12,7 +11,6 @@ Public Class SharedScreensTests
     Private Shared ReadOnly LastDraw() As String = {"288", "150", "150", "180", "128"}
     Private Shared ReadOnly Bets() As String = {"[{""title"":""12"",""value"":""5""}]", "[{""title"":""7"",""value"":""2""}]",
         "[{""title"":""9"",""value"":""2""}]", "[{""title"":""123"",""value"":""1""}]", "[{""dice_bet"":""C:10,M:,V:,E:,J:,P:5""}]"}
-    Private Shared Drawn As String
 
     Private Shared Function Sell(Game As Integer, Draw As String, Optional Bet As String = Nothing) As String
         Dim Api As Ralnotro.ClsAPI = If(Game = 0, New Ralnotro.ClsAPI_Ralnotro, New Ralnotro.ClsAPI)
@@ -21,23 +19,9 @@ Public Class SharedScreensTests
         Return Barcode
     End Function
 
-    ''' <summary>
-    ''' A Ralnotro ticket on every number of the next draw (12:04 AM, then every five minutes), once
-    ''' that draw has taken place: it has won and can no longer be cancelled.
-    ''' </summary>
-    Private Shared Function DrawnTicket() As String
-        If Drawn Is Nothing Then
-            SignIn()
-            Dim Draw As Integer = 1
-            While Today.AddMinutes(4 + 5 * (Draw - 1)) < Now.AddSeconds(10) : Draw += 1 : End While
-            Drawn = Sell(0, Draw.ToString, "[" & String.Join(",", Enumerable.Range(0, 100).Select(Function(N) "{""title"":""" & N.ToString("00") & """,""value"":""1""}")) & "]")
-            Thread.Sleep(Today.AddMinutes(4 + 5 * (Draw - 1)) - Now + TimeSpan.FromSeconds(3))
-        End If
-        Return Drawn
-    End Function
-
     ''' <summary>Clicks Button as a person does; the dialog it opens runs its own loop, so this does not wait for it.</summary>
     Private Shared Sub Open(Button As Func(Of Control))
+        AfterDrawAnimations()
         Run(Sub() Forms.FrmHome.BeginInvoke(Sub() Click(Button())))
         Pump(1000)
     End Sub
@@ -73,29 +57,26 @@ Public Class SharedScreensTests
             End Sub)
     End Sub
 
-    ''' <summary>Runs Print on the program's thread and returns the text of the PDF that CUPS makes of the job.</summary>
-    Private Shared Function Printed(Print As Action) As String
-        Dim Folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim Pdfs = Function() If(IO.Directory.Exists(Folder), IO.Directory.GetFiles(Folder, "*.pdf").OrderBy(Function(F) IO.File.GetLastWriteTime(F)).ToArray, {})
-        Dim Before As Integer = Pdfs().Length
-        Run(Print)
-        For i = 1 To 100
-            Thread.Sleep(200)
-            If Pdfs().Length > Before Then
-                Thread.Sleep(500)
-                Dim P = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & Pdfs().Last & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                Return P.StandardOutput.ReadToEnd
-            End If
-        Next
-        Return ""
-    End Function
+    ''' <summary>
+    ''' Brings the 2 Digit screen to the front with the Ralnotro screen's button, as a person switching
+    ''' games does. The program shows one game at a time and the screens a game opens ask which one
+    ''' shows: a game screen an earlier test left showing is put away first.
+    ''' </summary>
+    Private Shared Sub Start2Digit()
+        SignIn()
+        Run(Sub()
+                For Each Screen In Application.OpenForms.Cast(Of Form).Where(Function(F) F.Name.StartsWith("FrmGame_") AndAlso F.Visible).ToList
+                    Screen.Hide()
+                Next
+                Click(Forms.FrmGame_Ralnotro.BtnStart_2Digit)
+            End Sub)
+    End Sub
 
     <Fact>
     Public Sub ResultShowsTheDaysResultsOfEveryGame()
         Dim Day As Date = Today.AddDays(-1), Api2Digit() As Ralnotro.ClsAPI.StructResult = Nothing
-        SignIn()
+        Start2Digit()
         Assert.True(New Ralnotro.ClsAPI_2Digit().Result(Day.ToString("yyyy-MM-dd"), Api2Digit))
-        Run(Sub() Click(Forms.FrmGame_Ralnotro.BtnStart_2Digit))
         Open(Function() Forms.FrmGame_2Digit.BtnResult)
         Run(Sub()
                 Dim F = Forms.FrmResult
@@ -119,8 +100,7 @@ Public Class SharedScreensTests
 
     <Fact>
     Public Sub ResultOfADayWithoutDrawsShowsTheApisMessage()
-        SignIn()
-        Run(Sub() Click(Forms.FrmGame_Ralnotro.BtnStart_2Digit))
+        Start2Digit()
         Open(Function() Forms.FrmGame_2Digit.BtnResult)
         Dim Api As New Ralnotro.ClsAPI_2Digit
         Assert.False(Api.Result(Today.AddDays(1).ToString("yyyy-MM-dd"), Nothing))
@@ -137,9 +117,8 @@ Public Class SharedScreensTests
 
     <Fact>
     Public Sub ReportShowsEachGamesTotalsAndPrintsThem()
-        SignIn()
+        Start2Digit()
         Sell(4, LastDraw(4))
-        Run(Sub() Click(Forms.FrmGame_Ralnotro.BtnStart_2Digit))
         Open(Function() Forms.FrmGame_2Digit.BtnReport)
         Dim Lines() As String = Run(Function()
                                         Click(Forms.FrmReport.BtnOK)
@@ -161,16 +140,16 @@ Public Class SharedScreensTests
         Assert.Equal(Balance, Value("Operator Balance"), 2)
         Assert.Equal(Balance - Value("Retailer Discount"), Value("Net To Pay"), 2)
 
-        Dim Pdf As String = Printed(Sub() Click(Forms.FrmReport.BtnPrint))
+        Dim NetToPay As String = "Net To Pay +: +" & Format(Value("Net To Pay"), "0.00")
+        Dim Pdf As String = Printed(Sub() Click(Forms.FrmReport.BtnPrint), NetToPay)
         Assert.Contains("REPORT", Pdf)
-        Assert.Matches("Net To Pay +: +" & Format(Value("Net To Pay"), "0.00"), Pdf)
+        Assert.Matches(NetToPay, Pdf)
         Run(Sub() Click(Forms.FrmReport.BtnClose))
     End Sub
 
     <Fact>
     Public Sub AFailedReportShowsItsMessage()
-        SignIn()
-        Run(Sub() Click(Forms.FrmGame_Ralnotro.BtnStart_2Digit))
+        Start2Digit()
         Open(Function() Forms.FrmGame_2Digit.BtnReport)
         Run(Sub()
                 Dim Session As String = Ralnotro.TerminalSessID
@@ -194,7 +173,7 @@ Public Class SharedScreensTests
         For Game = 0 To 4
             Dim G As Integer = Game
             Run(Sub() Pick(Forms.FrmBetDetail.CbGame, G))
-            Assert.Contains(Barcodes(G), Printed(Sub() ClickCell(Barcodes(G), 4)))
+            Assert.Contains(Barcodes(G), Printed(Sub() ClickCell(Barcodes(G), 4), Barcodes(G)))
         Next
         Run(Sub() Click(Forms.FrmBetDetail.BtnClose))
     End Sub
@@ -217,7 +196,7 @@ Public Class SharedScreensTests
         SignIn()
         Dim Barcode As String = Sell(0, LastDraw(0))
         OpenBetDetails(0)
-        Assert.Contains(Barcode, Printed(Sub() ClickCell(Barcode, 6)))
+        Assert.Contains(Barcode, Printed(Sub() ClickCell(Barcode, 6), Barcode))
         Assert.StartsWith("Ticket has been cancelled successfully.", LastMessage())
         Run(Sub()
                 Pick(Forms.FrmBetDetail.CbBetTypes, 3)
@@ -241,7 +220,7 @@ Public Class SharedScreensTests
     Public Sub ClaimPaysAWinOnceAndPrintsTheClaimReceipt()
         Dim Barcode As String = DrawnTicket()
         OpenBetDetails(0)
-        Dim Receipt As String = Printed(Sub() ClickCell(Barcode, 5))
+        Dim Receipt As String = Printed(Sub() ClickCell(Barcode, 5), Barcode)
         Assert.Contains("CLAIM RECEIPT", Receipt)
         Assert.Contains(Barcode, Receipt)
         Assert.Contains(Messages, Function(M) M.StartsWith("Win "))

@@ -1,6 +1,21 @@
+Imports System.Text.RegularExpressions
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("Ralnotro.Tests.DrawnTicketLast", "Ralnotro.Tests")>
+
+''' <summary>
+''' Runs the test classes in the order they come, the shared screens' last: the first sign-in sells
+''' the ticket of DrawnTicket, and its draw (one every five minutes) then mostly takes place while
+''' the other classes run.
+''' </summary>
+Public Class DrawnTicketLast
+    Implements ITestCollectionOrderer
+
+    Public Function OrderTestCollections(Collections As IEnumerable(Of Abstractions.ITestCollection)) As IEnumerable(Of Abstractions.ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return Collections.OrderBy(Function(C) C.DisplayName.EndsWith(".SharedScreensTests"))
+    End Function
+End Class
 
 ''' <summary>
 ''' Starts Ralnotro once for all tests, as its own start does (My.Application, FrmHome as main form),
@@ -70,19 +85,93 @@ Public Module TheProgram
 
     ''' <summary>
     ''' Signs retailer 1001 in through the home screen and FrmLogin, as a person would, unless a
-    ''' retailer is signed in already; the sign-in opens FrmGame_Ralnotro.
+    ''' retailer is signed in already; the sign-in opens FrmGame_Ralnotro. Once signed in, it sells
+    ''' the ticket DrawnTicket returns, when not sold yet.
     ''' </summary>
     Public Sub SignIn()
-        If Run(Function() Ralnotro.IsLogin) Then Exit Sub
-        Run(Sub()
-                Dim Forms = Ralnotro.My.MyProject.Forms
-                If Forms.FrmHome.BtnConnect.Text = "Connect" Then Click(Forms.FrmHome.BtnConnect)
-                Click(Forms.FrmHome.BtnLogin)
-                Forms.FrmLogin.TbUserName.Text = "1001"
-                Forms.FrmLogin.TbPassword.Text = "pass1001"
-                Click(Forms.FrmLogin.BtnLogin)
-            End Sub)
+        If Not Run(Function() Ralnotro.IsLogin) Then
+            Run(Sub()
+                    Dim Forms = Ralnotro.My.MyProject.Forms
+                    If Forms.FrmHome.BtnConnect.Text = "Connect" Then Click(Forms.FrmHome.BtnConnect)
+                    Click(Forms.FrmHome.BtnLogin)
+                    Forms.FrmLogin.TbUserName.Text = "1001"
+                    Forms.FrmLogin.TbPassword.Text = "pass1001"
+                    Click(Forms.FrmLogin.BtnLogin)
+                End Sub)
+        End If
+        If Drawn Is Nothing AndAlso Run(Function() Ralnotro.IsLogin) Then SellDrawnTicket()
     End Sub
+
+    Private Drawn As String, DrawnAt As Date
+
+    ''' <summary>
+    ''' A Ralnotro ticket on every number of a draw (12:04 AM, then every five minutes), once that
+    ''' draw has taken place: it has won and can no longer be cancelled. The first sign-in sells it
+    ''' for the next draw, so that the draw mostly takes place while other tests run.
+    ''' </summary>
+    Public Function DrawnTicket() As String
+        SignIn()
+        If Drawn Is Nothing Then Assert.Equal("", SellDrawnTicket())
+        ' The screens learn of a draw up to 10 seconds after it.
+        If DrawnAt.AddSeconds(12) > Now Then Thread.Sleep(DrawnAt.AddSeconds(12) - Now)
+        Return Drawn
+    End Function
+
+    ''' <summary>
+    ''' Waits while a draw's animation shows (FrmResultAnim_*, full screen over the game screens), as
+    ''' a person waits for it to end before opening a dialog. Under Mono a modal dialog disables the
+    ''' other forms, and an animation that ends under one does not close.
+    ''' </summary>
+    Public Sub AfterDrawAnimations()
+        For i = 1 To 150
+            If Not Run(Function() Application.OpenForms.Cast(Of Form).Any(Function(F) F.GetType.Name.ToLower.StartsWith("frmresultanim"))) Then Exit Sub
+            Thread.Sleep(200)
+        Next
+    End Sub
+
+    ''' <summary>Sells the ticket of DrawnTicket; returns the sale's error, "" once sold.</summary>
+    Private Function SellDrawnTicket() As String
+        Dim Draw As Integer = 1
+        While Today.AddMinutes(4 + 5 * (Draw - 1)) < Now.AddSeconds(10) : Draw += 1 : End While
+        Dim Api As Ralnotro.ClsAPI = New Ralnotro.ClsAPI_Ralnotro
+        Dim Barcode As String = Nothing, Times As String = Nothing, Day As String = Nothing, Time As String = Nothing
+        Dim Bet As String = "[" & String.Join(",", Enumerable.Range(0, 100).Select(Function(N) "{""title"":""" & N.ToString("00") & """,""value"":""1""}")) & "]"
+        If Not Api.Sale("1", Bet, "[{""id"":""" & Draw & """}]", Barcode, Times, Day, Time) Then Return Api.GetLastError
+        Drawn = Barcode
+        DrawnAt = Today.AddMinutes(4 + 5 * (Draw - 1))
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Runs Print on the program's thread and returns the text of the PDF that CUPS makes of the job.
+    ''' Other programs on this machine print to ~/PDF too: it is the first PDF that appears after the
+    ''' call and matches Mark (a pattern of the job's own text, such as its barcode, taken once Print
+    ''' has run); "" if none comes within 20 seconds.
+    ''' </summary>
+    Public Function Printed(Print As Action, Mark As Func(Of String)) As String
+        Dim Folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Pdfs = Function() If(IO.Directory.Exists(Folder), IO.Directory.GetFiles(Folder, "*.pdf"), {})
+        Dim Before As New HashSet(Of String)(Pdfs()), Read As New HashSet(Of String)
+        Run(Print)
+        Dim Pattern As String = Mark()
+        For i = 1 To 100
+            Thread.Sleep(200)
+            ' A PDF is read once CUPS has done writing it (a part written yields no text yet).
+            For Each Pdf In Pdfs().Where(Function(F) Not Before.Contains(F) AndAlso Not Read.Contains(F) AndAlso IO.File.GetLastWriteTime(F) < Now.AddMilliseconds(-500))
+                Dim P = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                Dim Text As String = P.StandardOutput.ReadToEnd
+                P.WaitForExit()
+                If Text.Trim = "" Then Continue For
+                If Regex.IsMatch(Text, Pattern) Then Return Text
+                Read.Add(Pdf)
+            Next
+        Next
+        Return ""
+    End Function
+
+    Public Function Printed(Print As Action, Mark As String) As String
+        Return Printed(Print, Function() Mark)
+    End Function
 
     Public Function LastMessage() As String
         SyncLock Messages
