@@ -307,9 +307,10 @@ Public Class FrmPrint
 
         With e.Graphics
 
-            ' All coordinates below are device pixels, so the printed size of this layout depends
-            ' on the printer's resolution.
-            .PageUnit = GraphicsUnit.Pixel
+            ' Mono's printing places text in points whatever the PageUnit, so the lines and the QR
+            ' image are laid out in points too, at three quarters so that 8 tickets fit an A4 page.
+            .PageUnit = GraphicsUnit.Point
+            .ScaleTransform(0.75F, 0.75F)
 
             ' Set Font Definitions 
 
@@ -382,7 +383,7 @@ Public Class FrmPrint
 
             Dim TableLineHeight As Integer = 35
 
-            ' 384 / 3 = 128 pixels per cell in the three-column header row.
+            ' 384 / 3 = 128 units per cell in the three-column header row.
             Dim hspUnit As Integer = PageWidth / 3
 
             .DrawLine(pBorder, hspUnit, TotXAxis, hspUnit, TotXAxis + TableLineHeight)
@@ -431,7 +432,7 @@ Public Class FrmPrint
 
             ' Start Table 
             Dim YAxis As Integer = TotXAxis
-            ' The table is a header row plus six data rows at 30 pixels each, 210 pixels tall.
+            ' The table is a header row plus six data rows at 30 units each, 210 units tall.
             ' Column 1 spans x 5 to 60 and column 2 spans x 60 to 190.
             Dim RowHeight As Integer = 30
             Dim X1 As Integer = 5
@@ -472,8 +473,8 @@ Public Class FrmPrint
             If prp_QRCodeImage IsNot Nothing Then
                 ' Draw Qr Code here 
                 Dim qrWidth As Integer = 150
-                ' The QR code is placed right of the table, at x 210 to 360 within the 384-pixel
-                ' width. Its 150-pixel height fits inside the table's 210 pixels, so it stays
+                ' The QR code is placed right of the table, at x 210 to 360 within the 384-unit
+                ' width. Its 150-unit height fits inside the table's 210 units, so it stays
                 ' clear of the text that follows.
                 Dim qrX As Integer = 210
                 .DrawImage(prp_QRCodeImage, qrX, TotXAxis + 20, qrWidth, qrWidth)

@@ -112,20 +112,22 @@ Public Class DjlTests
         Run(Sub() Raise(F, "OnKeyDown", New KeyEventArgs(Keys.F12)))
         Assert.Contains("Please place your Bet.", LastMessage())
         Dim Balance As Double, Rows As Integer
-        ' The ticket's PDF is the one that holds its barcode.
+        ' The ticket's PDF is the one that holds its barcode: with 8 tickets too, it is printed on the page.
         Dim Pdf As String = Printed(Sub()
                 Call New Ralnotro.ClsAPI_DJL().CheckUser()
                 Balance = Ralnotro.Balance
                 Rows = F.DgvSeries5.RowCount
-                Tick(F.DgvSeries5, FirstTicket(F.DgvSeries5))
+                For R = 0 To 6
+                    Tick(F.DgvSeries5, FirstTicket(F.DgvSeries5) + R)
+                Next
                 Tick(F.DgvSeries10_2, FirstTicket(F.DgvSeries10_2))
                 Raise(F, "OnKeyDown", New KeyEventArgs(Keys.F12))
-                Assert.Equal(Balance - 90, Ralnotro.Balance)
-                Assert.Equal(Rows - 1, F.DgvSeries5.RowCount)
+                Assert.Equal(Balance - 270, Ralnotro.Balance)
+                Assert.Equal(Rows - 7, F.DgvSeries5.RowCount)
                 Assert.Equal("0", F.LbTicket.Text)
                 Dim Lines = Forms.FrmPrint.LsbBill.Items.Cast(Of Object).Select(Function(L) CStr(L)).ToList
                 Assert.Equal({"Jackpot : 1001", "DEAR SUPER"}, Lines.Take(2))
-                Assert.Equal({"Barcode " & Ralnotro.SaleBarcode, "Total : 90"}, Lines.Skip(7).Take(2))
+                Assert.Equal({"Barcode " & Ralnotro.SaleBarcode, "Total : 270"}, Lines.Skip(7).Take(2))
             End Sub, Function() Ralnotro.SaleBarcode)
         Assert.Contains("Jackpot : 1001", Pdf)
     End Sub
