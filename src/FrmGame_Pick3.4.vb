@@ -677,15 +677,10 @@ Partial Public Class FrmGame_Pick3
 
         CbDrawTime.Items.Clear()
         ' The "Next N" entries come first, so BtnPrint_Click reads index 0 as 5 draws and index 5
-        ' as 30. The draw times follow every 5 minutes up to 11:59 PM today.
+        ' as 30. Only the next draw follows: BtnPrint_Click sells the clock's draw for any other
+        ' entry.
         CbDrawTime.Items.AddRange(New Object() {"Next  5", "Next 10", "Next 15", "Next 20", "Next 25", "Next 30"})
-        Dim I As Date = Prp_NextDrawTime
-        Dim LastDrawTime As Date = CDate(Format(Now, "dd-MMM-yy") & " 11:59:00 PM")
-
-        While I <= LastDrawTime
-            CbDrawTime.Items.Add(Format(I, "hh:mm tt"))
-            I = I.AddMinutes(5)
-        End While
+        CbDrawTime.Items.Add(Format(Prp_NextDrawTime, "hh:mm tt"))
 
         CbDrawTime.Text = Format(Prp_NextDrawTime, "hh:mm tt")
         CbDrawTime.Enabled = True

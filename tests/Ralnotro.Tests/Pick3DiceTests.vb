@@ -132,6 +132,27 @@ Public Class Pick3DiceTests
     End Sub
 
     <Fact>
+    Public Sub Pick3EveryDrawTimeOfTheListIsTheDrawSold()
+        Dim F = Pick3()
+        Unlocked(F.LbTimeLeft)
+        Dim Box As ComboBox = Run(Function() CType(F.Controls.Find("CbDrawTime", True)(0), ComboBox))
+        For Each Time As String In Run(Function() Box.Items.Cast(Of String).Where(Function(S) Not S.Contains("Next ")).ToList)
+            Run(Sub()
+                    Call_(F, "ClearDigitsValues")
+                    Box.Text = Time
+                    F.BtnLP1.PerformClick()
+                    F.TbQty012.Text = "1"
+                    F.BtnPrint.PerformClick()
+                End Sub)
+            Assert.EndsWith(" Draw " & Time, Receipt.Split("|"c)(3))
+            Using Client As New Net.WebClient
+                Assert.Contains("{""time"":""" & Time & """,""barcode"":""" & SaleBarcode & """", Client.DownloadString(Environment.GetEnvironmentVariable("DRAWSERVER_URL") &
+                    "/service_api/get_today_transaction?usersss=1001&type=All%20Bets&game_id=4&todatee=" & Format(Now, "yyyy-MM-dd")))
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Pick3BetJsonAndRowQuantityRule()
         Dim F = Pick3()
         Unlocked(F.LbTimeLeft)
