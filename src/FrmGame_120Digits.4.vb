@@ -263,6 +263,8 @@ Partial Public Class FrmGame_120Digits
                 TimeStamp = TimeStamp + DigitsValues(i)
                 ResultValue = ResultValue + PostDigitsValues(i)
             Next
+            ' The receipt counts every draw sold, as 120 Cards' does.
+            TotalQuantity = TotalQuantity * Prp_AdvanceDraw
 
             ' The last character of the joined fragments is dropped, so each API fragment must end
             ' with its own separator.

@@ -134,7 +134,7 @@ Partial Public Class FrmGame_120Digits
     End Sub
     ''' <summary>
     ''' Stake total is the unit price times the tickets times the advance draws, e.g. 2 × 10 × 3 =
-    ''' 60. Val returns 0 for non-numeric text, and Prp_AdvanceDraw starts at 0, so either gives 0.
+    ''' 60. Val returns 0 for non-numeric text; Prp_AdvanceDraw is set by CbDrawTime_TextChanged.
     ''' </summary>
     Private Sub LbTicket_TextChanged(sender As System.Object, e As EventArgs) Handles LbTicket.TextChanged
         TbTsnResult.Text = (Val(Lb200.Text) * Val(LbTicket.Text) * Prp_AdvanceDraw).ToString()
@@ -367,6 +367,28 @@ Partial Public Class FrmGame_120Digits
             CbDrawTime.Enabled = True
             Prp_CollectedAdvanceDrawTime = True
         End If
+    End Sub
+    ''' <summary>
+    ''' The draws the total and the receipt count: the "Next N" entries (two spaces in "Next  5"),
+    ''' one for a draw time. Mono raises no TextChanged on a drop-down list: SelectedIndexChanged too.
+    ''' </summary>
+    Private Sub CbDrawTime_TextChanged(sender As Object, e As EventArgs) Handles CbDrawTime.TextChanged, CbDrawTime.SelectedIndexChanged
+        If CbDrawTime.Text = "Next  5" Then
+            Prp_AdvanceDraw = 5
+        ElseIf CbDrawTime.Text = "Next 10" Then
+            Prp_AdvanceDraw = 10
+        ElseIf CbDrawTime.Text = "Next 15" Then
+            Prp_AdvanceDraw = 15
+        ElseIf CbDrawTime.Text = "Next 20" Then
+            Prp_AdvanceDraw = 20
+        ElseIf CbDrawTime.Text = "Next 25" Then
+            Prp_AdvanceDraw = 25
+        ElseIf CbDrawTime.Text = "Next 30" Then
+            Prp_AdvanceDraw = 30
+        Else
+            Prp_AdvanceDraw = 1
+        End If
+        LbTicket_TextChanged(Nothing, Nothing)
     End Sub
     ''' <summary>
     ''' Does nothing while the no-animation box is ticked. Otherwise it shows the result at index

@@ -188,6 +188,33 @@ Public Class OneTwentyTests
         Assert.EndsWith(" Draw " & Later, Receipt(3))
     End Sub
 
+    <Fact>
+    Public Sub DigitsTotalAndReceiptCountEveryDrawSold()
+        Dim F = Open("120Digits")
+        If NextId() + 10 > 150 Then Exit Sub
+        Unlocked(F)
+        Dim Box As ComboBox = Run(Function() CType(C(F, "CbDrawTime"), ComboBox))
+        Dim Before As Double = Balance
+        Run(Sub()
+                CType(C(F, "BtnClear"), Button).PerformClick()
+                Type(C(F, "TbRed00"), "1")
+                Box.SelectedIndex = 2
+                Assert.Equal("Next 10", Box.Text)
+                Assert.Equal("20", C(F, "TbTsnResult").Text)
+                CType(C(F, "BtnPrint"), Button).PerformClick()
+            End Sub)
+        Assert.Equal(Before - 20, Balance)
+        Assert.Contains("Qty : 10 Total : 20", Receipt)
+        ' The sale puts the box back on the next draw: one draw again.
+        Run(Sub()
+                Type(C(F, "TbRed00"), "1")
+                Assert.Equal("2", C(F, "TbTsnResult").Text)
+                CType(C(F, "BtnPrint"), Button).PerformClick()
+            End Sub)
+        Assert.Equal(Before - 22, Balance)
+        Assert.Contains("Qty : 1 Total : 2", Receipt)
+    End Sub
+
     <Theory, InlineData("120Cards"), InlineData("120Digits")>
     Public Sub ClaimByBarcodeChecksItAndShowsTheRefusal(Game As String)
         Dim F = Open(Game)
