@@ -65,6 +65,12 @@ Public Class FrmGame_Dice
         LbDrawTimeLabel.BackColor = Color.FromArgb(255, 9, 7, 23)
     End Sub
 
+    ' Back to the sign-in, as every other game's close does; the exits set the stop flags before
+    ' closing.
+    Private Sub FrmGame_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed
+        FrmLogin.Show()
+    End Sub
+
     Private Sub PbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PbExit.Click
         If MsgBox("Do you want exit?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.No Then Return
 

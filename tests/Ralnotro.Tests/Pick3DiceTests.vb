@@ -226,6 +226,16 @@ Public Class Pick3DiceTests
     End Sub
 
     <Fact>
+    Public Sub DiceExitReturnsToTheSignInAndANewLoginOpensRalnotro()
+        Dim D = Dice()
+        Run(Sub() Raise(D, "OnKeyDown", New KeyEventArgs(Keys.X)))
+        Assert.Equal("Do you want exit?", LastMessage.Trim)
+        WaitFor(Function() Forms.FrmLogin.Visible AndAlso Not IsLogin AndAlso D.IsDisposed)
+        SignIn()
+        WaitFor(Function() Forms.FrmGame_Ralnotro.Visible AndAlso Not Forms.FrmLogin.Visible)
+    End Sub
+
+    <Fact>
     Public Sub DiceDrawAnimationShowsTheSixFacesAndCloses()
         Dim D = Dice()
         WaitFor(Function() LastResultFromServer_Dice <> "", 5)
