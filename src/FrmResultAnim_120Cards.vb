@@ -101,6 +101,9 @@ Public Class FrmResultAnim_120Cards
             PbDrawCard.Image = FrmGame_120Cards.ImgLst2.Images(StrConv(DrawCard, VbStrConv.ProperCase) & ".png")
             LbDrawBonus.Text = DrawBonus.ToString
             Me.Refresh()
+            ' Mono paints only from the message loop, so without this the drawn number never shows
+            ' before the wait.
+            Application.DoEvents()
             ' This pause blocks the UI thread, holding the result on screen for 5 seconds.
             System.Threading.Thread.Sleep(5000)
             ' Any exception from Abort is ignored, so Close always runs.

@@ -86,6 +86,9 @@ Public Class FrmResultAnim_120Digits
             PbDrawColor.BackColor = DrawColor
 
             Me.Refresh()
+            ' Mono paints only from the message loop, so without this the drawn number never shows
+            ' before the wait.
+            Application.DoEvents()
             ' Holds the final result on screen for five seconds before closing.
             Thread.Sleep(5000)
             Try

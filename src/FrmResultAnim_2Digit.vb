@@ -86,6 +86,9 @@ Public Class FrmResultAnim_2Digit
             End If
             LbDrawBonus.Text = DrawBonus.ToString()
             Me.Refresh()
+            ' Mono paints only from the message loop, so without this the drawn number never shows
+            ' before the wait.
+            Application.DoEvents()
             ' This runs on the UI thread and holds the painted result for 5 seconds before
             ' closing.
             System.Threading.Thread.Sleep(5000)
