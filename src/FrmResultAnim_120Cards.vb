@@ -112,6 +112,9 @@ Public Class FrmResultAnim_120Cards
             Catch ex As Exception
 
             End Try
+            ' Under Mono a modal dialog opened meanwhile (Bet Details, Result, Report) disables this
+            ' window, and Close leaves a disabled form open.
+            Me.Enabled = True
             Me.Close()
         End If
     End Sub

@@ -162,6 +162,9 @@ Public Class FrmResultAnim_Dice
             Timer2.Enabled = False
             Me.Refresh()
             Thread.Sleep(4000)
+            ' Under Mono a modal dialog opened meanwhile (Bet Details, Result, Report) disables this
+            ' window, and Close leaves a disabled form open.
+            Me.Enabled = True
             Me.Close()
         Else
             PictureBox2.Top = PictureBox2.Top - 16

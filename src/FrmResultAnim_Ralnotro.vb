@@ -118,6 +118,9 @@ Public Class FrmResultAnim_Ralnotro
                 AnimationThread.Abort()
             Catch ex As Exception
             End Try
+            ' Under Mono a modal dialog opened meanwhile (Bet Details, Result, Report) disables this
+            ' window, and Close leaves a disabled form open.
+            Enabled = True
             Close()
         End If
     End Sub

@@ -36,6 +36,9 @@ Public Class FrmResultAnim_DJL
     Private Delegate Sub ShowResultAnimationDelegate(DrawNumber As Integer, DrawTime As Date, DrawBonus As Integer) 'delegate fuction
 
     Public Sub ShowResultAnimation(DrawNumber As Integer, DrawTime As Date, DrawBonus As Integer)
+        ' Frames still queued when the form closed reach here after it (Mono runs them); each would hold
+        ' the screen five seconds more.
+        If IsDisposed Then Exit Sub
         Me.Refresh()
         If Val(LbDrawNum.Text) >= 99 Then LbDrawNum.Text = "00"
         If Val(LbDrawBonus.Text) >= 9 Then LbDrawBonus.Text = 0
@@ -61,6 +64,9 @@ Public Class FrmResultAnim_DJL
             Catch ex As System.Exception
             End Try
 
+            ' Under Mono a modal dialog opened meanwhile (Bet Details, Result, Report) disables this
+            ' window, and Close leaves a disabled form open.
+            Me.Enabled = True
             Me.Close()
         End If
 

@@ -50,6 +50,31 @@ Public Class DjlTests
         Return Run(Function() Application.OpenForms.Cast(Of Form).Except(Before).First(Function(F) F.Visible))
     End Function
 
+    ''' <summary>Opens the draw's animation as ShowResultAnimation does at a draw.</summary>
+    Private Shared Function Animation() As Form
+        Return Run(Function()
+                       Forms.FrmResultAnim_DJL.DrawNumber = 12345
+                       Forms.FrmResultAnim_DJL.DrawTime = Today.AddHours(13)
+                       Forms.FrmResultAnim_DJL.Show()
+                       Forms.FrmResultAnim_DJL.Refresh()
+                       Return Forms.FrmResultAnim_DJL
+                   End Function)
+    End Function
+
+    ''' <summary>
+    ''' True once the animation has closed and the program's thread answers within a second, asked for
+    ''' up to 25 seconds (the animation lasts 15).
+    ''' </summary>
+    Private Shared Function ClosesInTime(Anim As Form) As Boolean
+        Dim Clock = Diagnostics.Stopwatch.StartNew
+        While Clock.Elapsed.TotalSeconds < 25
+            Dim Closed = Threading.Tasks.Task.Run(Function() Run(Function() Anim.IsDisposed))
+            If Closed.Wait(1000) AndAlso Closed.Result Then Return True
+            Threading.Thread.Sleep(200)
+        End While
+        Return False
+    End Function
+
     <Fact>
     Public Sub OpensWithTheDrawsTicketsPrizesAndClock()
         Dim F = Djl()
@@ -222,5 +247,23 @@ Public Class DjlTests
                 Assert.Equal({T <= New TimeSpan(13, 0, 0), T <= New TimeSpan(18, 0, 0), T <= New TimeSpan(20, 0, 0)},
                              {F.Btn1PM.Enabled, F.Btn6PM.Enabled, F.Btn8PM.Enabled})
             End Sub)
+    End Sub
+
+    ''' <summary>Issue 13: the frames queued after the animation's close held the program four minutes.</summary>
+    <Fact>
+    Public Sub DrawAnimationClosesAndTheProgramAnswers()
+        Djl()
+        Assert.True(ClosesInTime(Animation()))
+    End Sub
+
+    ''' <summary>Issue 13: a draw that ends while a dialog is open closes too (under Mono the dialog disables it).</summary>
+    <Fact>
+    Public Sub DrawAnimationEndingUnderADialogCloses()
+        Dim F = Djl()
+        Dim Anim = Animation()
+        Run(Sub() F.BtnResult.BeginInvoke(Sub() F.BtnResult.PerformClick()))
+        Dim Closes = ClosesInTime(Anim)
+        Run(Sub() Forms.FrmResult.Close())
+        Assert.True(Closes)
     End Sub
 End Class
