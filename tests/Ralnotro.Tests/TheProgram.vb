@@ -119,8 +119,7 @@ Public Module TheProgram
 
     ''' <summary>
     ''' Waits while a draw's animation shows (FrmResultAnim_*, full screen over the game screens), as
-    ''' a person waits for it to end before opening a dialog. Under Mono a modal dialog disables the
-    ''' other forms, and an animation that ends under one does not close.
+    ''' a person waits for it to end before opening a dialog.
     ''' </summary>
     Public Sub AfterDrawAnimations()
         For i = 1 To 150
