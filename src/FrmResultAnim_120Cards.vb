@@ -101,6 +101,9 @@ Public Class FrmResultAnim_120Cards
             PbDrawCard.Image = FrmGame_120Cards.ImgLst2.Images(StrConv(DrawCard, VbStrConv.ProperCase) & ".png")
             LbDrawBonus.Text = DrawBonus.ToString
             Me.Refresh()
+            ' Mono paints only from the message loop, so without this the drawn number never shows
+            ' before the wait.
+            Application.DoEvents()
             ' This pause blocks the UI thread, holding the result on screen for 5 seconds.
             System.Threading.Thread.Sleep(5000)
             ' Any exception from Abort is ignored, so Close always runs.
@@ -109,6 +112,9 @@ Public Class FrmResultAnim_120Cards
             Catch ex As Exception
 
             End Try
+            ' Under Mono a modal dialog opened meanwhile (Bet Details, Result, Report) disables this
+            ' window, and Close leaves a disabled form open.
+            Me.Enabled = True
             Me.Close()
         End If
     End Sub
