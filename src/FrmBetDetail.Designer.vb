@@ -94,7 +94,7 @@ Partial Class FrmBetDetail
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.White
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Black
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
@@ -114,6 +114,8 @@ Partial Class FrmBetDetail
         Me.DgvBetDetail.RowHeadersVisible = False
         DataGridViewCellStyle4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.21429!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DgvBetDetail.RowsDefaultCellStyle = DataGridViewCellStyle4
+        ' Taller than the default 22 px, so the 12 pt row text fits whole: Mono draws no text whose line would be clipped.
+        Me.DgvBetDetail.RowTemplate.Height = 26
         Me.DgvBetDetail.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DgvBetDetail.Size = New System.Drawing.Size(863, 498)
         Me.DgvBetDetail.TabIndex = 0
@@ -161,7 +163,7 @@ Partial Class FrmBetDetail
         '
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle9.BackColor = System.Drawing.Color.Green
-        DataGridViewCellStyle9.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        DataGridViewCellStyle9.ForeColor = System.Drawing.Color.Black
         DataGridViewCellStyle9.SelectionBackColor = System.Drawing.Color.Green
         DataGridViewCellStyle9.SelectionForeColor = System.Drawing.SystemColors.ButtonHighlight
         Me.Print.DefaultCellStyle = DataGridViewCellStyle9
@@ -394,6 +396,7 @@ Partial Class FrmBetDetail
         Me.DgvBetDetail_DJL.RowHeadersVisible = False
         DataGridViewCellStyle15.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.21429!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DgvBetDetail_DJL.RowsDefaultCellStyle = DataGridViewCellStyle15
+        Me.DgvBetDetail_DJL.RowTemplate.Height = 26
         Me.DgvBetDetail_DJL.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DgvBetDetail_DJL.Size = New System.Drawing.Size(863, 498)
         Me.DgvBetDetail_DJL.TabIndex = 24
