@@ -446,6 +446,9 @@ Partial Public Class FrmGame_Pick3
                 jx = jx + 1
                 i = i + 1
             End While
+            ' Mono takes the control's place in PnlResultPanel for its place in the view, which holds
+            ' only with the view at the top.
+            PnlResultPanelContainer.AutoScrollPosition = New Point(0, 0)
             PnlResultPanelContainer.ScrollControlIntoView(ScrollToControl)
         Catch ex As Exception
             MsgBox("Failed to process Results " & ex.Message, MsgBoxStyle.Critical)

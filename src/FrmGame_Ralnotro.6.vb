@@ -392,6 +392,9 @@ Partial Public Class FrmGame_Ralnotro
                 PnlLoop += 1
                 i += 1
             End While
+            ' Mono takes the control's place in PnlResultPanel for its place in the view, which holds
+            ' only with the view at the top.
+            PnlResultPanelContainer.AutoScrollPosition = New Point(0, 0)
             PnlResultPanelContainer.ScrollControlIntoView(ResultPanel)
         Catch ex As Exception
             MsgBox("Failed to process Results " & ex.Message, MsgBoxStyle.Critical)

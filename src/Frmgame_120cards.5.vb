@@ -395,6 +395,9 @@ Partial Public Class FrmGame_120Cards
                 RowCount += 1
             Next
 
+            ' Mono takes the control's place in PnlResultPanel for its place in the view, which holds
+            ' only with the view at the top.
+            PnlResultPanelContainer.AutoScrollPosition = New Point(0, 0)
             PnlResultPanelContainer.ScrollControlIntoView(ScrollToControl)
 
 
