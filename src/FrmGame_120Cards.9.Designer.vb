@@ -147,7 +147,7 @@ Partial Class FrmGame_120Cards
         Me.LbTicket.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LbTicket.Location = New System.Drawing.Point(271, 8)
         Me.LbTicket.Name = "LbTicket"
-        Me.LbTicket.Size = New System.Drawing.Size(62, 19)
+        Me.LbTicket.Size = New System.Drawing.Size(62, 22)
         Me.LbTicket.TabIndex = 5
         Me.LbTicket.Text = "0"
         Me.LbTicket.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

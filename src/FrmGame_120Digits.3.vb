@@ -13,7 +13,7 @@ Partial Public Class FrmGame_120Digits
         'Lb56
         '
         Me.Lb56.BackColor = System.Drawing.Color.Transparent
-        Me.Lb56.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb56.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb56.ForeColor = System.Drawing.Color.Black
         Me.Lb56.ImageIndex = 1
         Me.Lb56.Location = New System.Drawing.Point(116, 472)
@@ -26,7 +26,7 @@ Partial Public Class FrmGame_120Digits
         'Lb55
         '
         Me.Lb55.BackColor = System.Drawing.Color.Transparent
-        Me.Lb55.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb55.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb55.ForeColor = System.Drawing.Color.Black
         Me.Lb55.ImageIndex = 1
         Me.Lb55.Location = New System.Drawing.Point(58, 472)
@@ -39,7 +39,7 @@ Partial Public Class FrmGame_120Digits
         'Lb54
         '
         Me.Lb54.BackColor = System.Drawing.Color.Transparent
-        Me.Lb54.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb54.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb54.ForeColor = System.Drawing.Color.Black
         Me.Lb54.ImageIndex = 1
         Me.Lb54.Location = New System.Drawing.Point(4, 472)
@@ -130,7 +130,7 @@ Partial Public Class FrmGame_120Digits
         'Lb53
         '
         Me.Lb53.BackColor = System.Drawing.Color.Transparent
-        Me.Lb53.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb53.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb53.ForeColor = System.Drawing.Color.Black
         Me.Lb53.ImageIndex = 1
         Me.Lb53.Location = New System.Drawing.Point(288, 424)
@@ -143,7 +143,7 @@ Partial Public Class FrmGame_120Digits
         'Lb52
         '
         Me.Lb52.BackColor = System.Drawing.Color.Transparent
-        Me.Lb52.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb52.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb52.ForeColor = System.Drawing.Color.Black
         Me.Lb52.ImageIndex = 1
         Me.Lb52.Location = New System.Drawing.Point(233, 424)
@@ -156,7 +156,7 @@ Partial Public Class FrmGame_120Digits
         'Lb51
         '
         Me.Lb51.BackColor = System.Drawing.Color.Transparent
-        Me.Lb51.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb51.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb51.ForeColor = System.Drawing.Color.Black
         Me.Lb51.ImageIndex = 1
         Me.Lb51.Location = New System.Drawing.Point(175, 424)
@@ -169,7 +169,7 @@ Partial Public Class FrmGame_120Digits
         'Lb50
         '
         Me.Lb50.BackColor = System.Drawing.Color.Transparent
-        Me.Lb50.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb50.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb50.ForeColor = System.Drawing.Color.Black
         Me.Lb50.ImageIndex = 1
         Me.Lb50.Location = New System.Drawing.Point(116, 424)
@@ -182,7 +182,7 @@ Partial Public Class FrmGame_120Digits
         'Lb49
         '
         Me.Lb49.BackColor = System.Drawing.Color.Transparent
-        Me.Lb49.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb49.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb49.ForeColor = System.Drawing.Color.Black
         Me.Lb49.ImageIndex = 1
         Me.Lb49.Location = New System.Drawing.Point(58, 424)
@@ -195,7 +195,7 @@ Partial Public Class FrmGame_120Digits
         'Lb48
         '
         Me.Lb48.BackColor = System.Drawing.Color.Transparent
-        Me.Lb48.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb48.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb48.ForeColor = System.Drawing.Color.Black
         Me.Lb48.ImageIndex = 1
         Me.Lb48.Location = New System.Drawing.Point(4, 424)
@@ -286,7 +286,7 @@ Partial Public Class FrmGame_120Digits
         'Lb47
         '
         Me.Lb47.BackColor = System.Drawing.Color.Transparent
-        Me.Lb47.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb47.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb47.ForeColor = System.Drawing.Color.Black
         Me.Lb47.ImageIndex = 1
         Me.Lb47.Location = New System.Drawing.Point(288, 372)
@@ -299,7 +299,7 @@ Partial Public Class FrmGame_120Digits
         'Lb46
         '
         Me.Lb46.BackColor = System.Drawing.Color.Transparent
-        Me.Lb46.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb46.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb46.ForeColor = System.Drawing.Color.Black
         Me.Lb46.ImageIndex = 1
         Me.Lb46.Location = New System.Drawing.Point(233, 372)
@@ -312,7 +312,7 @@ Partial Public Class FrmGame_120Digits
         'Lb45
         '
         Me.Lb45.BackColor = System.Drawing.Color.Transparent
-        Me.Lb45.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb45.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb45.ForeColor = System.Drawing.Color.Black
         Me.Lb45.ImageIndex = 1
         Me.Lb45.Location = New System.Drawing.Point(175, 372)
@@ -325,7 +325,7 @@ Partial Public Class FrmGame_120Digits
         'Lb44
         '
         Me.Lb44.BackColor = System.Drawing.Color.Transparent
-        Me.Lb44.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb44.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb44.ForeColor = System.Drawing.Color.Black
         Me.Lb44.ImageIndex = 1
         Me.Lb44.Location = New System.Drawing.Point(116, 372)
@@ -338,7 +338,7 @@ Partial Public Class FrmGame_120Digits
         'Lb43
         '
         Me.Lb43.BackColor = System.Drawing.Color.Transparent
-        Me.Lb43.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb43.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb43.ForeColor = System.Drawing.Color.Black
         Me.Lb43.ImageIndex = 1
         Me.Lb43.Location = New System.Drawing.Point(58, 372)
@@ -351,7 +351,7 @@ Partial Public Class FrmGame_120Digits
         'Lb42
         '
         Me.Lb42.BackColor = System.Drawing.Color.Transparent
-        Me.Lb42.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb42.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb42.ForeColor = System.Drawing.Color.Black
         Me.Lb42.ImageIndex = 1
         Me.Lb42.Location = New System.Drawing.Point(4, 372)
@@ -442,7 +442,7 @@ Partial Public Class FrmGame_120Digits
         'Lb41
         '
         Me.Lb41.BackColor = System.Drawing.Color.Transparent
-        Me.Lb41.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb41.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb41.ForeColor = System.Drawing.Color.Black
         Me.Lb41.ImageIndex = 1
         Me.Lb41.Location = New System.Drawing.Point(288, 319)
@@ -455,7 +455,7 @@ Partial Public Class FrmGame_120Digits
         'Lb40
         '
         Me.Lb40.BackColor = System.Drawing.Color.Transparent
-        Me.Lb40.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb40.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb40.ForeColor = System.Drawing.Color.Black
         Me.Lb40.ImageIndex = 1
         Me.Lb40.Location = New System.Drawing.Point(233, 319)
@@ -468,7 +468,7 @@ Partial Public Class FrmGame_120Digits
         'Lb39
         '
         Me.Lb39.BackColor = System.Drawing.Color.Transparent
-        Me.Lb39.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb39.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb39.ForeColor = System.Drawing.Color.Black
         Me.Lb39.ImageIndex = 1
         Me.Lb39.Location = New System.Drawing.Point(175, 319)
@@ -481,7 +481,7 @@ Partial Public Class FrmGame_120Digits
         'Lb38
         '
         Me.Lb38.BackColor = System.Drawing.Color.Transparent
-        Me.Lb38.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb38.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb38.ForeColor = System.Drawing.Color.Black
         Me.Lb38.ImageIndex = 1
         Me.Lb38.Location = New System.Drawing.Point(116, 319)
@@ -494,7 +494,7 @@ Partial Public Class FrmGame_120Digits
         'Lb37
         '
         Me.Lb37.BackColor = System.Drawing.Color.Transparent
-        Me.Lb37.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb37.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb37.ForeColor = System.Drawing.Color.Black
         Me.Lb37.ImageIndex = 1
         Me.Lb37.Location = New System.Drawing.Point(58, 319)
@@ -507,7 +507,7 @@ Partial Public Class FrmGame_120Digits
         'Lb36
         '
         Me.Lb36.BackColor = System.Drawing.Color.Transparent
-        Me.Lb36.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb36.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb36.ForeColor = System.Drawing.Color.Black
         Me.Lb36.ImageIndex = 1
         Me.Lb36.Location = New System.Drawing.Point(4, 319)
@@ -598,7 +598,7 @@ Partial Public Class FrmGame_120Digits
         'Lb35
         '
         Me.Lb35.BackColor = System.Drawing.Color.Transparent
-        Me.Lb35.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb35.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb35.ForeColor = System.Drawing.Color.Black
         Me.Lb35.ImageIndex = 1
         Me.Lb35.Location = New System.Drawing.Point(288, 269)
@@ -611,7 +611,7 @@ Partial Public Class FrmGame_120Digits
         'Lb34
         '
         Me.Lb34.BackColor = System.Drawing.Color.Transparent
-        Me.Lb34.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb34.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb34.ForeColor = System.Drawing.Color.Black
         Me.Lb34.ImageIndex = 1
         Me.Lb34.Location = New System.Drawing.Point(233, 269)
@@ -624,7 +624,7 @@ Partial Public Class FrmGame_120Digits
         'Lb33
         '
         Me.Lb33.BackColor = System.Drawing.Color.Transparent
-        Me.Lb33.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb33.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb33.ForeColor = System.Drawing.Color.Black
         Me.Lb33.ImageIndex = 1
         Me.Lb33.Location = New System.Drawing.Point(175, 269)
@@ -637,7 +637,7 @@ Partial Public Class FrmGame_120Digits
         'Lb32
         '
         Me.Lb32.BackColor = System.Drawing.Color.Transparent
-        Me.Lb32.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb32.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb32.ForeColor = System.Drawing.Color.Black
         Me.Lb32.ImageIndex = 1
         Me.Lb32.Location = New System.Drawing.Point(116, 270)
@@ -650,7 +650,7 @@ Partial Public Class FrmGame_120Digits
         'Lb31
         '
         Me.Lb31.BackColor = System.Drawing.Color.Transparent
-        Me.Lb31.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb31.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb31.ForeColor = System.Drawing.Color.Black
         Me.Lb31.ImageIndex = 1
         Me.Lb31.Location = New System.Drawing.Point(58, 269)
@@ -663,7 +663,7 @@ Partial Public Class FrmGame_120Digits
         'Lb30
         '
         Me.Lb30.BackColor = System.Drawing.Color.Transparent
-        Me.Lb30.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb30.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb30.ForeColor = System.Drawing.Color.Black
         Me.Lb30.ImageIndex = 1
         Me.Lb30.Location = New System.Drawing.Point(4, 269)
@@ -754,7 +754,7 @@ Partial Public Class FrmGame_120Digits
         'Lb29
         '
         Me.Lb29.BackColor = System.Drawing.Color.Transparent
-        Me.Lb29.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb29.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb29.ForeColor = System.Drawing.Color.Black
         Me.Lb29.ImageKey = "(none)"
         Me.Lb29.Location = New System.Drawing.Point(288, 221)
@@ -767,7 +767,7 @@ Partial Public Class FrmGame_120Digits
         'Lb28
         '
         Me.Lb28.BackColor = System.Drawing.Color.Transparent
-        Me.Lb28.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb28.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb28.ForeColor = System.Drawing.Color.Black
         Me.Lb28.ImageKey = "(none)"
         Me.Lb28.Location = New System.Drawing.Point(233, 221)
@@ -780,7 +780,7 @@ Partial Public Class FrmGame_120Digits
         'Lb27
         '
         Me.Lb27.BackColor = System.Drawing.Color.Transparent
-        Me.Lb27.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb27.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb27.ForeColor = System.Drawing.Color.Black
         Me.Lb27.ImageKey = "(none)"
         Me.Lb27.Location = New System.Drawing.Point(175, 221)
@@ -793,7 +793,7 @@ Partial Public Class FrmGame_120Digits
         'Lb26
         '
         Me.Lb26.BackColor = System.Drawing.Color.Transparent
-        Me.Lb26.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb26.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb26.ForeColor = System.Drawing.Color.Black
         Me.Lb26.ImageKey = "(none)"
         Me.Lb26.Location = New System.Drawing.Point(116, 221)
@@ -806,7 +806,7 @@ Partial Public Class FrmGame_120Digits
         'Lb25
         '
         Me.Lb25.BackColor = System.Drawing.Color.Transparent
-        Me.Lb25.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb25.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb25.ForeColor = System.Drawing.Color.Black
         Me.Lb25.ImageKey = "(none)"
         Me.Lb25.Location = New System.Drawing.Point(58, 221)
@@ -819,7 +819,7 @@ Partial Public Class FrmGame_120Digits
         'Lb24
         '
         Me.Lb24.BackColor = System.Drawing.Color.Transparent
-        Me.Lb24.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb24.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb24.ForeColor = System.Drawing.Color.Black
         Me.Lb24.ImageKey = "(none)"
         Me.Lb24.Location = New System.Drawing.Point(4, 221)
@@ -910,7 +910,7 @@ Partial Public Class FrmGame_120Digits
         'Lb23
         '
         Me.Lb23.BackColor = System.Drawing.Color.Transparent
-        Me.Lb23.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb23.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb23.ForeColor = System.Drawing.Color.Black
         Me.Lb23.ImageKey = "(none)"
         Me.Lb23.Location = New System.Drawing.Point(288, 170)
@@ -923,7 +923,7 @@ Partial Public Class FrmGame_120Digits
         'Lb22
         '
         Me.Lb22.BackColor = System.Drawing.Color.Transparent
-        Me.Lb22.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb22.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb22.ForeColor = System.Drawing.Color.Black
         Me.Lb22.ImageKey = "(none)"
         Me.Lb22.Location = New System.Drawing.Point(233, 170)
@@ -936,7 +936,7 @@ Partial Public Class FrmGame_120Digits
         'Lb21
         '
         Me.Lb21.BackColor = System.Drawing.Color.Transparent
-        Me.Lb21.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb21.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb21.ForeColor = System.Drawing.Color.Black
         Me.Lb21.ImageKey = "(none)"
         Me.Lb21.Location = New System.Drawing.Point(175, 170)
@@ -949,7 +949,7 @@ Partial Public Class FrmGame_120Digits
         'Lb20
         '
         Me.Lb20.BackColor = System.Drawing.Color.Transparent
-        Me.Lb20.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb20.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb20.ForeColor = System.Drawing.Color.Black
         Me.Lb20.ImageKey = "(none)"
         Me.Lb20.Location = New System.Drawing.Point(116, 170)
@@ -962,7 +962,7 @@ Partial Public Class FrmGame_120Digits
         'Lb19
         '
         Me.Lb19.BackColor = System.Drawing.Color.Transparent
-        Me.Lb19.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb19.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb19.ForeColor = System.Drawing.Color.Black
         Me.Lb19.ImageKey = "(none)"
         Me.Lb19.Location = New System.Drawing.Point(58, 170)
@@ -975,7 +975,7 @@ Partial Public Class FrmGame_120Digits
         'Lb18
         '
         Me.Lb18.BackColor = System.Drawing.Color.Transparent
-        Me.Lb18.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb18.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb18.ForeColor = System.Drawing.Color.Black
         Me.Lb18.ImageKey = "(none)"
         Me.Lb18.Location = New System.Drawing.Point(4, 170)
@@ -1066,7 +1066,7 @@ Partial Public Class FrmGame_120Digits
         'Lb17
         '
         Me.Lb17.BackColor = System.Drawing.Color.Transparent
-        Me.Lb17.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb17.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb17.ForeColor = System.Drawing.Color.Black
         Me.Lb17.ImageKey = "(none)"
         Me.Lb17.Location = New System.Drawing.Point(288, 119)
@@ -1079,7 +1079,7 @@ Partial Public Class FrmGame_120Digits
         'Lb16
         '
         Me.Lb16.BackColor = System.Drawing.Color.Transparent
-        Me.Lb16.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb16.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb16.ForeColor = System.Drawing.Color.Black
         Me.Lb16.ImageKey = "(none)"
         Me.Lb16.Location = New System.Drawing.Point(233, 119)
@@ -1092,7 +1092,7 @@ Partial Public Class FrmGame_120Digits
         'Lb15
         '
         Me.Lb15.BackColor = System.Drawing.Color.Transparent
-        Me.Lb15.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb15.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb15.ForeColor = System.Drawing.Color.Black
         Me.Lb15.ImageKey = "(none)"
         Me.Lb15.Location = New System.Drawing.Point(175, 119)
@@ -1105,7 +1105,7 @@ Partial Public Class FrmGame_120Digits
         'Lb14
         '
         Me.Lb14.BackColor = System.Drawing.Color.Transparent
-        Me.Lb14.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb14.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb14.ForeColor = System.Drawing.Color.Black
         Me.Lb14.ImageKey = "(none)"
         Me.Lb14.Location = New System.Drawing.Point(116, 119)
@@ -1118,7 +1118,7 @@ Partial Public Class FrmGame_120Digits
         'Lb13
         '
         Me.Lb13.BackColor = System.Drawing.Color.Transparent
-        Me.Lb13.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb13.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb13.ForeColor = System.Drawing.Color.Black
         Me.Lb13.ImageKey = "(none)"
         Me.Lb13.Location = New System.Drawing.Point(58, 119)
@@ -1131,7 +1131,7 @@ Partial Public Class FrmGame_120Digits
         'Lb12
         '
         Me.Lb12.BackColor = System.Drawing.Color.Transparent
-        Me.Lb12.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb12.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb12.ForeColor = System.Drawing.Color.Black
         Me.Lb12.ImageKey = "(none)"
         Me.Lb12.Location = New System.Drawing.Point(4, 119)
@@ -1222,7 +1222,7 @@ Partial Public Class FrmGame_120Digits
         'Lb11
         '
         Me.Lb11.BackColor = System.Drawing.Color.Transparent
-        Me.Lb11.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb11.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb11.ForeColor = System.Drawing.Color.Black
         Me.Lb11.ImageKey = "(none)"
         Me.Lb11.Location = New System.Drawing.Point(288, 69)
@@ -1235,7 +1235,7 @@ Partial Public Class FrmGame_120Digits
         'Lb10
         '
         Me.Lb10.BackColor = System.Drawing.Color.Transparent
-        Me.Lb10.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb10.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb10.ForeColor = System.Drawing.Color.Black
         Me.Lb10.ImageKey = "(none)"
         Me.Lb10.Location = New System.Drawing.Point(233, 69)
@@ -1248,7 +1248,7 @@ Partial Public Class FrmGame_120Digits
         'Lb9
         '
         Me.Lb9.BackColor = System.Drawing.Color.Transparent
-        Me.Lb9.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb9.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb9.ForeColor = System.Drawing.Color.Black
         Me.Lb9.ImageKey = "(none)"
         Me.Lb9.Location = New System.Drawing.Point(175, 69)
@@ -1261,7 +1261,7 @@ Partial Public Class FrmGame_120Digits
         'Lb8
         '
         Me.Lb8.BackColor = System.Drawing.Color.Transparent
-        Me.Lb8.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb8.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb8.ForeColor = System.Drawing.Color.Black
         Me.Lb8.ImageKey = "(none)"
         Me.Lb8.Location = New System.Drawing.Point(116, 69)
@@ -1274,7 +1274,7 @@ Partial Public Class FrmGame_120Digits
         'Lb7
         '
         Me.Lb7.BackColor = System.Drawing.Color.Transparent
-        Me.Lb7.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb7.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb7.ForeColor = System.Drawing.Color.Black
         Me.Lb7.ImageKey = "(none)"
         Me.Lb7.Location = New System.Drawing.Point(58, 69)
@@ -1287,7 +1287,7 @@ Partial Public Class FrmGame_120Digits
         'Lb6
         '
         Me.Lb6.BackColor = System.Drawing.Color.Transparent
-        Me.Lb6.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb6.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb6.ForeColor = System.Drawing.Color.Black
         Me.Lb6.ImageKey = "(none)"
         Me.Lb6.Location = New System.Drawing.Point(4, 69)
@@ -1378,7 +1378,7 @@ Partial Public Class FrmGame_120Digits
         'Lb5
         '
         Me.Lb5.BackColor = System.Drawing.Color.Transparent
-        Me.Lb5.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb5.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb5.ForeColor = System.Drawing.Color.Black
         Me.Lb5.ImageKey = "(none)"
         Me.Lb5.Location = New System.Drawing.Point(288, 23)
@@ -1391,7 +1391,7 @@ Partial Public Class FrmGame_120Digits
         'Lb4
         '
         Me.Lb4.BackColor = System.Drawing.Color.Transparent
-        Me.Lb4.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb4.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb4.ForeColor = System.Drawing.Color.Black
         Me.Lb4.ImageKey = "(none)"
         Me.Lb4.Location = New System.Drawing.Point(233, 23)
@@ -1404,7 +1404,7 @@ Partial Public Class FrmGame_120Digits
         'Lb3
         '
         Me.Lb3.BackColor = System.Drawing.Color.Transparent
-        Me.Lb3.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb3.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb3.ForeColor = System.Drawing.Color.Black
         Me.Lb3.ImageKey = "(none)"
         Me.Lb3.Location = New System.Drawing.Point(175, 23)
@@ -1417,7 +1417,7 @@ Partial Public Class FrmGame_120Digits
         'Lb2
         '
         Me.Lb2.BackColor = System.Drawing.Color.Transparent
-        Me.Lb2.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb2.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb2.ForeColor = System.Drawing.Color.Black
         Me.Lb2.ImageKey = "(none)"
         Me.Lb2.Location = New System.Drawing.Point(116, 23)
@@ -1430,7 +1430,7 @@ Partial Public Class FrmGame_120Digits
         'Lb1
         '
         Me.Lb1.BackColor = System.Drawing.Color.Transparent
-        Me.Lb1.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb1.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb1.ForeColor = System.Drawing.Color.Black
         Me.Lb1.ImageKey = "(none)"
         Me.Lb1.Location = New System.Drawing.Point(58, 23)

@@ -576,7 +576,7 @@ Partial Class FrmGame_120Digits
         Me.LbWinRs.ForeColor = System.Drawing.Color.Red
         Me.LbWinRs.Location = New System.Drawing.Point(540, 2)
         Me.LbWinRs.Name = "LbWinRs"
-        Me.LbWinRs.Size = New System.Drawing.Size(82, 20)
+        Me.LbWinRs.Size = New System.Drawing.Size(82, 22)
         Me.LbWinRs.TabIndex = 14
         Me.LbWinRs.Text = "RS. 200"
         Me.LbWinLabel.BackColor = System.Drawing.Color.Transparent
@@ -636,7 +636,7 @@ Partial Class FrmGame_120Digits
         Me.LbTicket.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LbTicket.Location = New System.Drawing.Point(271, 8)
         Me.LbTicket.Name = "LbTicket"
-        Me.LbTicket.Size = New System.Drawing.Size(62, 19)
+        Me.LbTicket.Size = New System.Drawing.Size(62, 22)
         Me.LbTicket.TabIndex = 5
         Me.LbTicket.Text = "0"
         Me.LbTicket.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -808,7 +808,7 @@ Partial Class FrmGame_120Digits
         Me.TbRed01.Tag = "1"
         Me.TbRed01.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.Lb0.BackColor = System.Drawing.Color.Transparent
-        Me.Lb0.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb0.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb0.ForeColor = System.Drawing.Color.Black
         Me.Lb0.ImageKey = "(none)"
         Me.Lb0.Location = New System.Drawing.Point(4, 23)
@@ -953,7 +953,7 @@ Partial Class FrmGame_120Digits
         Me.LblRed.TabIndex = 163
         Me.LblRed.Text = "Red"
         Me.Lb59.BackColor = System.Drawing.Color.Transparent
-        Me.Lb59.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb59.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb59.ForeColor = System.Drawing.Color.Black
         Me.Lb59.ImageIndex = 1
         Me.Lb59.Location = New System.Drawing.Point(288, 472)
@@ -963,7 +963,7 @@ Partial Class FrmGame_120Digits
         Me.Lb59.Text = "60"
         Me.Lb59.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Lb58.BackColor = System.Drawing.Color.Transparent
-        Me.Lb58.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb58.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb58.ForeColor = System.Drawing.Color.Black
         Me.Lb58.ImageIndex = 1
         Me.Lb58.Location = New System.Drawing.Point(233, 472)
@@ -973,7 +973,7 @@ Partial Class FrmGame_120Digits
         Me.Lb58.Text = "59"
         Me.Lb58.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Lb57.BackColor = System.Drawing.Color.Transparent
-        Me.Lb57.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb57.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb57.ForeColor = System.Drawing.Color.Black
         Me.Lb57.ImageIndex = 1
     End Sub

@@ -115,7 +115,7 @@ Partial Class FrmGame_120Digits
         'Lb119
         '
         Me.Lb119.BackColor = System.Drawing.Color.Transparent
-        Me.Lb119.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb119.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb119.ForeColor = System.Drawing.Color.Black
         Me.Lb119.ImageIndex = 2
         Me.Lb119.Location = New System.Drawing.Point(291, 472)
@@ -128,7 +128,7 @@ Partial Class FrmGame_120Digits
         'Lb118
         '
         Me.Lb118.BackColor = System.Drawing.Color.Transparent
-        Me.Lb118.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb118.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb118.ForeColor = System.Drawing.Color.Black
         Me.Lb118.ImageIndex = 2
         Me.Lb118.Location = New System.Drawing.Point(236, 472)
@@ -141,7 +141,7 @@ Partial Class FrmGame_120Digits
         'Lb117
         '
         Me.Lb117.BackColor = System.Drawing.Color.Transparent
-        Me.Lb117.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb117.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb117.ForeColor = System.Drawing.Color.Black
         Me.Lb117.ImageIndex = 2
         Me.Lb117.Location = New System.Drawing.Point(178, 472)
@@ -154,7 +154,7 @@ Partial Class FrmGame_120Digits
         'Lb116
         '
         Me.Lb116.BackColor = System.Drawing.Color.Transparent
-        Me.Lb116.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb116.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb116.ForeColor = System.Drawing.Color.Black
         Me.Lb116.ImageIndex = 2
         Me.Lb116.Location = New System.Drawing.Point(119, 472)
@@ -167,7 +167,7 @@ Partial Class FrmGame_120Digits
         'Lb115
         '
         Me.Lb115.BackColor = System.Drawing.Color.Transparent
-        Me.Lb115.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb115.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb115.ForeColor = System.Drawing.Color.Black
         Me.Lb115.ImageIndex = 2
         Me.Lb115.Location = New System.Drawing.Point(61, 472)
@@ -180,7 +180,7 @@ Partial Class FrmGame_120Digits
         'Lb114
         '
         Me.Lb114.BackColor = System.Drawing.Color.Transparent
-        Me.Lb114.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb114.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb114.ForeColor = System.Drawing.Color.Black
         Me.Lb114.ImageIndex = 2
         Me.Lb114.Location = New System.Drawing.Point(4, 472)
@@ -271,7 +271,7 @@ Partial Class FrmGame_120Digits
         'Lb113
         '
         Me.Lb113.BackColor = System.Drawing.Color.Transparent
-        Me.Lb113.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb113.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb113.ForeColor = System.Drawing.Color.Black
         Me.Lb113.ImageIndex = 2
         Me.Lb113.Location = New System.Drawing.Point(291, 424)
@@ -284,7 +284,7 @@ Partial Class FrmGame_120Digits
         'Lb112
         '
         Me.Lb112.BackColor = System.Drawing.Color.Transparent
-        Me.Lb112.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb112.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb112.ForeColor = System.Drawing.Color.Black
         Me.Lb112.ImageIndex = 2
         Me.Lb112.Location = New System.Drawing.Point(236, 424)
@@ -297,7 +297,7 @@ Partial Class FrmGame_120Digits
         'Lb111
         '
         Me.Lb111.BackColor = System.Drawing.Color.Transparent
-        Me.Lb111.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb111.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb111.ForeColor = System.Drawing.Color.Black
         Me.Lb111.ImageIndex = 2
         Me.Lb111.Location = New System.Drawing.Point(178, 424)
@@ -310,7 +310,7 @@ Partial Class FrmGame_120Digits
         'Lb110
         '
         Me.Lb110.BackColor = System.Drawing.Color.Transparent
-        Me.Lb110.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb110.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb110.ForeColor = System.Drawing.Color.Black
         Me.Lb110.ImageIndex = 2
         Me.Lb110.Location = New System.Drawing.Point(119, 424)
@@ -323,7 +323,7 @@ Partial Class FrmGame_120Digits
         'Lb109
         '
         Me.Lb109.BackColor = System.Drawing.Color.Transparent
-        Me.Lb109.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb109.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb109.ForeColor = System.Drawing.Color.Black
         Me.Lb109.ImageIndex = 2
         Me.Lb109.Location = New System.Drawing.Point(61, 424)
@@ -336,7 +336,7 @@ Partial Class FrmGame_120Digits
         'Lb108
         '
         Me.Lb108.BackColor = System.Drawing.Color.Transparent
-        Me.Lb108.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb108.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb108.ForeColor = System.Drawing.Color.Black
         Me.Lb108.ImageIndex = 2
         Me.Lb108.Location = New System.Drawing.Point(4, 424)
@@ -427,7 +427,7 @@ Partial Class FrmGame_120Digits
         'Lb107
         '
         Me.Lb107.BackColor = System.Drawing.Color.Transparent
-        Me.Lb107.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb107.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb107.ForeColor = System.Drawing.Color.Black
         Me.Lb107.ImageIndex = 2
         Me.Lb107.Location = New System.Drawing.Point(291, 372)
@@ -440,7 +440,7 @@ Partial Class FrmGame_120Digits
         'Lb106
         '
         Me.Lb106.BackColor = System.Drawing.Color.Transparent
-        Me.Lb106.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb106.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb106.ForeColor = System.Drawing.Color.Black
         Me.Lb106.ImageIndex = 2
         Me.Lb106.Location = New System.Drawing.Point(236, 372)
@@ -453,7 +453,7 @@ Partial Class FrmGame_120Digits
         'Lb105
         '
         Me.Lb105.BackColor = System.Drawing.Color.Transparent
-        Me.Lb105.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb105.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb105.ForeColor = System.Drawing.Color.Black
         Me.Lb105.ImageIndex = 2
         Me.Lb105.Location = New System.Drawing.Point(178, 372)
@@ -466,7 +466,7 @@ Partial Class FrmGame_120Digits
         'Lb104
         '
         Me.Lb104.BackColor = System.Drawing.Color.Transparent
-        Me.Lb104.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb104.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb104.ForeColor = System.Drawing.Color.Black
         Me.Lb104.ImageIndex = 2
         Me.Lb104.Location = New System.Drawing.Point(119, 372)
@@ -479,7 +479,7 @@ Partial Class FrmGame_120Digits
         'Lb103
         '
         Me.Lb103.BackColor = System.Drawing.Color.Transparent
-        Me.Lb103.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb103.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb103.ForeColor = System.Drawing.Color.Black
         Me.Lb103.ImageIndex = 2
         Me.Lb103.Location = New System.Drawing.Point(61, 372)
@@ -492,7 +492,7 @@ Partial Class FrmGame_120Digits
         'Lb102
         '
         Me.Lb102.BackColor = System.Drawing.Color.Transparent
-        Me.Lb102.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb102.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb102.ForeColor = System.Drawing.Color.Black
         Me.Lb102.ImageIndex = 2
         Me.Lb102.Location = New System.Drawing.Point(4, 372)
@@ -583,7 +583,7 @@ Partial Class FrmGame_120Digits
         'Lb101
         '
         Me.Lb101.BackColor = System.Drawing.Color.Transparent
-        Me.Lb101.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb101.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb101.ForeColor = System.Drawing.Color.Black
         Me.Lb101.ImageIndex = 2
         Me.Lb101.Location = New System.Drawing.Point(291, 319)
@@ -596,7 +596,7 @@ Partial Class FrmGame_120Digits
         'Lb100
         '
         Me.Lb100.BackColor = System.Drawing.Color.Transparent
-        Me.Lb100.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb100.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb100.ForeColor = System.Drawing.Color.Black
         Me.Lb100.ImageIndex = 2
         Me.Lb100.Location = New System.Drawing.Point(236, 319)
@@ -609,7 +609,7 @@ Partial Class FrmGame_120Digits
         'Lb99
         '
         Me.Lb99.BackColor = System.Drawing.Color.Transparent
-        Me.Lb99.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb99.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb99.ForeColor = System.Drawing.Color.Black
         Me.Lb99.ImageIndex = 2
         Me.Lb99.Location = New System.Drawing.Point(178, 319)
@@ -622,7 +622,7 @@ Partial Class FrmGame_120Digits
         'Lb98
         '
         Me.Lb98.BackColor = System.Drawing.Color.Transparent
-        Me.Lb98.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb98.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb98.ForeColor = System.Drawing.Color.Black
         Me.Lb98.ImageIndex = 2
         Me.Lb98.Location = New System.Drawing.Point(119, 319)
@@ -635,7 +635,7 @@ Partial Class FrmGame_120Digits
         'Lb97
         '
         Me.Lb97.BackColor = System.Drawing.Color.Transparent
-        Me.Lb97.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb97.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb97.ForeColor = System.Drawing.Color.Black
         Me.Lb97.ImageIndex = 2
         Me.Lb97.Location = New System.Drawing.Point(61, 319)
@@ -648,7 +648,7 @@ Partial Class FrmGame_120Digits
         'Lb96
         '
         Me.Lb96.BackColor = System.Drawing.Color.Transparent
-        Me.Lb96.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb96.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb96.ForeColor = System.Drawing.Color.Black
         Me.Lb96.ImageIndex = 2
         Me.Lb96.Location = New System.Drawing.Point(4, 319)
@@ -739,7 +739,7 @@ Partial Class FrmGame_120Digits
         'Lb95
         '
         Me.Lb95.BackColor = System.Drawing.Color.Transparent
-        Me.Lb95.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb95.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb95.ForeColor = System.Drawing.Color.Black
         Me.Lb95.ImageIndex = 2
         Me.Lb95.Location = New System.Drawing.Point(294, 269)
@@ -752,7 +752,7 @@ Partial Class FrmGame_120Digits
         'Lb94
         '
         Me.Lb94.BackColor = System.Drawing.Color.Transparent
-        Me.Lb94.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb94.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb94.ForeColor = System.Drawing.Color.Black
         Me.Lb94.ImageIndex = 2
         Me.Lb94.Location = New System.Drawing.Point(239, 269)
@@ -765,7 +765,7 @@ Partial Class FrmGame_120Digits
         'Lb93
         '
         Me.Lb93.BackColor = System.Drawing.Color.Transparent
-        Me.Lb93.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb93.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb93.ForeColor = System.Drawing.Color.Black
         Me.Lb93.ImageIndex = 2
         Me.Lb93.Location = New System.Drawing.Point(181, 269)
@@ -779,7 +779,7 @@ Partial Class FrmGame_120Digits
         'Lb92
         '
         Me.Lb92.BackColor = System.Drawing.Color.Transparent
-        Me.Lb92.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb92.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb92.ForeColor = System.Drawing.Color.Black
         Me.Lb92.ImageIndex = 2
         Me.Lb92.Location = New System.Drawing.Point(119, 269)
@@ -793,7 +793,7 @@ Partial Class FrmGame_120Digits
         'Lb91
         '
         Me.Lb91.BackColor = System.Drawing.Color.Transparent
-        Me.Lb91.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb91.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb91.ForeColor = System.Drawing.Color.Black
         Me.Lb91.ImageIndex = 2
         Me.Lb91.Location = New System.Drawing.Point(61, 270)
@@ -807,7 +807,7 @@ Partial Class FrmGame_120Digits
         'Lb90
         '
         Me.Lb90.BackColor = System.Drawing.Color.Transparent
-        Me.Lb90.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb90.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb90.ForeColor = System.Drawing.Color.Black
         Me.Lb90.ImageIndex = 2
         Me.Lb90.Location = New System.Drawing.Point(4, 269)
@@ -898,7 +898,7 @@ Partial Class FrmGame_120Digits
         'Lb89
         '
         Me.Lb89.BackColor = System.Drawing.Color.Transparent
-        Me.Lb89.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb89.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb89.ForeColor = System.Drawing.Color.Black
         Me.Lb89.ImageIndex = 3
         Me.Lb89.Location = New System.Drawing.Point(291, 221)
@@ -911,7 +911,7 @@ Partial Class FrmGame_120Digits
         'Lb88
         '
         Me.Lb88.BackColor = System.Drawing.Color.Transparent
-        Me.Lb88.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb88.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb88.ForeColor = System.Drawing.Color.Black
         Me.Lb88.ImageIndex = 3
         Me.Lb88.Location = New System.Drawing.Point(236, 221)
@@ -924,7 +924,7 @@ Partial Class FrmGame_120Digits
         'Lb87
         '
         Me.Lb87.BackColor = System.Drawing.Color.Transparent
-        Me.Lb87.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb87.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb87.ForeColor = System.Drawing.Color.Black
         Me.Lb87.ImageIndex = 3
         Me.Lb87.Location = New System.Drawing.Point(178, 221)
@@ -937,7 +937,7 @@ Partial Class FrmGame_120Digits
         'Lb86
         '
         Me.Lb86.BackColor = System.Drawing.Color.Transparent
-        Me.Lb86.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb86.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb86.ForeColor = System.Drawing.Color.Black
         Me.Lb86.ImageIndex = 3
         Me.Lb86.Location = New System.Drawing.Point(119, 223)
@@ -950,7 +950,7 @@ Partial Class FrmGame_120Digits
         'Lb85
         '
         Me.Lb85.BackColor = System.Drawing.Color.Transparent
-        Me.Lb85.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb85.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb85.ForeColor = System.Drawing.Color.Black
         Me.Lb85.ImageIndex = 3
         Me.Lb85.Location = New System.Drawing.Point(61, 221)
@@ -963,7 +963,7 @@ Partial Class FrmGame_120Digits
         'Lb84
         '
         Me.Lb84.BackColor = System.Drawing.Color.Transparent
-        Me.Lb84.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb84.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb84.ForeColor = System.Drawing.Color.Black
         Me.Lb84.ImageIndex = 3
         Me.Lb84.Location = New System.Drawing.Point(4, 221)
@@ -1054,7 +1054,7 @@ Partial Class FrmGame_120Digits
         'Lb83
         '
         Me.Lb83.BackColor = System.Drawing.Color.Transparent
-        Me.Lb83.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb83.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb83.ForeColor = System.Drawing.Color.Black
         Me.Lb83.ImageIndex = 3
         Me.Lb83.Location = New System.Drawing.Point(291, 170)
@@ -1067,7 +1067,7 @@ Partial Class FrmGame_120Digits
         'Lb82
         '
         Me.Lb82.BackColor = System.Drawing.Color.Transparent
-        Me.Lb82.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb82.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb82.ForeColor = System.Drawing.Color.Black
         Me.Lb82.ImageIndex = 3
         Me.Lb82.Location = New System.Drawing.Point(236, 170)
@@ -1080,7 +1080,7 @@ Partial Class FrmGame_120Digits
         'Lb81
         '
         Me.Lb81.BackColor = System.Drawing.Color.Transparent
-        Me.Lb81.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb81.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb81.ForeColor = System.Drawing.Color.Black
         Me.Lb81.ImageIndex = 3
         Me.Lb81.Location = New System.Drawing.Point(178, 170)
@@ -1093,7 +1093,7 @@ Partial Class FrmGame_120Digits
         'Lb80
         '
         Me.Lb80.BackColor = System.Drawing.Color.Transparent
-        Me.Lb80.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb80.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb80.ForeColor = System.Drawing.Color.Black
         Me.Lb80.ImageIndex = 3
         Me.Lb80.Location = New System.Drawing.Point(119, 170)
@@ -1106,7 +1106,7 @@ Partial Class FrmGame_120Digits
         'Lb79
         '
         Me.Lb79.BackColor = System.Drawing.Color.Transparent
-        Me.Lb79.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb79.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb79.ForeColor = System.Drawing.Color.Black
         Me.Lb79.ImageIndex = 3
         Me.Lb79.Location = New System.Drawing.Point(61, 170)
@@ -1119,7 +1119,7 @@ Partial Class FrmGame_120Digits
         'Lb78
         '
         Me.Lb78.BackColor = System.Drawing.Color.Transparent
-        Me.Lb78.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb78.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb78.ForeColor = System.Drawing.Color.Black
         Me.Lb78.ImageIndex = 3
         Me.Lb78.Location = New System.Drawing.Point(4, 170)
@@ -1211,7 +1211,7 @@ Partial Class FrmGame_120Digits
         'Lb77
         '
         Me.Lb77.BackColor = System.Drawing.Color.Transparent
-        Me.Lb77.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb77.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb77.ForeColor = System.Drawing.Color.Black
         Me.Lb77.ImageIndex = 3
         Me.Lb77.Location = New System.Drawing.Point(291, 119)
@@ -1224,7 +1224,7 @@ Partial Class FrmGame_120Digits
         'Lb76
         '
         Me.Lb76.BackColor = System.Drawing.Color.Transparent
-        Me.Lb76.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb76.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb76.ForeColor = System.Drawing.Color.Black
         Me.Lb76.ImageIndex = 3
         Me.Lb76.Location = New System.Drawing.Point(236, 119)
@@ -1237,7 +1237,7 @@ Partial Class FrmGame_120Digits
         'Lb75
         '
         Me.Lb75.BackColor = System.Drawing.Color.Transparent
-        Me.Lb75.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb75.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb75.ForeColor = System.Drawing.Color.Black
         Me.Lb75.ImageIndex = 3
         Me.Lb75.Location = New System.Drawing.Point(178, 119)
@@ -1250,7 +1250,7 @@ Partial Class FrmGame_120Digits
         'Lb74
         '
         Me.Lb74.BackColor = System.Drawing.Color.Transparent
-        Me.Lb74.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb74.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb74.ForeColor = System.Drawing.Color.Black
         Me.Lb74.ImageIndex = 3
         Me.Lb74.Location = New System.Drawing.Point(119, 119)
@@ -1263,7 +1263,7 @@ Partial Class FrmGame_120Digits
         'Lb73
         '
         Me.Lb73.BackColor = System.Drawing.Color.Transparent
-        Me.Lb73.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb73.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb73.ForeColor = System.Drawing.Color.Black
         Me.Lb73.ImageIndex = 3
         Me.Lb73.Location = New System.Drawing.Point(61, 119)
@@ -1276,7 +1276,7 @@ Partial Class FrmGame_120Digits
         'Lb72
         '
         Me.Lb72.BackColor = System.Drawing.Color.Transparent
-        Me.Lb72.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb72.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb72.ForeColor = System.Drawing.Color.Black
         Me.Lb72.ImageIndex = 3
         Me.Lb72.Location = New System.Drawing.Point(4, 119)
@@ -1367,7 +1367,7 @@ Partial Class FrmGame_120Digits
         'Lb71
         '
         Me.Lb71.BackColor = System.Drawing.Color.Transparent
-        Me.Lb71.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb71.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb71.ForeColor = System.Drawing.Color.Black
         Me.Lb71.ImageIndex = 3
         Me.Lb71.Location = New System.Drawing.Point(291, 69)
@@ -1380,7 +1380,7 @@ Partial Class FrmGame_120Digits
         'Lb70
         '
         Me.Lb70.BackColor = System.Drawing.Color.Transparent
-        Me.Lb70.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb70.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb70.ForeColor = System.Drawing.Color.Black
         Me.Lb70.ImageIndex = 3
         Me.Lb70.Location = New System.Drawing.Point(236, 69)
@@ -1393,7 +1393,7 @@ Partial Class FrmGame_120Digits
         'Lb69
         '
         Me.Lb69.BackColor = System.Drawing.Color.Transparent
-        Me.Lb69.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb69.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb69.ForeColor = System.Drawing.Color.Black
         Me.Lb69.ImageIndex = 3
         Me.Lb69.Location = New System.Drawing.Point(178, 69)
@@ -1406,7 +1406,7 @@ Partial Class FrmGame_120Digits
         'Lb68
         '
         Me.Lb68.BackColor = System.Drawing.Color.Transparent
-        Me.Lb68.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb68.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb68.ForeColor = System.Drawing.Color.Black
         Me.Lb68.ImageIndex = 3
     End Sub

@@ -20,7 +20,7 @@ Partial Class FrmGame_120Digits
         'Lb67
         '
         Me.Lb67.BackColor = System.Drawing.Color.Transparent
-        Me.Lb67.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb67.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb67.ForeColor = System.Drawing.Color.Black
         Me.Lb67.ImageIndex = 3
         Me.Lb67.Location = New System.Drawing.Point(61, 69)
@@ -33,7 +33,7 @@ Partial Class FrmGame_120Digits
         'Lb66
         '
         Me.Lb66.BackColor = System.Drawing.Color.Transparent
-        Me.Lb66.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb66.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb66.ForeColor = System.Drawing.Color.Black
         Me.Lb66.ImageIndex = 3
         Me.Lb66.Location = New System.Drawing.Point(4, 69)
@@ -124,7 +124,7 @@ Partial Class FrmGame_120Digits
         'Lb65
         '
         Me.Lb65.BackColor = System.Drawing.Color.Transparent
-        Me.Lb65.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb65.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb65.ForeColor = System.Drawing.Color.Black
         Me.Lb65.ImageIndex = 3
         Me.Lb65.Location = New System.Drawing.Point(291, 23)
@@ -137,7 +137,7 @@ Partial Class FrmGame_120Digits
         'Lb64
         '
         Me.Lb64.BackColor = System.Drawing.Color.Transparent
-        Me.Lb64.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb64.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb64.ForeColor = System.Drawing.Color.Black
         Me.Lb64.ImageIndex = 3
         Me.Lb64.Location = New System.Drawing.Point(236, 23)
@@ -150,7 +150,7 @@ Partial Class FrmGame_120Digits
         'Lb63
         '
         Me.Lb63.BackColor = System.Drawing.Color.Transparent
-        Me.Lb63.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb63.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb63.ForeColor = System.Drawing.Color.Black
         Me.Lb63.ImageIndex = 3
         Me.Lb63.Location = New System.Drawing.Point(178, 23)
@@ -163,7 +163,7 @@ Partial Class FrmGame_120Digits
         'Lb62
         '
         Me.Lb62.BackColor = System.Drawing.Color.Transparent
-        Me.Lb62.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb62.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb62.ForeColor = System.Drawing.Color.Black
         Me.Lb62.ImageIndex = 3
         Me.Lb62.Location = New System.Drawing.Point(119, 23)
@@ -176,7 +176,7 @@ Partial Class FrmGame_120Digits
         'Lb61
         '
         Me.Lb61.BackColor = System.Drawing.Color.Transparent
-        Me.Lb61.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb61.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb61.ForeColor = System.Drawing.Color.Black
         Me.Lb61.ImageIndex = 3
         Me.Lb61.Location = New System.Drawing.Point(61, 23)
@@ -189,7 +189,7 @@ Partial Class FrmGame_120Digits
         'Lb60
         '
         Me.Lb60.BackColor = System.Drawing.Color.Transparent
-        Me.Lb60.Font = New System.Drawing.Font("Arial Rounded MT Bold", 10.28571!)
+        Me.Lb60.Font = New System.Drawing.Font("Arial Rounded MT Bold", 8.25!)
         Me.Lb60.ForeColor = System.Drawing.Color.Black
         Me.Lb60.ImageKey = "Hearts.png"
         Me.Lb60.Location = New System.Drawing.Point(4, 23)
