@@ -19,10 +19,6 @@ Public Class DjlTests
                    End Function)
     End Function
 
-    Private Shared Sub Raise(Target As Object, Name As String, Args As EventArgs)
-        Target.GetType.GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Target, {Args})
-    End Sub
-
     ''' <summary>Clicks the Buy cell of a row, as a person does.</summary>
     Private Shared Sub Tick(Grid As DataGridView, Row As Integer)
         Raise(Grid, "OnCellClick", New DataGridViewCellEventArgs(2, Row))

@@ -9,22 +9,6 @@ Imports Ralnotro.My.MyProject
 ''' </summary>
 Public Class OneTwentyTests
 
-    Private Shared Sub Raise(Target As Object, Method As String, e As EventArgs)
-        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {e})
-    End Sub
-
-    Private Shared Function Call_(Target As Object, Method As String, ParamArray Args() As Object) As Object
-        Return Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, Args)
-    End Function
-
-    Private Shared Function Field(Target As Object, Name As String) As FieldInfo
-        Return Target.GetType.GetField(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
-    End Function
-
-    Private Shared Function C(F As Form, Name As String) As Control
-        Return F.Controls.Find(Name, True)(0)
-    End Function
-
     Private Shared Function All(Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control).SelectMany(Function(X) All(X).Concat({X}))
     End Function
@@ -38,14 +22,6 @@ Public Class OneTwentyTests
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(X) X.GetType.Name = "FrmResultAnim_" & Game AndAlso X.Visible)
     End Function
 
-    Private Shared Sub WaitFor(Condition As Func(Of Boolean), Optional Seconds As Integer = 20)
-        For i = 1 To Seconds * 5
-            If Run(Condition) Then Exit Sub
-            Pump(200)
-        Next
-        Assert.True(Run(Condition))
-    End Sub
-
     ''' <summary>Signs in when needed and opens the game ("120Cards", "120Digits") with the first game's button.</summary>
     Private Shared Function Open(Game As String) As Form
         SignIn()
@@ -56,13 +32,6 @@ Public Class OneTwentyTests
         Run(Sub() CType(C(F, "CbDrawTime"), ComboBox).SelectedIndex = Math.Min(0, CType(C(F, "CbDrawTime"), ComboBox).Items.Count - 1))
         Return F
     End Function
-
-    ''' <summary>Types a number into a cell or row box as a person does: key press, text, key up.</summary>
-    Private Shared Sub Type(Box As Control, Value As String)
-        Raise(Box, "OnKeyPress", New KeyPressEventArgs(Value(0)))
-        Box.Text = Value
-        Raise(Box, "OnKeyUp", New KeyEventArgs(Keys.D0))
-    End Sub
 
     ''' <summary>The draw id the screens sell first: 6-minute slots counted back from draw 150 at 23:57.</summary>
     Private Shared Function NextId() As Integer

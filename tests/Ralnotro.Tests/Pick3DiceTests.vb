@@ -9,23 +9,6 @@ Imports Ralnotro.My.MyProject
 ''' </summary>
 Public Class Pick3DiceTests
 
-    ''' <summary>Raises a control's event (OnKeyPress, OnKeyUp, ...) as a user's key does.</summary>
-    Private Shared Sub Raise(Target As Control, Method As String, e As EventArgs)
-        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {e})
-    End Sub
-
-    Private Shared Function Call_(Target As Form, Method As String, ParamArray Args() As Object) As Object
-        Return Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, Args)
-    End Function
-
-    Private Shared Sub WaitFor(Condition As Func(Of Boolean), Optional Seconds As Integer = 20)
-        For i = 1 To Seconds * 5
-            If Run(Condition) Then Exit Sub
-            Pump(200)
-        Next
-        Assert.True(Run(Condition))
-    End Sub
-
     ''' <summary>Signs in when needed and opens the game with the first game's button, once it has
     ''' its results and draw times.</summary>
     Private Shared Function Open(Of T As Form)(Button As Func(Of Button)) As T

@@ -10,19 +10,6 @@ Imports Ralnotro.My.MyProject
 ''' </summary>
 Public Class RalnotroTests
 
-    ''' <summary>Raises a control's event (OnClick, OnKeyDown, ...) as a user's action does.</summary>
-    Private Shared Sub Raise(Target As Object, Method As String, e As EventArgs)
-        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {e})
-    End Sub
-
-    Private Shared Sub WaitFor(Condition As Func(Of Boolean), Optional Seconds As Integer = 20)
-        For i = 1 To Seconds * 5
-            If Run(Condition) Then Exit Sub
-            Pump(200)
-        Next
-        Assert.True(Run(Condition))
-    End Sub
-
     ''' <summary>Signs in when needed and brings the screen to the front, clock and results running.</summary>
     Private Shared Function Game() As FrmGame_Ralnotro
         SignIn()
@@ -35,17 +22,6 @@ Public Class RalnotroTests
     Private Shared Function SaleOpen() As Boolean
         Return Now >= Today.AddHours(9).AddMinutes(5)
     End Function
-
-    ''' <summary>Types Text into a box as a person does: KeyPress, the text, KeyUp.</summary>
-    Private Shared Sub Type(Box As TextBox, Text As String)
-        Raise(Box, "OnKeyPress", New KeyPressEventArgs(Text(0)))
-        Box.Text = Text
-        Raise(Box, "OnKeyUp", New KeyEventArgs(Keys.D0))
-    End Sub
-
-    Private Shared Sub Key(G As Form, Code As Keys)
-        Raise(G, "OnKeyDown", New KeyEventArgs(Code))
-    End Sub
 
     Private Shared Function Receipt() As String
         Return Run(Function() String.Join("|", Forms.FrmPrint.LsbBill.Items.Cast(Of String)))

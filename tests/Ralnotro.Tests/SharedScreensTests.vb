@@ -26,10 +26,6 @@ Public Class SharedScreensTests
         Pump(1000)
     End Sub
 
-    Private Shared Sub Raise(Target As Control, Name As String, Args As EventArgs)
-        Target.GetType.GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {Args})
-    End Sub
-
     ''' <summary>Picks an item of a list as a person does (its SelectionChangeCommitted reloads the screen).</summary>
     Private Shared Sub Pick(Box As ComboBox, Index As Integer)
         Box.SelectedIndex = Index

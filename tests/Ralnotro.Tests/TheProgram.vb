@@ -168,6 +168,43 @@ Public Module TheProgram
         Return ""
     End Function
 
+    ''' <summary>Raises a control's event (OnClick, OnKeyDown, OnCellClick, ...) as a user's action does.</summary>
+    Public Sub Raise(Target As Object, Method As String, e As EventArgs)
+        Target.GetType.GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType}, Nothing).Invoke(Target, {e})
+    End Sub
+
+    Public Function Call_(Target As Object, Method As String, ParamArray Args() As Object) As Object
+        Return Target.GetType.GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, Args)
+    End Function
+
+    Public Function Field(Target As Object, Name As String) As Reflection.FieldInfo
+        Return Target.GetType.GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
+    End Function
+
+    Public Function C(F As Form, Name As String) As Control
+        Return F.Controls.Find(Name, True)(0)
+    End Function
+
+    ''' <summary>Waits, letting the UI thread work, until Condition holds; fails after Seconds.</summary>
+    Public Sub WaitFor(Condition As Func(Of Boolean), Optional Seconds As Integer = 20)
+        For i = 1 To Seconds * 5
+            If Run(Condition) Then Exit Sub
+            Pump(200)
+        Next
+        Assert.True(Run(Condition))
+    End Sub
+
+    ''' <summary>Types Value into a box as a person does: KeyPress, the text, KeyUp.</summary>
+    Public Sub Type(Box As Control, Value As String)
+        Raise(Box, "OnKeyPress", New KeyPressEventArgs(Value(0)))
+        Box.Text = Value
+        Raise(Box, "OnKeyUp", New KeyEventArgs(Keys.D0))
+    End Sub
+
+    Public Sub Key(F As Form, K As Keys)
+        Raise(F, "OnKeyDown", New KeyEventArgs(K))
+    End Sub
+
     Public Function Printed(Print As Action, Mark As String) As String
         Return Printed(Print, Function() Mark)
     End Function

@@ -9,30 +9,6 @@ Imports Ralnotro.My.MyProject
 ''' </summary>
 Public Class TwoDigitTests
 
-    Private Shared Sub Raise(Target As Object, Method As String, e As EventArgs)
-        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {e})
-    End Sub
-
-    Private Shared Function Call_(Target As Object, Method As String, ParamArray Args() As Object) As Object
-        Return Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, Args)
-    End Function
-
-    Private Shared Function Field(Target As Object, Name As String) As FieldInfo
-        Return Target.GetType.GetField(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
-    End Function
-
-    Private Shared Function C(F As Form, Name As String) As Control
-        Return F.Controls.Find(Name, True)(0)
-    End Function
-
-    Private Shared Sub WaitFor(Condition As Func(Of Boolean), Optional Seconds As Integer = 20)
-        For i = 1 To Seconds * 5
-            If Run(Condition) Then Exit Sub
-            Pump(200)
-        Next
-        Assert.True(Run(Condition))
-    End Sub
-
     ''' <summary>Signs in when needed and opens the screen with the first game's 2Digit button.</summary>
     Private Shared Function Open() As FrmGame_2Digit
         SignIn()
@@ -45,17 +21,6 @@ Public Class TwoDigitTests
             End Sub)
         Return F
     End Function
-
-    ''' <summary>Types a number into a box as a person does: key press, text, key up.</summary>
-    Private Shared Sub Type(Box As Control, Value As String)
-        Raise(Box, "OnKeyPress", New KeyPressEventArgs(Value(0)))
-        Box.Text = Value
-        Raise(Box, "OnKeyUp", New KeyEventArgs(Keys.D0))
-    End Sub
-
-    Private Shared Sub Key(F As Form, K As Keys)
-        Raise(F, "OnKeyDown", New KeyEventArgs(K))
-    End Sub
 
     ''' <summary>Waits until buying is open (not in the seconds before a draw) with time for a test.</summary>
     Private Shared Sub Unlocked(F As FrmGame_2Digit)
