@@ -20,11 +20,13 @@ Partial Public Class FrmGame_120Digits
             While Prp_StopNextDrawLeftTime = False
 
                 ' BeginInvoke queues the repaint on the UI thread without waiting; the text is
-                ' formatted here. If the form's handle is gone it throws, and the loop ends in the
-                ' Catch. "HH" gives a 24-hour count, unlike the clock's "hh:mm:ss tt".
+                ' formatted here. The form's Closed handler sets the stop flag, which ends the loop.
+                ' "HH" gives a 24-hour count, unlike the clock's "hh:mm:ss tt".
                 Me.BeginInvoke(New WriteNextDrawLeftTimeDelegate(AddressOf WriteNextDrawLeftTime), Format(Prp_NextDrawLeftTime, "HH:mm:ss"), False)
 
                 Threading.Thread.Sleep(1000)
+                ' A screen closed during the sleep is not written to again.
+                If Prp_StopNextDrawLeftTime Then Exit While
 
                 ' Only the time of day is tested, and the decrement comes after this test. So
                 ' 00:00:00 stays on screen for one full second before the next draw time is

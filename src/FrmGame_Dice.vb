@@ -400,6 +400,8 @@ Public Class FrmGame_Dice
                 ' BeginInvoke.
                 Me.BeginInvoke(New WriteNextDrawLeftTimeDelegate(AddressOf WriteNextDrawLeftTime), Format(Prp_NextDrawLeftTime, "m:ss"), False)
                 Threading.Thread.Sleep(1000)
+                ' A screen closed during the sleep is not written to again.
+                If Prp_StopNextDrawLeftTime Then Exit While
 
                 ' This zero check has to run before the decrement below. The countdown starts at
                 ' DateTime's default 00:00:00, and subtracting a second from that would throw, so

@@ -176,6 +176,8 @@ Partial Public Class FrmGame_Pick3
             While Prp_StopNextDrawLeftTime = False
                 Me.BeginInvoke(New WriteNextDrawLeftTimeDelegate(AddressOf WriteNextDrawLeftTime), Format(Prp_NextDrawLeftTime, "HH:mm:ss"), False)
                 Thread.Sleep(1000)
+                ' A screen closed during the sleep is not written to again.
+                If Prp_StopNextDrawLeftTime Then Exit While
                 ' At 00:00:00 the countdown is reloaded from the server's next draw time. Until
                 ' that lies at least 1 second ahead, or while it is 0, the loop skips the
                 ' decrement and holds at zero, rechecking every second.

@@ -25,6 +25,8 @@ Partial Public Class FrmGame_120Cards
                 '=============update on form
                 BeginInvoke(New WriteNextDrawLeftTimeDelegate(AddressOf WriteNextDrawLeftTime), Format(Prp_NextDrawLeftTime, "HH:mm:ss"), False)
                 Thread.Sleep(1000)
+                ' A screen closed during the sleep is not written to again.
+                If Prp_StopNextDrawLeftTime Then Exit Do
 
                 If Prp_NextDrawLeftTime.Hour = 0 And Prp_NextDrawLeftTime.Minute = 0 And Prp_NextDrawLeftTime.Second = 0 Then
                     ' Without a known draw time the countdown is held at 00:00:00. Continue Do
