@@ -393,12 +393,17 @@ Partial Public Class FrmGame_Ralnotro
                 i += 1
             End While
             ' Mono takes the control's place in PnlResultPanel for its place in the view, which holds
-            ' only with the view at the top.
+            ' only with the view at the top. A hidden screen scrolls once it is shown again.
+            If Not Visible Then Exit Sub
             PnlResultPanelContainer.AutoScrollPosition = New Point(0, 0)
             PnlResultPanelContainer.ScrollControlIntoView(ResultPanel)
         Catch ex As Exception
             MsgBox("Failed to process Results " & ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub FrmGame_Ralnotro_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Visible Then SetResultValues(Prp_ResultLists)
     End Sub
 #Region "Digits and Values"
 
