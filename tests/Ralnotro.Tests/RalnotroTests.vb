@@ -246,6 +246,32 @@ Public Class RalnotroTests
         Next
     End Sub
 
+    ''' <summary>Whether the newest result's row shows in the results panel's view.</summary>
+    Private Shared Function NewestShows(G As FrmGame_Ralnotro) As Boolean
+        Dim Newest As Control = G.PnlResultPanel.Controls("TbResult" & (ResultsCount_Ralnotro + 1))
+        Dim Y As Integer = G.PnlResultPanel.Top + Newest.Top
+        Return Y >= 0 AndAlso Y + Newest.Height <= G.PnlResultPanelContainer.ClientSize.Height
+    End Function
+
+    <Fact>
+    Public Sub ThePanelShowsTheNewestResultAfterADrawWhileTheScreenWasHidden()
+        Dim G = Game()
+        Run(Sub() Click(G.BtnStart_Dice))
+        Dim Dice As Form = Run(Function() Application.OpenForms.OfType(Of FrmGame_Dice).First)
+        WaitFor(Function() Dice.Visible AndAlso Not G.Visible)
+        ' A draw fills the panel again: here while the screen is hidden, then once it shows again.
+        Dim Draw As Action = Sub() Call_(G, "SetResultValues", Field(G, "Prp_ResultLists").GetValue(G), 0)
+        Run(Draw)
+        Run(Sub()
+                Dice.Hide()
+                Click(G.BtnStart_Ralnotro)
+            End Sub)
+        WaitFor(Function() G.Visible)
+        Assert.True(Run(Function() NewestShows(G)))
+        Run(Draw)
+        Assert.True(Run(Function() NewestShows(G)))
+    End Sub
+
     <Fact>
     Public Sub ExitAsksThenGoesBackToTheSignIn()
         Dim G = Game()
