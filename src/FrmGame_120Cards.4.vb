@@ -106,6 +106,8 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_2Digit.DoUntilProcessGetGameOptions = True
                     ' A game left by a switch is disabled, and Mono closes no disabled form.
                     FrmGame_2Digit.Enabled = True
+                    ' A game left by a switch is disabled, and Mono closes no disabled form.
+                    FrmGame_2Digit.Enabled = True
                     FrmGame_2Digit.Close()
                 End If
 
@@ -113,6 +115,7 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_120Digits.Prp_StopCurrentTime = True
                     FrmGame_120Digits.Prp_StopNextDrawLeftTime = True
                     FrmGame_120Digits.DoUntilProcessGetGameOptions = True
+                    FrmGame_120Digits.Enabled = True
                     FrmGame_120Digits.Enabled = True
                     FrmGame_120Digits.Close()
                 End If
@@ -122,6 +125,7 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_Pick3.Prp_StopNextDrawLeftTime = True
                     FrmGame_Pick3.DoUntilProcessGetGameOptions = True
                     FrmGame_Pick3.Enabled = True
+                    FrmGame_Pick3.Enabled = True
                     FrmGame_Pick3.Close()
                 End If
 
@@ -129,6 +133,7 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_Dice.Prp_StopCurrentTime = True
                     FrmGame_Dice.Prp_StopNextDrawLeftTime = True
                     FrmGame_Dice.DoUntilProcessGetGameOptions = True
+                    FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Close()
                 End If

@@ -84,24 +84,29 @@ Public Class FrmGame_Dice
                 FrmGame_2Digit.Prp_StopCurrentTime = True
                 FrmGame_2Digit.Prp_StopNextDrawLeftTime = True
                 FrmGame_2Digit.DoUntilProcessGetGameOptions = True
+                ' A game left by a switch is disabled, and Mono closes no disabled form.
+                FrmGame_2Digit.Enabled = True
                 FrmGame_2Digit.Close()
             End If
             If GAME_120_CARDS_LOADED Then
                 FrmGame_120Cards.Prp_StopCurrentTime = True
                 FrmGame_120Cards.Prp_StopNextDrawLeftTime = True
                 FrmGame_120Cards.DoUntilProcessGetGameOptions = True
+                FrmGame_120Cards.Enabled = True
                 FrmGame_120Cards.Close()
             End If
             If GAME_120_DIGITS_LOADED Then
                 FrmGame_120Digits.Prp_StopCurrentTime = True
                 FrmGame_120Digits.Prp_StopNextDrawLeftTime = True
                 FrmGame_120Digits.DoUntilProcessGetGameOptions = True
+                FrmGame_120Digits.Enabled = True
                 FrmGame_120Digits.Close()
             End If
             If GAME_PICK3_LOADED Then
                 FrmGame_Pick3.Prp_StopCurrentTime = True
                 FrmGame_Pick3.Prp_StopNextDrawLeftTime = True
                 FrmGame_Pick3.DoUntilProcessGetGameOptions = True
+                FrmGame_Pick3.Enabled = True
                 FrmGame_Pick3.Close()
             End If
             Me.Close()

@@ -106,6 +106,8 @@ Partial Public Class FrmGame_Pick3
                     FrmGame_2Digit.Prp_StopCurrentTime = True
                     FrmGame_2Digit.Prp_StopNextDrawLeftTime = True
                     FrmGame_2Digit.DoUntilProcessGetGameOptions = True
+                    ' A game left by a switch is disabled, and Mono closes no disabled form.
+                    FrmGame_2Digit.Enabled = True
                     FrmGame_2Digit.Close()
                 End If
 
@@ -113,6 +115,7 @@ Partial Public Class FrmGame_Pick3
                     FrmGame_120Cards.Prp_StopCurrentTime = True
                     FrmGame_120Cards.Prp_StopNextDrawLeftTime = True
                     FrmGame_120Cards.DoUntilProcessGetGameOptions = True
+                    FrmGame_120Cards.Enabled = True
                     FrmGame_120Cards.Close()
                 End If
 
@@ -121,6 +124,7 @@ Partial Public Class FrmGame_Pick3
                     FrmGame_120Digits.Prp_StopCurrentTime = True
                     FrmGame_120Digits.Prp_StopNextDrawLeftTime = True
                     FrmGame_120Digits.DoUntilProcessGetGameOptions = True
+                    FrmGame_120Digits.Enabled = True
                     FrmGame_120Digits.Close()
                 End If
 
@@ -128,6 +132,7 @@ Partial Public Class FrmGame_Pick3
                     FrmGame_Dice.Prp_StopCurrentTime = True
                     FrmGame_Dice.Prp_StopNextDrawLeftTime = True
                     FrmGame_Dice.DoUntilProcessGetGameOptions = True
+                    FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Close()
                 End If
 
