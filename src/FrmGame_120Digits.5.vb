@@ -473,7 +473,8 @@ Partial Public Class FrmGame_120Digits
             End While
 
             ' Mono takes the control's place in PnlResultPanel for its place in the view, which holds
-            ' only with the view at the top.
+            ' only with the view at the top. A hidden screen scrolls once it is shown again.
+            If Not Visible Then Exit Sub
             PnlResultPanelContainer.AutoScrollPosition = New Point(0, 0)
             PnlResultPanelContainer.ScrollControlIntoView(LastTextbox)
 
@@ -483,6 +484,10 @@ Partial Public Class FrmGame_120Digits
 
         End Try
 
+    End Sub
+
+    Private Sub FrmGame_120Digits_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Visible Then SetResultValues(Prp_ResultLists)
     End Sub
 
     ''' <summary>
