@@ -398,7 +398,8 @@ Partial Public Class FrmGame_120Cards
             Next
 
             ' Mono takes the control's place in PnlResultPanel for its place in the view, which holds
-            ' only with the view at the top.
+            ' only with the view at the top. A hidden screen scrolls once it is shown again.
+            If Not Visible Then Exit Sub
             PnlResultPanelContainer.AutoScrollPosition = New Point(0, 0)
             PnlResultPanelContainer.ScrollControlIntoView(ScrollToControl)
 
@@ -407,6 +408,10 @@ Partial Public Class FrmGame_120Cards
             MsgBox("Failed to process Results " & ex.Message, MsgBoxStyle.Critical)
         End Try
 
+    End Sub
+
+    Private Sub FrmGame_120Cards_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Visible Then SetResultValues(Prp_ResultLists)
     End Sub
 
 
