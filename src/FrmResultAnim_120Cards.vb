@@ -15,6 +15,7 @@ Public Class FrmResultAnim_120Cards
     Public DrawBonus As Integer
     Public RandomCard As Integer
     Private AnimationTime As Integer = 0
+    Private ResultShown As Boolean
     Private AnimationThread As Threading.Thread
 
     Private Delegate Sub ShowResultAnimationDelegate(ByVal DrawNumber As Integer, ByVal DrawCard As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
@@ -66,8 +67,9 @@ Public Class FrmResultAnim_120Cards
 
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DrawCard As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
         ' Frames still queued when the form closed reach here after it (Mono runs them); each would hold
-        ' the screen five seconds more.
-        If IsDisposed Then Exit Sub
+        ' the screen five seconds more. DoEvents below runs those queued meanwhile: once the result
+        ' shows, they do nothing.
+        If IsDisposed OrElse ResultShown Then Exit Sub
         Me.Refresh()
 
         If Val(LbDrawNum.Text) >= 99 Then
@@ -96,6 +98,7 @@ Public Class FrmResultAnim_120Cards
 
         If AnimationTime < 9500 Then
         Else
+            ResultShown = True
             LbDrawNum.Text = DrawNumber.ToString("D2")
             ' The image key is the proper-cased card name plus ".png".
             PbDrawCard.Image = FrmGame_120Cards.ImgLst2.Images(StrConv(DrawCard, VbStrConv.ProperCase) & ".png")

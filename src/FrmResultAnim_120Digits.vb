@@ -15,6 +15,7 @@ Public Class FrmResultAnim_120Digits
 
     Public RandomCard As Integer
     Dim AnimationTime As Integer = 0
+    Dim ResultShown As Boolean
 
     Dim AnimationThread As Thread
 
@@ -56,8 +57,9 @@ Public Class FrmResultAnim_120Digits
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DrawTime As Date,
                                    ByVal DrawBonus As Integer)
         ' Frames still queued when the form closed reach here after it (Mono runs them); each would hold
-        ' the screen five seconds more.
-        If IsDisposed Then Exit Sub
+        ' the screen five seconds more. DoEvents below runs those queued meanwhile: once the result
+        ' shows, they do nothing.
+        If IsDisposed OrElse ResultShown Then Exit Sub
         Me.Refresh()
 
         If Val(LbDrawNum.Text) >= 60 Then LbDrawNum.Text = "00"
@@ -80,6 +82,7 @@ Public Class FrmResultAnim_120Digits
 
         ' At 9500 ms the spinning values are replaced by the real result.
         If AnimationTime >= 9500 Then
+            ResultShown = True
 
             LbDrawNum.Text = DrawNumber.ToString("D2")
             LbDrawBonus.Text = DrawBonus.ToString

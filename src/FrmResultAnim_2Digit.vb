@@ -11,6 +11,7 @@ Public Class FrmResultAnim_2Digit
     Public DrawTime As Date
     Public DrawBonus As Integer
     Dim AnimationTime As Integer = 0
+    Dim ResultShown As Boolean
     Dim AnimationThread As Threading.Thread
     Private Delegate Sub ShowResultAnimationDelegate(ByVal DrawNumber As Integer, ByVal DoubleResult As String, ByVal ThirdResult As String, ByVal FourthResult As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
 
@@ -41,8 +42,9 @@ Public Class FrmResultAnim_2Digit
     End Sub
 
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DoubleResult As String, ByVal ThirdResult As String, ByVal FourthResult As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
-        ' Mono still runs the frames queued before Close (Windows drops them with the window).
-        If IsDisposed Then Exit Sub
+        ' Mono still runs the frames queued before Close (Windows drops them with the window), and
+        ' DoEvents below runs those queued meanwhile: once the result shows, they do nothing.
+        If IsDisposed OrElse ResultShown Then Exit Sub
         Me.Refresh()
         If Val(LbDrawNum.Text) >= 99 Then
             LbDrawNum.Text = "00"
@@ -58,6 +60,7 @@ Public Class FrmResultAnim_2Digit
         LbDrawBonus.Text = CInt(Math.Ceiling(Rnd() * 9)) + 1
         Me.Refresh()
         If AnimationTime >= 9500 Then
+            ResultShown = True
             LbDrawNum.Text = DrawNumber.ToString("D2")
             ' "X" is shown as is, an empty value keeps the shuffled number, and anything else must
             ' parse for CInt.

@@ -11,6 +11,7 @@ Public Class FrmResultAnim_Ralnotro
     Public DrawTime As Date
     Public DrawBonus As Integer
     Dim AnimationTime As Integer = 0
+    Dim ResultShown As Boolean
     Dim AnimationThread As Thread
     ''' <summary>
     ''' These match the designer ClientSize of 959x632. ScaleControls measures every scale factor
@@ -87,8 +88,9 @@ Public Class FrmResultAnim_Ralnotro
 
     Public Sub ShowResultAnimation(ByVal DrawNumber As Integer, ByVal DoubleResult As String, ByVal ThirdResult As String, ByVal FourthResult As String, ByVal DrawTime As Date, ByVal DrawBonus As Integer)
         ' Windows drops the ticks still queued when the form closes; Mono runs them, and each would
-        ' wait five more seconds.
-        If IsDisposed Then Exit Sub
+        ' wait five more seconds. DoEvents below runs those queued meanwhile: once the result shows,
+        ' they do nothing.
+        If IsDisposed OrElse ResultShown Then Exit Sub
         Refresh()
         If Val(LbDrawNum.Text) >= 99 Then LbDrawNum.Text = "00"
         If Val(LbDrawBonus.Text) >= 9 Then LbDrawBonus.Text = 0
@@ -102,6 +104,7 @@ Public Class FrmResultAnim_Ralnotro
         ' The real results replace the random ones once the counter reaches 9500, about 95 ticks
         ' in.
         If AnimationTime >= 9500 Then
+            ResultShown = True
             LbDrawNum.Text = DrawNumber.ToString("D2")
             ' "X" is shown as it is. Empty or Nothing leaves the last random number on screen. Any
             ' other text must convert with CInt.
