@@ -57,20 +57,6 @@ Public Class DjlTests
                    End Function)
     End Function
 
-    ''' <summary>
-    ''' True once the animation has closed and the program's thread answers within a second, asked for
-    ''' up to 25 seconds (the animation lasts 15).
-    ''' </summary>
-    Private Shared Function ClosesInTime(Anim As Form) As Boolean
-        Dim Clock = Diagnostics.Stopwatch.StartNew
-        While Clock.Elapsed.TotalSeconds < 25
-            Dim Closed = Threading.Tasks.Task.Run(Function() Run(Function() Anim.IsDisposed))
-            If Closed.Wait(1000) AndAlso Closed.Result Then Return True
-            Threading.Thread.Sleep(200)
-        End While
-        Return False
-    End Function
-
     <Fact>
     Public Sub OpensWithTheDrawsTicketsPrizesAndClock()
         Dim F = Djl()

@@ -246,6 +246,29 @@ Public Class RalnotroTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Frames that queue up while the program is busy and run once the drawn number shows do nothing:
+    ''' each waited five seconds inside the one before, and held the program minutes.
+    ''' </summary>
+    <Fact>
+    Public Sub DrawAnimationClosesWhenFramesQueueUpBehindTheResult()
+        Dim Anim As Form = Run(Function()
+                                   Dim A = Forms.FrmResultAnim_Ralnotro
+                                   A.DrawNumber = 42
+                                   A.DrawTime = Now
+                                   A.Show()
+                                   Field(A, "AnimationTime").SetValue(A, 9000)
+                                   Threading.Thread.Sleep(2000) ' busy: about 20 frames queue up
+                                   Return A
+                               End Function)
+        Assert.True(ClosesInTime(Anim))
+        ' The program answers at once after it too, not five seconds later for each frame queued.
+        For i = 1 To 3
+            Threading.Thread.Sleep(1000)
+            Assert.True(Threading.Tasks.Task.Run(Function() Run(Function() True)).Wait(1000))
+        Next
+    End Sub
+
     ''' <summary>Whether the newest result's row shows in the results panel's view.</summary>
     Private Shared Function NewestShows(G As FrmGame_Ralnotro) As Boolean
         Dim Newest As Control = G.PnlResultPanel.Controls("TbResult" & (ResultsCount_Ralnotro + 1))

@@ -209,6 +209,20 @@ Public Module TheProgram
         Return Printed(Print, Function() Mark)
     End Function
 
+    ''' <summary>
+    ''' True once the animation has closed and the program's thread answers within a second, asked for
+    ''' up to 25 seconds (the animation lasts 15).
+    ''' </summary>
+    Public Function ClosesInTime(Anim As Form) As Boolean
+        Dim Clock = Diagnostics.Stopwatch.StartNew
+        While Clock.Elapsed.TotalSeconds < 25
+            Dim Closed = Threading.Tasks.Task.Run(Function() Run(Function() Anim.IsDisposed))
+            If Closed.Wait(1000) AndAlso Closed.Result Then Return True
+            Threading.Thread.Sleep(200)
+        End While
+        Return False
+    End Function
+
     Public Function LastMessage() As String
         SyncLock Messages
             Return Messages.LastOrDefault
