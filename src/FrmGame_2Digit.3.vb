@@ -628,12 +628,17 @@ Partial Public Class FrmGame_2Digit
             End While
 
             ' Mono takes the control's place in PnlResultPanel for its place in the view, which holds
-            ' only with the view at the top.
+            ' only with the view at the top. A hidden screen scrolls once it is shown again.
+            If Not Visible Then Exit Sub
             PnlResultPanelContainer.AutoScrollPosition = New Point(0, 0)
             PnlResultPanelContainer.ScrollControlIntoView(ControlToMoveResultLastDraw)
         Catch ex As Exception
             MsgBox("Failed to process Results " & ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub FrmGame_2Digit_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Visible Then SetResultValues(Prp_ResultLists)
     End Sub
     Private Function GetMappedValue5Columns(ByVal i As Integer) As Integer
         ' Results sit in five columns: 1 to 5 map to 47, 114, 180, 246 and 312, and 6 starts again
