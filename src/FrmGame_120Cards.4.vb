@@ -106,8 +106,6 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_2Digit.DoUntilProcessGetGameOptions = True
                     ' A game left by a switch is disabled, and Mono closes no disabled form.
                     FrmGame_2Digit.Enabled = True
-                    ' A game left by a switch is disabled, and Mono closes no disabled form.
-                    FrmGame_2Digit.Enabled = True
                     FrmGame_2Digit.Close()
                 End If
 
@@ -115,7 +113,6 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_120Digits.Prp_StopCurrentTime = True
                     FrmGame_120Digits.Prp_StopNextDrawLeftTime = True
                     FrmGame_120Digits.DoUntilProcessGetGameOptions = True
-                    FrmGame_120Digits.Enabled = True
                     FrmGame_120Digits.Enabled = True
                     FrmGame_120Digits.Close()
                 End If
@@ -125,7 +122,6 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_Pick3.Prp_StopNextDrawLeftTime = True
                     FrmGame_Pick3.DoUntilProcessGetGameOptions = True
                     FrmGame_Pick3.Enabled = True
-                    FrmGame_Pick3.Enabled = True
                     FrmGame_Pick3.Close()
                 End If
 
@@ -133,7 +129,6 @@ Partial Public Class FrmGame_120Cards
                     FrmGame_Dice.Prp_StopCurrentTime = True
                     FrmGame_Dice.Prp_StopNextDrawLeftTime = True
                     FrmGame_Dice.DoUntilProcessGetGameOptions = True
-                    FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Close()
                 End If

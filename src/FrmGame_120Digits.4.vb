@@ -110,15 +110,12 @@ Partial Public Class FrmGame_120Digits
                     FrmGame_2Digit.DoUntilProcessGetGameOptions = True
                     ' A game left by a switch is disabled, and Mono closes no disabled form.
                     FrmGame_2Digit.Enabled = True
-                    ' A game left by a switch is disabled, and Mono closes no disabled form.
-                    FrmGame_2Digit.Enabled = True
                     FrmGame_2Digit.Close()
                 End If
                 If GAME_120_CARDS_LOADED Then
                     FrmGame_120Cards.Prp_StopCurrentTime = True
                     FrmGame_120Cards.Prp_StopNextDrawLeftTime = True
                     FrmGame_120Cards.DoUntilProcessGetGameOptions = True
-                    FrmGame_120Cards.Enabled = True
                     FrmGame_120Cards.Enabled = True
                     FrmGame_120Cards.Close()
                 End If
@@ -127,14 +124,12 @@ Partial Public Class FrmGame_120Digits
                     FrmGame_Pick3.Prp_StopNextDrawLeftTime = True
                     FrmGame_Pick3.DoUntilProcessGetGameOptions = True
                     FrmGame_Pick3.Enabled = True
-                    FrmGame_Pick3.Enabled = True
                     FrmGame_Pick3.Close()
                 End If
                 If GAME_DICE_LOADED Then
                     FrmGame_Dice.Prp_StopCurrentTime = True
                     FrmGame_Dice.Prp_StopNextDrawLeftTime = True
                     FrmGame_Dice.DoUntilProcessGetGameOptions = True
-                    FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Enabled = True
                     FrmGame_Dice.Close()
                 End If
