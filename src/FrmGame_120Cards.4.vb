@@ -20,12 +20,12 @@ Partial Public Class FrmGame_120Cards
         LbPhone.Text = ContactPhone_120Cards
         Lbresulttm.Text = resulttm_120Cards
 
-        If System.IO.File.Exists("Images/background.png") Then
+        If System.IO.File.Exists("Images/background.png") AndAlso Not System.IO.File.Exists("Images/background.jpg") Then
             Me.BackgroundImage = System.Drawing.Image.FromFile("Images/background.png")
         End If
 
 
-        ' If both files exist the jpg wins, because it is loaded second.
+        ' If both files exist the jpg wins, and the png is not loaded.
         If System.IO.File.Exists("Images/background.jpg") Then
             Me.BackgroundImage = System.Drawing.Image.FromFile("Images/background.jpg")
         End If
@@ -263,13 +263,12 @@ Partial Public Class FrmGame_120Cards
 
         Next
 
-        ' The balance flag stays off from before the sale until after it, and is switched back on
-        ' whether the sale succeeds or fails.
-        Prp_UpdateBalanceInfo = False
-
+        ' The balance flag stays off during the sale and is switched back on whether the sale succeeds
+        ' or fails; a Print with no bet leaves it as it is.
         If Barcodes Is Nothing Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
         Else
+            Prp_UpdateBalanceInfo = False
 
             Dim calSecond As Integer
 
@@ -282,7 +281,7 @@ Partial Public Class FrmGame_120Cards
             ' midnight it is negative and becomes 1.
             Dim NxtMin As Integer = Math.Ceiling(150 - (calSecond / 360))
 
-            If NxtMin < 0 Then NxtMin = 1
+            If NxtMin < 1 Then NxtMin = 1
 
             If Not CbDrawTime.SelectedIndex < 7 Then
                 ' Entries from index 7 on push the first draw forward by (index - 6) IDs, so index
