@@ -1121,7 +1121,7 @@ Partial Public Class FrmGame_120Digits
         Me.LbResultTime45.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LbResultTime45.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.28571!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LbResultTime45.ForeColor = System.Drawing.Color.White
-        Me.LbResultTime45.Location = New System.Drawing.Point(16, 3863)
+        Me.LbResultTime45.Location = New System.Drawing.Point(16, 3868)
         Me.LbResultTime45.Margin = New System.Windows.Forms.Padding(0)
         Me.LbResultTime45.Name = "LbResultTime45"
         Me.LbResultTime45.Size = New System.Drawing.Size(89, 20)
