@@ -31,7 +31,7 @@ Partial Public Class FrmGame_120Digits
         LbPhone.Text = ContactPhone_120Digit
         Lbresulttm.Text = resulttm_120Digit
 
-        If File.Exists("Images/background.png") Then
+        If File.Exists("Images/background.png") AndAlso Not File.Exists("Images/background.jpg") Then
             Me.BackgroundImage = Image.FromFile("Images/background.png")
         End If
 
@@ -231,8 +231,8 @@ Partial Public Class FrmGame_120Digits
             ' At 12:00 there are 43020 s left, 43020 / 360 = 119.5, and 150 - 119.5 = 30.5 rounds
             ' up to id 31. After 23:57 the span is negative and the id rises past 150.
             Dim DrawTime As Integer = CInt(Math.Ceiling(150 - (DrawTimeRemain / 360)))
-            ' Only a negative result is replaced; a result of exactly 0 is kept.
-            If DrawTime < 0 Then DrawTime = 1
+            ' A result of 0 or below is replaced with 1.
+            If DrawTime <= 0 Then DrawTime = 1
             ' From index 7 the list holds the later draw times; index 7 is one draw after the next.
             If CbDrawTime.SelectedIndex >= 7 Then DrawTime += CbDrawTime.SelectedIndex - 6
 
