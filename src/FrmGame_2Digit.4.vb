@@ -35,6 +35,12 @@ Partial Public Class FrmGame_2Digit
                             ' marker text "Max over" comes back instead of the order, so callers
                             ' must test for it before using the result.
                             If max_digits_draw(i) + Val(.Text) > ModGlobal_2Digit.max_digits Then
+                                For j As Integer = 0 To i - 1
+                                    Dim prev() As Control = Me.Controls.Find("Tb" & Format(j, "00"), False)
+                                    If prev.Length > 0 AndAlso Val(CType(prev(0), TextBox).Text) > 0 Then
+                                        max_digits_draw(j) -= Val(CType(prev(0), TextBox).Text)
+                                    End If
+                                Next j
                                 Return "Max over"
                             End If
                             max_digits_draw(i) += Val(.Text)

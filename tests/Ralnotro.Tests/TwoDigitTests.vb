@@ -265,6 +265,12 @@ Public Class TwoDigitTests
                 Sold(7) = max_digits - 1
                 Assert.Equal("07-1;", Call_(F, "GetDigitsAndValues", 0, 1, 0, True))
                 Assert.Equal("Max over", Call_(F, "GetDigitsAndValues", 0, 1, 0, True))
+                ' A refused buy takes back what it counted for the numbers before the one over.
+                Dim Saved3 = Sold(3)
+                F.Tb03.Text = "2"
+                Assert.Equal("Max over", Call_(F, "GetDigitsAndValues", 0, 1, 0, True))
+                Assert.Equal(Saved3, Sold(3))
+                F.Tb03.Text = ""
                 ' Totals alone count no sale.
                 Assert.Equal("07-2;", Call_(F, "GetDigitsAndValues", 0, 2, 0, False))
                 Assert.Equal("[{""title"":""07"",""value"":""1""}]", Call_(F, "GetDigitsAndValuesForAPI"))
