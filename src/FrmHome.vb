@@ -18,7 +18,7 @@ Public Class FrmHome
                 OldWidth = Screen.PrimaryScreen.Bounds.Width
                 ResoultionChanged = ResolutionChanger.SetResolution(HOME_DESIGN_WIDTH, HOME_DESIGN_HEIGHT)
             Else
-                MessageBox.Show("The mode '1024x768' is not supported", "Title_2Digit", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show("The mode '1024x768' is not supported", Title_2Digit, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End
             End If
         End If
@@ -123,7 +123,10 @@ Public Class FrmHome
                     Dim newFontSize As Single = Math.Max(5.0F, origFontSize * uniformScale)
                     Try
                         ' If the font cannot be created, the control keeps its previous font.
-                        ctrl.Font = New Font(ctrl.Font.FontFamily, newFontSize, ctrl.Font.Style)
+                        Dim oldFont As Font = ctrl.Font
+                        ctrl.Font = New Font(oldFont.FontFamily, newFontSize, oldFont.Style)
+                        ' A font inherited from the parent is still in use there and is kept.
+                        If oldFont IsNot container.Font Then oldFont.Dispose()
                     Catch
                     End Try
                 End If
