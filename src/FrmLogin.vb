@@ -112,21 +112,28 @@ Public Class FrmLogin
                           CInt(341 * scaleX), CInt(75 * scaleY))
 
         ' Scale fonts proportionally — never shrink below 5
-        LbPinNumber.Font = New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 14 * fontScale), System.Drawing.FontStyle.Bold)
-        LbPassword.Font = New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 14 * fontScale), System.Drawing.FontStyle.Bold)
-        TbUserName.Font = New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular)
-        TbPassword.Font = New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular)
-        BtnLogin.Font = New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular)
-        BtnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular)
-        LblError.Font = New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 12 * fontScale), System.Drawing.FontStyle.Regular)
-        LblDate.Font = New System.Drawing.Font("Arial", Math.Max(5, 18 * fontScale), System.Drawing.FontStyle.Bold)
-        LblTime.Font = New System.Drawing.Font("Arial", Math.Max(5, 28 * fontScale), System.Drawing.FontStyle.Regular)
+        ScaleFont(LbPinNumber, New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 14 * fontScale), System.Drawing.FontStyle.Bold))
+        ScaleFont(LbPassword, New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 14 * fontScale), System.Drawing.FontStyle.Bold))
+        ScaleFont(TbUserName, New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular))
+        ScaleFont(TbPassword, New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular))
+        ScaleFont(BtnLogin, New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular))
+        ScaleFont(BtnExit, New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 13 * fontScale), System.Drawing.FontStyle.Regular))
+        ScaleFont(LblError, New System.Drawing.Font("Microsoft Sans Serif", Math.Max(5, 12 * fontScale), System.Drawing.FontStyle.Regular))
+        ScaleFont(LblDate, New System.Drawing.Font("Arial", Math.Max(5, 18 * fontScale), System.Drawing.FontStyle.Bold))
+        ScaleFont(LblTime, New System.Drawing.Font("Arial", Math.Max(5, 28 * fontScale), System.Drawing.FontStyle.Regular))
 
         ' Bounds are set explicitly, so no immediate layout pass is requested.
         Me.ResumeLayout(False)
 
         ' Repaint the decorative dot-border around PnlDateTimeBorder
         PnlDateTimeBorder.Invalidate()
+    End Sub
+
+    Private Sub ScaleFont(ctrl As Control, newFont As System.Drawing.Font)
+        Dim oldFont As System.Drawing.Font = ctrl.Font
+        Dim inheritedFont As Boolean = ctrl.Parent IsNot Nothing AndAlso oldFont Is ctrl.Parent.Font
+        ctrl.Font = newFont
+        If Not inheritedFont AndAlso oldFont IsNot Control.DefaultFont Then oldFont.Dispose()
     End Sub
 
     Private Sub UpdateDateTime()
