@@ -284,6 +284,7 @@ Public Class FrmPrint
                 ppPrint.Height = 800
                 ppPrint.StartPosition = FormStartPosition.CenterScreen
                 ppPrint.ShowDialog()
+                ppPrint.Dispose()
             Else
                 pdocPrint.Print()
             End If
@@ -363,6 +364,7 @@ Public Class FrmPrint
             Next
 
             If LineList.Count() < 10 Then
+                DisposeAll(FontHead1, FontHead2, FontHead3, FontHead4, FontHead5, FontPrizehead, FontNum, FontRules, FontTable, FontTable2, FontBottom1, pBorder, pTable, sBrush, sF, sf2, FontFam)
                 Return
             End If
 
@@ -499,6 +501,8 @@ Public Class FrmPrint
 
             .DrawLine(pTable, 0, TotXAxis, PageWidth - 20, TotXAxis)
 
+            DisposeAll(FontHead1, FontHead2, FontHead3, FontHead4, FontHead5, FontPrizehead, FontNum, FontRules, FontTable, FontTable2, FontBottom1, pBorder, pTable, sBrush, sF, sf2, FontFam)
+
         End With
 
 
@@ -519,7 +523,14 @@ Public Class FrmPrint
 
 
         args.Graphics.DrawString(Sb.ToString, fS, Brushes.Black, prp_TextX, prp_TextY)
+        DisposeAll(fS, fpr)
 
+    End Sub
+
+    Private Sub DisposeAll(ParamArray items() As IDisposable)
+        For Each itm As IDisposable In items
+            If itm IsNot Nothing Then itm.Dispose()
+        Next
     End Sub
 
     Public Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
