@@ -56,7 +56,11 @@ Public Class FrmResultAnim_Dice
 
             ' BeginInvoke runs the update on the UI thread, since this loop runs on a worker
             ' thread.
-            Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DrawTime, DrawBonus)
+            Try
+                Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DrawTime, DrawBonus)
+            Catch ex As InvalidOperationException
+                Exit While
+            End Try
 
             AnimationTime += 100
             Thread.Sleep(100)
@@ -88,8 +92,8 @@ Public Class FrmResultAnim_Dice
         End If
 
         ' "D2" pads to two digits, e.g. 7 becomes "07".
-        Me.LbDrawNum.Text = (CInt(Math.Ceiling(Rnd() * 99&)) + 1).ToString("D2")
-        Me.LbDrawBonus.Text = CStr(CInt(Math.Ceiling(Rnd() * 9&)) + 1)
+        Me.LbDrawNum.Text = (CInt(Math.Floor(Rnd() * 99&)) + 1).ToString("D2")
+        Me.LbDrawBonus.Text = CStr(CInt(Math.Floor(Rnd() * 9&)) + 1)
 
         Me.Refresh()
 
@@ -176,8 +180,8 @@ Public Class FrmResultAnim_Dice
         ' the resolution it has.
         If img.HorizontalResolution > 0 Then bmp.SetResolution(img.HorizontalResolution, img.VerticalResolution)
 
-        ' Declared As Object, so these calls are late-bound under Option Strict Off.
-        Using gr As Object = Graphics.FromImage(CType(bmp, Image))
+        ' Declared As Graphics, so these calls are early-bound.
+        Using gr As Graphics = Graphics.FromImage(CType(bmp, Image))
             gr.TranslateTransform(img.Width \ 2, img.Height \ 2)
             gr.RotateTransform(angle)
             gr.TranslateTransform(-img.Width \ 2, -img.Height \ 2)
@@ -190,8 +194,11 @@ Public Class FrmResultAnim_Dice
     Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
         If AnimationTimeForTimer >= 1 Then
             ' Each tick rotates the previous result by another degree, so the turn accumulates.
-            CatImg = New Bitmap(PictureBox2.Image)
+            Dim oldImg As Image = PictureBox2.Image
+            If CatImg IsNot Nothing Then CatImg.Dispose()
+            CatImg = New Bitmap(oldImg)
             PictureBox2.Image = CType(RotateImage(CatImg, 1), Image)
+            oldImg.Dispose()
         End If
     End Sub
 End Class

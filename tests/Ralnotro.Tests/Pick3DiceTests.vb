@@ -229,5 +229,11 @@ Public Class Pick3DiceTests
                 Assert.All(Enumerable.Range(1, 6), Sub(i) Assert.NotNull(A.Controls.Find("PbDice" & i, True)(0).BackgroundImage))
             End Sub)
         WaitFor(Function() A.IsDisposed, 30)
+        ' Closed while its frames still come, the animation stops them and the program goes on.
+        Run(Sub() Call_(D, "ShowResultAnimation"))
+        Dim B As FrmResultAnim_Dice = Run(Function() Application.OpenForms.OfType(Of FrmResultAnim_Dice).First)
+        Run(Sub() B.Close())
+        Threading.Thread.Sleep(1000)
+        Run(Sub() Assert.True(B.IsDisposed AndAlso D.Visible))
     End Sub
 End Class
