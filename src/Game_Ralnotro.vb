@@ -23,6 +23,7 @@ Partial Public Class FrmGame_Ralnotro
     Private Delegate Sub WriteLoginLifeTimeDelegate(ByVal DoLogout As Boolean)
     Private Prp_ResultLists() As ClsAPI.StructResultList
     Private _videoHost As WMPAxHost
+    Private _nabScaledFonts As New System.Collections.Generic.Dictionary(Of Control, Font)()
 
     ''' <summary>
     ''' Records each control's design bounds and font size only the first time it is seen, so every
@@ -59,7 +60,11 @@ Partial Public Class FrmGame_Ralnotro
                     Try
                         ' Every scaled control is switched to Times New Roman and keeps only its
                         ' style. If creating the font fails, the control keeps its previous font.
+                        Dim oldFont As Font = Nothing
+                        _nabScaledFonts.TryGetValue(ctrl, oldFont)
                         ctrl.Font = New Font("Times New Roman", newSize, ctrl.Font.Style)
+                        _nabScaledFonts(ctrl) = ctrl.Font
+                        If oldFont IsNot Nothing AndAlso Not Object.ReferenceEquals(oldFont, ctrl.Font) Then oldFont.Dispose()
                     Catch
                     End Try
                 End If
