@@ -66,11 +66,15 @@ Class ResolutionChanger
         ' height change.
         EnumDisplaySettings(Nothing, EnumCurrentSettings, _oldDevmode)
 
+        Dim newDevmode As New Devmode()
+        newDevmode.dmSize = CShort(Marshal.SizeOf(newDevmode))
+        EnumDisplaySettings(Nothing, EnumCurrentSettings, newDevmode)
+
         ' Change the resolution and get the result.
-        _oldDevmode.dmPelsWidth = CUInt(width)
-        _oldDevmode.dmPelsHeight = CUInt(height)
+        newDevmode.dmPelsWidth = CUInt(width)
+        newDevmode.dmPelsHeight = CUInt(height)
         ' As flags, 1 asks Windows to apply the mode and also store it in the registry.
-        Dim result As Integer = ChangeDisplaySettings(_oldDevmode, DispChangeRestart)
+        Dim result As Integer = ChangeDisplaySettings(newDevmode, DispChangeRestart)
 
         ' Process the result.
         Select Case result
