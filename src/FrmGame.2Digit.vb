@@ -66,11 +66,10 @@ Partial Public Class FrmGame_2Digit
             PbLogo.Load()
         End If
         LbPhone.Text = ContactPhone_2Digit
-        If IO.File.Exists("Images/background.png") Then
+        If IO.File.Exists("Images/background.png") AndAlso Not IO.File.Exists("Images/background.jpg") Then
             Me.BackgroundImage = Image.FromFile("Images/background.png")
         End If
-        ' The jpg check runs after the png one, so when both files exist the jpg background is the
-        ' one used.
+        ' When both files exist the jpg background is the one used, and the png is not loaded.
         If IO.File.Exists("Images/background.jpg") Then
             Me.BackgroundImage = Image.FromFile("Images/background.jpg")
         End If

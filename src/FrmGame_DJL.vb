@@ -51,10 +51,10 @@ Public Class FrmGame_DJL
         End If
         Me.LbPhone.Text = ContactPhone_DJL
 
-        If System.IO.File.Exists("Images/background.png") Then
+        If System.IO.File.Exists("Images/background.png") AndAlso Not System.IO.File.Exists("Images/background.jpg") Then
             Me.BackgroundImage = Image.FromFile("Images/background.png")
         End If
-        ' Checked after the PNG, so a JPG wins when both exist. Image.FromFile keeps the file
+        ' A JPG wins when both exist, and the PNG is not loaded. Image.FromFile keeps the file
         ' locked while the image is in use.
         If System.IO.File.Exists("Images/background.jpg") Then
             Me.BackgroundImage = Image.FromFile("Images/background.jpg")

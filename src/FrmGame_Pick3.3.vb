@@ -16,8 +16,8 @@ Partial Public Class FrmGame_Pick3
         LbPhone.Text = ContactPhone_Pick3
         Lbresulttm.Text = resulttm_Pick3
 
-        If IO.File.Exists("Images/background.png") Then BackgroundImage = Bitmap.FromFile("Images/background.png")
-        ' The jpg is checked after the png, so it wins when both files exist.
+        If IO.File.Exists("Images/background.png") AndAlso Not IO.File.Exists("Images/background.jpg") Then BackgroundImage = Bitmap.FromFile("Images/background.png")
+        ' The jpg wins when both files exist, and the png is not loaded.
         If IO.File.Exists("Images/background.jpg") Then BackgroundImage = Bitmap.FromFile("Images/background.jpg")
         ' Outside debug mode, the screen stays on top and the debug button is hidden.
         If DEBUG_MODE = False Then

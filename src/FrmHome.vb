@@ -34,12 +34,12 @@ Public Class FrmHome
             pbLogo.ImageLocation = "Images/Jlogo.png"
             pbLogo.Load()
         End If
-        If File.Exists("Images/Hbackground.png") Then
+        If File.Exists("Images/Hbackground.png") AndAlso Not File.Exists("Images/Hbackground.jpg") Then
             ' Image.FromFile keeps the file open while the image is in use.
             Me.BackgroundImage = Image.FromFile("Images/Hbackground.png")
             Me.BackgroundImageLayout = ImageLayout.Stretch
         End If
-        ' This is checked after the PNG, so if both files exist the JPG background wins.
+        ' If both files exist the JPG background wins, and the PNG is not loaded.
         If File.Exists("Images/Hbackground.jpg") Then
             Me.BackgroundImage = Image.FromFile("Images/Hbackground.jpg")
             Me.BackgroundImageLayout = ImageLayout.Stretch

@@ -15,12 +15,12 @@ Public Class FrmLogin
         ' Once a saved ID is loaded, it cannot be edited except in debug mode.
         If TbUserName.Text <> "" And DEBUG_MODE = 0 Then TbUserName.Enabled = False
 
-        If System.IO.File.Exists("Images/Hbackground.png") Then
+        If System.IO.File.Exists("Images/Hbackground.png") AndAlso Not System.IO.File.Exists("Images/Hbackground.jpg") Then
             Me.BackgroundImage = System.Drawing.Image.FromFile("Images/Hbackground.png")
             Me.BackgroundImageLayout = ImageLayout.Stretch
         End If
 
-        ' Checked after the PNG, so when both files exist the JPG is the background that stays.
+        ' When both files exist the JPG is the background, and the PNG is not loaded.
         If System.IO.File.Exists("Images/Hbackground.jpg") Then
             Me.BackgroundImage = System.Drawing.Image.FromFile("Images/Hbackground.jpg")
             Me.BackgroundImageLayout = ImageLayout.Stretch
