@@ -218,11 +218,11 @@ Partial Public Class FrmGame_120Digits
             End If
         Next
 
-        Prp_UpdateBalanceInfo = False
         ' Nothing is sent unless at least one panel yields an API fragment.
         If PostDigitsValues Is Nothing Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
         Else
+            Prp_UpdateBalanceInfo = False
             Dim DrawTimeRemain As Integer
             Dim DrawTimeOffSet As New DateTime(Now.Year, Now.Month, Now.Day, 23, 57, 0)
             Dim TimeSpan As TimeSpan = DrawTimeOffSet - Now

@@ -50,11 +50,10 @@ Partial Public Class FrmGame_2Digit
         values_for_api = GetDigitsAndValuesForAPI()
         Dim multi_draw_error As String = Nothing
 
-        Prp_UpdateBalanceInfo = False
-
         If values_for_api = "" Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
         Else
+            Prp_UpdateBalanceInfo = False
             If value_amount > 90 Then
                 MsgBox("Not Allowed!", MsgBoxStyle.Exclamation)
                 Exit Sub

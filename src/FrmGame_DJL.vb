@@ -432,15 +432,15 @@ Public Class FrmGame_DJL
         ' Call function with references
         totalTickets = GetCartValueForAPI(Numbers, IDs, DgvSeries5SaleData, DgvSeries10_1_SaleData, DgvSeries10_2_SaleData, ticketDate)
         Dim NumbersAPI As String = Nothing
-        ' Reset here and set after a successful sale, so the label switches to the balance after
-        ' buying.
-        Prp_UpdateBalanceInfo = False
         ' GetCartValueForAPI returns "" when no row is ticked.
         If totalTickets = "" Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
             BtnPrint.Enabled = True
             Return
         End If
+        ' Reset here and set after a successful sale, so the label switches to the balance after
+        ' buying.
+        Prp_UpdateBalanceInfo = False
 
 
         Dim targetDilliDateTime As New Date(Now.Year, Now.Month, Now.Day, 19, 59, 0)

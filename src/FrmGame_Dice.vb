@@ -151,14 +151,14 @@ Public Class FrmGame_Dice
         Dim SelectedDigitsAndValuesForAPI As String = GetDigitsAndValuesForAPI()
         Dim Detail As String = Nothing
 
-        ' Holds the balance label while the sale runs; it is turned back on only after a
-        ' successful sale.
-        Prp_UpdateBalanceInfo = False
         ' GetDigitsAndValuesForAPI never returns an empty string, so only the first test can stop
         ' an empty bet.
         If SelectedDigitsAndValues = "" Or SelectedDigitsAndValuesForAPI = "" Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
         Else
+            ' Holds the balance label while the sale runs; it is turned back on only after a
+            ' successful sale.
+            Prp_UpdateBalanceInfo = False
             Dim second1 As Integer
 
             Dim endTime1 As DateTime = New DateTime(Now.Year, Now.Month, Now.Day, 23, 54, 0)

@@ -203,7 +203,6 @@ Partial Public Class FrmGame_Pick3
         Dim DigitsAndValues As String = GetDigitsAndValues(TotalTickets, 5)
         Dim DigitsAndValuesForAPI As String = GetDigitsAndValuesForAPI()
         Dim TicketNos As String = Nothing
-        Prp_UpdateBalanceInfo = False
 
         If (DigitsAndValues = "") Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
@@ -215,6 +214,7 @@ Partial Public Class FrmGame_Pick3
         If DigitsAndValuesForAPI Is Nothing Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
         Else
+            Prp_UpdateBalanceInfo = False
 
             Dim TimeTominute As Integer
             Dim DayEndTime As DateTime = New DateTime(Now.Year, Now.Month, Now.Day, 23, 59, 0)

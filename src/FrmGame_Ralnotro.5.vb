@@ -127,14 +127,13 @@ Partial Public Class FrmGame_Ralnotro
 
         Dim BetString As String = GetDigitsAndValuesForAPI()
         Dim ErrorTxt As String = Nothing
-        ' The balance refresh flag stays False unless the sale succeeds.
-        Prp_UpdateBalanceInfo = False
-
         If BetString = "" Then
             MsgBox("Please place your Bet.", MsgBoxStyle.Exclamation)
             BtnPrint.Enabled = True
             Exit Sub
         End If
+        ' The balance refresh flag stays False unless the sale succeeds.
+        Prp_UpdateBalanceInfo = False
         ' A stake quantity above 90 on any entry is refused before anything is sent.
         If MaxQuantity > 90 Then
             MsgBox("Not Allowed!", MsgBoxStyle.Exclamation)
