@@ -170,9 +170,9 @@ Public Class FrmGame_Dice
             ' turns the seconds left until 23:54 into the id of the next slot. At 23:40 (840 s
             ' left) it gives 128 - 2 = 126; at 23:41:30 (750 s) it gives ceiling(126.21) = 127.
             Dim tempDrawTime As Integer = Math.Ceiling(128 - (second1 / 420))
-            ' A negative id, which happens when 129 or more slot lengths remain before 23:54, is
-            ' raised to 1. A result of zero is not changed.
-            If tempDrawTime < 0 Then tempDrawTime = 1
+            ' An id of zero or below, which happens when 128 or more slot lengths remain before
+            ' 23:54, is raised to 1.
+            If tempDrawTime < 1 Then tempDrawTime = 1
             ' Relies on the list order built by CollectAdvanceDrawTime. Index 0 is the next draw,
             ' 1 to 6 are the "Next N" entries, and 7 onward are the later draws, so index 7 is one
             ' slot after the next and index 9 is three after.

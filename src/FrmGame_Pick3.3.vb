@@ -226,6 +226,7 @@ Partial Public Class FrmGame_Pick3
             ' the day ends at draw 180. At 12:00:00, 43140 s are left, and 180 - 143.8 = 36.2
             ' rounds up to ticket 37.
             Dim FirstTicketNo As Integer = CInt(Math.Ceiling(180 - (TimeTominute / 300)))
+            If FirstTicketNo < 1 Then FirstTicketNo = 1
 
 
             If CbDrawTime.Text.Contains("Next ") Then
