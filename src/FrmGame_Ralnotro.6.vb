@@ -427,10 +427,16 @@ Partial Public Class FrmGame_Ralnotro
                     InputsFilled += 1
                     If CalledFromBuy Then
                         ' The cap is checked on the raw entry, not the multiplied quantity.
-                        ' Returning "Max over" stops at this number; totals already added for
-                        ' earlier numbers in this call, and to TotalQty and InputsFilled, stay
+                        ' Returning "Max over" stops at this number and takes back the totals
+                        ' added for earlier numbers in this call; TotalQty and InputsFilled stay
                         ' added.
                         If max_digits_draw_nb(num) + Val(TextBox.Text) > max_digits_Ralnotro Then
+                            For prevNum As Integer = 0 To num - 1
+                                Dim prev() As Control = Me.Controls.Find("Tb" & Format(prevNum, "00"), True)
+                                If prev.Length > 0 AndAlso Val(CType(prev(0), TextBox).Text) > 0 Then
+                                    max_digits_draw_nb(prevNum) -= Val(CType(prev(0), TextBox).Text)
+                                End If
+                            Next
                             Return "Max over"
                         Else
                             max_digits_draw_nb(num) += Val(TextBox.Text)
