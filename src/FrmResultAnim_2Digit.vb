@@ -52,12 +52,12 @@ Public Class FrmResultAnim_2Digit
         If Val(LbDrawBonus.Text) >= 9 Then
             LbDrawBonus.Text = 0
         End If
-        ' Example: Rnd 0.5 gives Ceiling(49.5) = 50, plus 1 is "51".
-        LbDrawNum.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawDoubleResult.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawThirdResult.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawFourthResult.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawBonus.Text = CInt(Math.Ceiling(Rnd() * 9)) + 1
+        ' Example: Rnd 0.5 gives Floor(49.5) = 49, plus 1 is "50".
+        LbDrawNum.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawDoubleResult.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawThirdResult.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawFourthResult.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawBonus.Text = CInt(Math.Floor(Rnd() * 9)) + 1
         Me.Refresh()
         If AnimationTime >= 9500 Then
             ResultShown = True

@@ -94,12 +94,12 @@ Public Class FrmResultAnim_Ralnotro
         Refresh()
         If Val(LbDrawNum.Text) >= 99 Then LbDrawNum.Text = "00"
         If Val(LbDrawBonus.Text) >= 9 Then LbDrawBonus.Text = 0
-        ' Values run from 1 to 100. D2 pads single digits, e.g. 7 becomes "07".
-        LbDrawNum.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawDoubleResult.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawThirdResult.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawFourthResult.Text = (CInt(Math.Ceiling(Rnd() * 99)) + 1).ToString("D2")
-        LbDrawBonus.Text = CInt(Math.Ceiling(Rnd() * 9)) + 1
+        ' Values run from 1 to 99. D2 pads single digits, e.g. 7 becomes "07".
+        LbDrawNum.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawDoubleResult.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawThirdResult.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawFourthResult.Text = (CInt(Math.Floor(Rnd() * 99)) + 1).ToString("D2")
+        LbDrawBonus.Text = CInt(Math.Floor(Rnd() * 9)) + 1
         Refresh()
         ' The real results replace the random ones once the counter reaches 9500, about 95 ticks
         ' in.

@@ -43,8 +43,8 @@ Public Class FrmResultAnim_DJL
         If Val(LbDrawNum.Text) >= 99 Then LbDrawNum.Text = "00"
         If Val(LbDrawBonus.Text) >= 9 Then LbDrawBonus.Text = 0
 
-        LbDrawNum.Text = (CType(Math.Ceiling(Rnd() * 99), Integer) + 1).ToString("D2") 'generate random number and increment by 1, display 2 digit number with leading zeros
-        LbDrawBonus.Text = CType(Math.Ceiling(Rnd() * 9), Integer) + 1 'generate random number and increment by 1 to make it grater than zero
+        LbDrawNum.Text = (CType(Math.Floor(Rnd() * 99), Integer) + 1).ToString("D2") 'generate random number and increment by 1, display 2 digit number with leading zeros
+        LbDrawBonus.Text = CType(Math.Floor(Rnd() * 9), Integer) + 1 'generate random number and increment by 1 to make it grater than zero
         Me.Refresh()
 
         If AnimationTime >= 9500 Then
