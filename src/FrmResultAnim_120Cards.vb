@@ -54,7 +54,11 @@ Public Class FrmResultAnim_120Cards
         ' counted.
         Do While AnimationTime < 15000
             ' BeginInvoke runs the update on the UI thread without making this worker wait for it.
-            Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf Me.ShowResultAnimation), New Object() {DrawNumber, DrawCard, DrawTime, DrawBonus})
+            Try
+                Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf Me.ShowResultAnimation), New Object() {DrawNumber, DrawCard, DrawTime, DrawBonus})
+            Catch ex As InvalidOperationException
+                Exit Do
+            End Try
             AnimationTime += 100
             Threading.Thread.Sleep(100)
         Loop

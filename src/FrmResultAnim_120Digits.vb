@@ -40,7 +40,11 @@ Public Class FrmResultAnim_120Digits
         While AnimationTime < 15000
             ' The worker thread cannot touch controls directly, so each frame is marshalled to the
             ' UI thread.
-            Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), New Object() {DrawNumber, DrawTime, DrawBonus})
+            Try
+                Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), New Object() {DrawNumber, DrawTime, DrawBonus})
+            Catch ex As InvalidOperationException
+                Exit While
+            End Try
             AnimationTime += 100
             Thread.Sleep(100)
         End While

@@ -30,7 +30,11 @@ Public Class FrmResultAnim_2Digit
         ' Frames come every 100 ms, and the results replace them at 9500 ms, about frame 95.
         While AnimationTime < 15000
             ' Controls belong to the UI thread, so each frame is queued without waiting for it.
-            Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DoubleResult, ThirdResult, FourthResult, DrawTime, DrawBonus)
+            Try
+                Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DoubleResult, ThirdResult, FourthResult, DrawTime, DrawBonus)
+            Catch ex As InvalidOperationException
+                Exit While
+            End Try
             AnimationTime += 100
             Threading.Thread.Sleep(100)
         End While

@@ -75,7 +75,11 @@ Public Class FrmResultAnim_Ralnotro
     ''' </summary>
     Private Sub ProcessShowResultAnimation()
         While (AnimationTime < 15000)
-            BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DoubleResult, ThirdResult, FourthResult, DrawTime, DrawBonus)
+            Try
+                BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DoubleResult, ThirdResult, FourthResult, DrawTime, DrawBonus)
+            Catch ex As InvalidOperationException
+                Exit While
+            End Try
             AnimationTime += 100
             Thread.Sleep(100)
         End While

@@ -22,7 +22,11 @@ Public Class FrmResultAnim_DJL
 
     Private Sub ProcessShowResultAnimation()
         While AnimationTime < ANIMATION_DURATION_MS
-            Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DrawTime, DrawBonus)
+            Try
+                Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DrawTime, DrawBonus)
+            Catch ex As InvalidOperationException
+                Exit While
+            End Try
             AnimationTime += ANIMATION_REFRESH_MS
             Thread.Sleep(ANIMATION_REFRESH_MS)
         End While
