@@ -43,7 +43,7 @@ Namespace Global.ThoughtWorks.QRCode.Codec
 
 End Namespace
 
-' Named by Imports lines of the game forms (Game_Ralnotro.vb, FrmGame_Ralnotro.2.vb); nothing in
-' them is called.
+' Named by Imports lines of the game forms (FrmGame_Ralnotro.LayoutAndVideo.vb,
+' FrmGame_Ralnotro.FieldsNewAndDispose.vb); nothing in them is called.
 Namespace Global.ThoughtWorks.QRCode.Codec.Data
 End Namespace
