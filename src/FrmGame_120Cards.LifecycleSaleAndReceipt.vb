@@ -11,10 +11,10 @@ Partial Public Class FrmGame_120Cards
 
         Me.Text = Title_120Cards
 
-        Dim FILLOG As String = "Images/Jlogo.png"
+        Dim LogoPath As String = "Images/Jlogo.png"
 
-        If System.IO.File.Exists(FILLOG) Then
-            PbLogo.ImageLocation = FILLOG
+        If System.IO.File.Exists(LogoPath) Then
+            PbLogo.ImageLocation = LogoPath
             PbLogo.Load()
         End If
         LbPhone.Text = ContactPhone_120Cards

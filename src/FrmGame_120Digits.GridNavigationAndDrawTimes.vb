@@ -264,15 +264,15 @@ Partial Public Class FrmGame_120Digits
                 Dim tb As TextBox = CType(sender, TextBox)
                 Dim nextTag As Integer = tb.Tag
                 Dim b() As Control = Nothing
-                Dim ntigger As String = Format((CInt(tb.Tag) + 1), "00")
+                Dim tag As String = Format((CInt(tb.Tag) + 1), "00")
                 ' This lookup of the next index is kept unless the box sits in the last column.
-                b = Controls.Find("Tb" + sender.parent.Tag + ntigger, True)
+                b = Controls.Find("Tb" + sender.parent.Tag + tag, True)
 
                 ' Last column (index mod 6 = 5). Black jumps to the red box just after it, e.g.
                 ' TbBlack05 goes to TbRed06 and TbBlack59 goes to TbRed00. Red jumps to its row's
                 ' range box, e.g. TbRed05 goes to TbRed0005.
                 If (tb.Tag Mod 6) = 5 Then
-                    ntigger = Format(CInt(tb.Tag) - 5, "00") + Format(CInt(tb.Tag), "00")
+                    tag = Format(CInt(tb.Tag) - 5, "00") + Format(CInt(tb.Tag), "00")
                     If sender.parent.Tag = "Black" Then
                         If tb.Tag = 59 Then
                             b = Controls.Find("TbRed00", True)
@@ -280,7 +280,7 @@ Partial Public Class FrmGame_120Digits
                             b = Controls.Find("TbRed" + Format(CInt(tb.Tag + 1), "00"), True)
                         End If
                     Else
-                        b = Controls.Find("Tb" + sender.parent.Tag + ntigger, True)
+                        b = Controls.Find("Tb" + sender.parent.Tag + tag, True)
                     End If
                 End If
                 If b IsNot Nothing Then

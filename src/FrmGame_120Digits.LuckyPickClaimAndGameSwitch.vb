@@ -13,7 +13,7 @@ Partial Public Class FrmGame_120Digits
 
     Private Sub BtnLP_Click(sender As System.Object, e As System.EventArgs) Handles BtnLP.Click
         Dim Tb As TextBox
-        Dim Aa As Object
+        Dim ColorPanel As Object
         Dim TextField() As Control
 
         Dim RandomClass As New Random
@@ -41,13 +41,13 @@ Partial Public Class FrmGame_120Digits
         ' A full 120 pick needs no random draw; every box in both panels gets the MRP stake.
         If TickNum = 120 Then
 
-            For Each Aa In ColorPanals
+            For Each ColorPanel In ColorPanals
 
                 For K = 0 To TickNum - 1
 
                     ' Only indexes 00 to 59 match a box in a panel; higher K finds nothing and the
                     ' length check skips it.
-                    TextField = Aa.Controls.Find("Tb" + Aa.Tag + Format(K, "00"), False)
+                    TextField = ColorPanel.Controls.Find("Tb" + ColorPanel.Tag + Format(K, "00"), False)
 
                     If TextField.Length > 0 Then
                         Tb = TextField(0)
@@ -56,7 +56,7 @@ Partial Public Class FrmGame_120Digits
 
                 Next K
 
-            Next Aa
+            Next ColorPanel
 
         Else
 

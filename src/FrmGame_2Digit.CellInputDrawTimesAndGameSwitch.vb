@@ -217,12 +217,12 @@ Partial Public Class FrmGame_2Digit
         Dim DAcitve As Boolean
         Dim Tmp As Date = Prp_NextDrawTime
         ' This is the last slot of the day; slots after 11:59 PM today are never listed.
-        Dim Zo As Date = CType(Format(Now, "dd-MMM-yy") & " 11:59:00 PM", Date)
+        Dim LastSlotTime As Date = CType(Format(Now, "dd-MMM-yy") & " 11:59:00 PM", Date)
         If NO_ADVANCE_INDIVIDUAL_TIME_2Digit = 0 Then
-            ' One slot every 6 minutes up to Zo. From 11:42 PM this yields 11:42, 11:48 and 11:54
-            ' PM, since 12:00 AM exceeds Zo. If the next draw falls after Zo, no slot is added and
-            ' only the Text set below shows it.
-            While Tmp <= Zo
+            ' One slot every 6 minutes up to LastSlotTime. From 11:42 PM this yields 11:42, 11:48
+            ' and 11:54 PM, since 12:00 AM exceeds LastSlotTime. If the next draw falls after
+            ' LastSlotTime, no slot is added and only the Text set below shows it.
+            While Tmp <= LastSlotTime
                 CbDrawTime.Items.Add(Format(Tmp, "hh:mm tt"))
                 ' The "Next N" options go in once, right after the first slot, so they sit near
                 ' the top of the list.

@@ -59,9 +59,9 @@ Partial Public Class FrmGame_2Digit
                 Exit Sub
             End If
 
-            Dim today9m1340 As New Date(Now.Year, Now.Month, Now.Day, 23, 59, 0)
-            Dim ts44 As TimeSpan = today9m1340 - Now
-            Dim secondsBeforeEnd As Integer = ts44.Hours * 3600 + ts44.Minutes * 60 + ts44.Seconds
+            Dim DayEndTime As New Date(Now.Year, Now.Month, Now.Day, 23, 59, 0)
+            Dim TimeLeft As TimeSpan = DayEndTime - Now
+            Dim secondsBeforeEnd As Integer = TimeLeft.Hours * 3600 + TimeLeft.Minutes * 60 + TimeLeft.Seconds
             ' Draws are 360 seconds apart and the slot counts back from 150 at 23:59. Example: at
             ' 09:05:00 there are 53640 seconds left, and 150 - 149 = 1. One second later the
             ' result rounds up to 2.
@@ -166,7 +166,7 @@ Partial Public Class FrmGame_2Digit
         Dim SpaceText As String
         SpaceText = "    "
         SpaceText = ""
-        Dim divisible As Integer = 0
+        Dim remainder As Integer = 0
 
         Dim AllDigits() As String = Split(Values, ";")
 
@@ -174,8 +174,8 @@ Partial Public Class FrmGame_2Digit
         ' Values are printed four per line, each line followed by a spacer line, so the array
         ' holds two lines for each started group of four. Example: 6 values make 2 groups and 4
         ' lines: four values, spacer, two values, spacer.
-        QRcodeStringsLength = Math.DivRem(AllDigits.Length, 4, divisible)
-        If divisible > 0 Then QRcodeStringsLength = QRcodeStringsLength + 1
+        QRcodeStringsLength = Math.DivRem(AllDigits.Length, 4, remainder)
+        If remainder > 0 Then QRcodeStringsLength = QRcodeStringsLength + 1
         Dim QRcodeStrings((QRcodeStringsLength * 2) - 1) As String
 
         Dim i As Integer = 0

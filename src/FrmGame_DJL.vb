@@ -677,8 +677,8 @@ Public Class FrmGame_DJL
 
     Private Sub StartProcessCurrentTime()
         Dim Stop_Current_Time As Object = False
-        Dim ThreadLoadCompanyNamesProcess As New Thread(AddressOf ProcessCurrentTime)
-        ThreadLoadCompanyNamesProcess.Start()
+        Dim CurrentTimeThread As New Thread(AddressOf ProcessCurrentTime)
+        CurrentTimeThread.Start()
     End Sub
 
     ''' <summary>

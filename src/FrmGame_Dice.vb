@@ -559,21 +559,21 @@ Public Class FrmGame_Dice
     Private Sub StartProcessNextDrawLeftTime()
         Prp_StopNextDrawLeftTime = False
 
-        Dim trdLoginLifeLine As New Threading.Thread(AddressOf ProcessNextDrawLeftTime)
-        trdLoginLifeLine.Start()
+        Dim trdNextDrawLeftTime As New Threading.Thread(AddressOf ProcessNextDrawLeftTime)
+        trdNextDrawLeftTime.Start()
     End Sub
 
     Private Sub StartProcessCurrentTime()
         Prp_StopCurrentTime = False
 
-        Dim trdLoginLifeLine As New Threading.Thread(AddressOf ProcessCurrentTime)
-        trdLoginLifeLine.Start()
+        Dim trdCurrentTime As New Threading.Thread(AddressOf ProcessCurrentTime)
+        trdCurrentTime.Start()
     End Sub
 
 
     Private Sub StartProcessGetResultList()
-        Dim trdLoginLifeLine As New Threading.Thread(AddressOf ProcessGetResultList)
-        trdLoginLifeLine.Start()
+        Dim trdGetResultList As New Threading.Thread(AddressOf ProcessGetResultList)
+        trdGetResultList.Start()
     End Sub
 
     Private Sub StartProcessGetGameOptions()

@@ -9,8 +9,8 @@ Partial Public Class FrmGame_Pick3
     Public Function PrintBuyReceipt(Values As String, Barcode As String, Digit As String, Qty As Integer, MRP As Double, TotalAmt As Double, drawTimeStamp As String, Optional DrawDate As String = Nothing, Optional DrawTimeSlot As String = Nothing, Optional URL As String = Nothing) As String()
         ' Prefix for each line of the single-draw receipt. It is empty, so lines start at the left
         ' margin.
-        Dim ReversValue As String = "    "
-        ReversValue = ""
+        Dim LinePrefix As String = "    "
+        LinePrefix = ""
 
         ' Values ends with ';', so the split yields one trailing empty entry. Entries are laid out
         ' two per line. For example, "A;B;C;" gives 4 entries, cnt 2, and lines "A  B  " and "C
@@ -94,20 +94,20 @@ Partial Public Class FrmGame_Pick3
             PrintBuffer(4) = "--------------------------------------------------"
             ReDim Preserve PrintBuffer(PrintBuffer.Length + Res.Length - 1)
             For eachline As Integer = 5 To UBound(PrintBuffer)
-                PrintBuffer(eachline) = ReversValue & Res(eachline - 5)
+                PrintBuffer(eachline) = LinePrefix & Res(eachline - 5)
             Next
             ReDim Preserve PrintBuffer(PrintBuffer.Length + 2)
-            PrintBuffer(UBound(PrintBuffer) - 3) = ReversValue & "--------------------------------------------------"
-            PrintBuffer(UBound(PrintBuffer) - 2) = ReversValue & "Qty : " & Qty.ToString & " Total : " & TotalAmt.ToString
+            PrintBuffer(UBound(PrintBuffer) - 3) = LinePrefix & "--------------------------------------------------"
+            PrintBuffer(UBound(PrintBuffer) - 2) = LinePrefix & "Qty : " & Qty.ToString & " Total : " & TotalAmt.ToString
 
             ' A value without ':' is taken as Unix seconds and shown as hh:mm:ss. The advance-draw
             ' branch prints the stamp unchanged.
             If drawTimeStamp.Contains(":") = False Then
                 drawTimeStamp = Format(GetDateTimeFromUnix(drawTimeStamp), "hh:mm:ss")
             End If
-            PrintBuffer(UBound(PrintBuffer) - 1) = ReversValue & drawTimeStamp
+            PrintBuffer(UBound(PrintBuffer) - 1) = LinePrefix & drawTimeStamp
 
-            PrintBuffer(UBound(PrintBuffer)) = ReversValue & URL
+            PrintBuffer(UBound(PrintBuffer)) = LinePrefix & URL
 
         End If
 

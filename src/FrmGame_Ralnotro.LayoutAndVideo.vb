@@ -104,12 +104,12 @@ Partial Public Class FrmGame_Ralnotro
         ' Entries go two per line. For example, num 4 gives col 1 and row 1, so the time label is
         ' at x 251, the result at x 368, and y is 46.
         For num As Integer = 1 To 288
-            Dim col As Integer = (num - 1) \ 2
-            Dim row As Integer = (num - 1) Mod 2
+            Dim row As Integer = (num - 1) \ 2
+            Dim col As Integer = (num - 1) Mod 2
 
-            Dim timeX As Integer = row * 251
+            Dim timeX As Integer = col * 251
             Dim resX As Integer = timeX + 115 + 2
-            Dim y As Integer = col * 46
+            Dim y As Integer = row * 46
 
             'Label1: LbResultTime1-288
             Dim timeName As String = "LbResultTime" & num

@@ -234,16 +234,16 @@ Partial Public Class FrmGame_Ralnotro
         Next
 
         For i As Integer = 0 To 9 Step 1
-            Dim FToOControls As Control() = Me.Controls.Find("TbE" & i.ToString, False)
-            If FToOControls.Length > 0 Then
-                Dim TextBox As TextBox = DirectCast(FToOControls(0), TextBox)
+            Dim EControls As Control() = Me.Controls.Find("TbE" & i.ToString, False)
+            If EControls.Length > 0 Then
+                Dim TextBox As TextBox = DirectCast(EControls(0), TextBox)
                 TextBox.Enabled = Enable
             End If
             ' Builds the name of each row box from its first and last number, so i = 2 gives
             ' "Tb2029".
-            Dim SToPControlFirst As Control() = Me.Controls.Find("Tb" & Format((i * 10), "00") & Format(((i * 10) + 9), "00"), False)
-            If SToPControlFirst.Length > 0 Then
-                Dim TextBox As TextBox = DirectCast(SToPControlFirst(0), TextBox)
+            Dim RowControls As Control() = Me.Controls.Find("Tb" & Format((i * 10), "00") & Format(((i * 10) + 9), "00"), False)
+            If RowControls.Length > 0 Then
+                Dim TextBox As TextBox = DirectCast(RowControls(0), TextBox)
                 TextBox.Enabled = Enable
             End If
         Next

@@ -368,45 +368,45 @@ Public Class FrmPrint
                 Return
             End If
 
-            ' Despite its name, TotXAxis is the running vertical offset down the page.
-            Dim TotXAxis As Integer = 0
+            ' TotYAxis is the running vertical offset down the page.
+            Dim TotYAxis As Integer = 0
             Dim PageWidth As Integer = 384
 
             ' Line no  0 , Hsp
-            .DrawString(LineList(0), FontHead1, sBrush, New RectangleF(0, TotXAxis, PageWidth, 25), sf2)
-            TotXAxis += 40
+            .DrawString(LineList(0), FontHead1, sBrush, New RectangleF(0, TotYAxis, PageWidth, 25), sf2)
+            TotYAxis += 40
 
             ' Line no 1 HSplink
-            .DrawString(LineList(1), FontHead1, sBrush, 5, TotXAxis)
-            TotXAxis += 40
+            .DrawString(LineList(1), FontHead1, sBrush, 5, TotYAxis)
+            TotYAxis += 40
 
             ' Line No 2, Hsp Last Line 
-            .DrawLine(pBorder, 0, TotXAxis, PageWidth, TotXAxis)
+            .DrawLine(pBorder, 0, TotYAxis, PageWidth, TotYAxis)
 
             Dim TableLineHeight As Integer = 35
 
             ' 384 / 3 = 128 units per cell in the three-column header row.
             Dim hspUnit As Integer = PageWidth / 3
 
-            .DrawLine(pBorder, hspUnit, TotXAxis, hspUnit, TotXAxis + TableLineHeight)
-            .DrawLine(pBorder, hspUnit * 2, TotXAxis, hspUnit * 2, TotXAxis + TableLineHeight)
+            .DrawLine(pBorder, hspUnit, TotYAxis, hspUnit, TotYAxis + TableLineHeight)
+            .DrawLine(pBorder, hspUnit * 2, TotYAxis, hspUnit * 2, TotYAxis + TableLineHeight)
 
-            .DrawString(LineList(2), FontHead4, sBrush, New RectangleF(0, TotXAxis, hspUnit, TableLineHeight), sF)
-            .DrawString(LineList(3), FontHead2, sBrush, New RectangleF(hspUnit, TotXAxis, hspUnit, TableLineHeight), sF)
-            .DrawString(LineList(4), FontHead3, sBrush, New RectangleF(hspUnit * 2, TotXAxis, hspUnit, TableLineHeight), sF)
+            .DrawString(LineList(2), FontHead4, sBrush, New RectangleF(0, TotYAxis, hspUnit, TableLineHeight), sF)
+            .DrawString(LineList(3), FontHead2, sBrush, New RectangleF(hspUnit, TotYAxis, hspUnit, TableLineHeight), sF)
+            .DrawString(LineList(4), FontHead3, sBrush, New RectangleF(hspUnit * 2, TotYAxis, hspUnit, TableLineHeight), sF)
 
-            TotXAxis += TableLineHeight
+            TotYAxis += TableLineHeight
 
             ' Line No 3 Hsp Last Line End
-            .DrawLine(pBorder, 0, TotXAxis, PageWidth, TotXAxis)
+            .DrawLine(pBorder, 0, TotYAxis, PageWidth, TotYAxis)
 
-            TotXAxis += 10
+            TotYAxis += 10
 
-            .DrawString("Frist Prize", FontHead5, sBrush, 10, TotXAxis)
-            TotXAxis += 20
+            .DrawString("Frist Prize", FontHead5, sBrush, 10, TotYAxis)
+            TotYAxis += 20
 
-            .DrawString(LineList(5), FontPrizehead, sBrush, 15, TotXAxis)
-            TotXAxis += 60
+            .DrawString(LineList(5), FontPrizehead, sBrush, 15, TotYAxis)
+            TotYAxis += 60
 
 
             ' Pass 2 
@@ -414,26 +414,26 @@ Public Class FrmPrint
             For Each strNO As Object In FNumList
                 Dim num As String = strNO.Trim
 
-                TotXAxis += 30
-                .DrawString(num, FontNum, sBrush, New RectangleF(0, TotXAxis, PageWidth, 30), sF)
+                TotYAxis += 30
+                .DrawString(num, FontNum, sBrush, New RectangleF(0, TotYAxis, PageWidth, 30), sF)
 
-                TotXAxis += 28
+                TotYAxis += 28
 
-                .DrawLine(pTable, 20, TotXAxis, PageWidth - 20, TotXAxis)
+                .DrawLine(pTable, 20, TotYAxis, PageWidth - 20, TotYAxis)
 
             Next
 
-            TotXAxis += 40
+            TotYAxis += 40
 
-            .DrawString("1 M.R.P 6/-", FontRules, sBrush, 15, TotXAxis)
-            TotXAxis += 20
+            .DrawString("1 M.R.P 6/-", FontRules, sBrush, 15, TotYAxis)
+            TotYAxis += 20
 
-            .DrawString("2 Details of Price.", FontRules, sBrush, 15, TotXAxis)
+            .DrawString("2 Details of Price.", FontRules, sBrush, 15, TotYAxis)
 
-            TotXAxis += 35
+            TotYAxis += 35
 
             ' Start Table 
-            Dim YAxis As Integer = TotXAxis
+            Dim YAxis As Integer = TotYAxis
             ' The table is a header row plus six data rows at 30 units each, 210 units tall.
             ' Column 1 spans x 5 to 60 and column 2 spans x 60 to 190.
             Dim RowHeight As Integer = 30
@@ -479,27 +479,27 @@ Public Class FrmPrint
                 ' width. Its 150-unit height fits inside the table's 210 units, so it stays
                 ' clear of the text that follows.
                 Dim qrX As Integer = 210
-                .DrawImage(prp_QRCodeImage, qrX, TotXAxis + 20, qrWidth, qrWidth)
+                .DrawImage(prp_QRCodeImage, qrX, TotYAxis + 20, qrWidth, qrWidth)
 
             End If
 
             ' Resumes below the table, not below the QR code, since the table is always the taller
             ' of the two.
-            TotXAxis = YAxis + 10
-            .DrawString(LineList(7), FontBottom1, sBrush, New RectangleF(0, TotXAxis, PageWidth, 25), sF)
+            TotYAxis = YAxis + 10
+            .DrawString(LineList(7), FontBottom1, sBrush, New RectangleF(0, TotYAxis, PageWidth, 25), sF)
 
-            TotXAxis += 30
+            TotYAxis += 30
 
-            .DrawString(LineList(8), FontRules, sBrush, New RectangleF(0, TotXAxis, PageWidth, 20), sf2)
+            .DrawString(LineList(8), FontRules, sBrush, New RectangleF(0, TotYAxis, PageWidth, 20), sf2)
 
-            TotXAxis += 25
+            TotYAxis += 25
 
-            .DrawString(LineList(9), FontRules, sBrush, New RectangleF(0, TotXAxis, PageWidth, 20), sf2)
-            TotXAxis += 25
+            .DrawString(LineList(9), FontRules, sBrush, New RectangleF(0, TotYAxis, PageWidth, 20), sf2)
+            TotYAxis += 25
 
-            TotXAxis += 40
+            TotYAxis += 40
 
-            .DrawLine(pTable, 0, TotXAxis, PageWidth - 20, TotXAxis)
+            .DrawLine(pTable, 0, TotYAxis, PageWidth - 20, TotYAxis)
 
             DisposeAll(FontHead1, FontHead2, FontHead3, FontHead4, FontHead5, FontPrizehead, FontNum, FontRules, FontTable, FontTable2, FontBottom1, pBorder, pTable, sBrush, sF, sf2, FontFam)
 

@@ -124,9 +124,9 @@ Public Class FrmReport
             Dim net2dprofit As Double = net2Dsl - s2Digit(0).claimpoints
             Dim net120cardprofit As Double = net120cardsl - s120Cards(0).claimpoints
             Dim net120digitprofit As Double = net120digitsl - s120Digits(0).claimpoints
-            Dim netpick3providprofit As Double = netpick3sl - sPick3(0).claimpoints
+            Dim netpick3profit As Double = netpick3sl - sPick3(0).claimpoints
             Dim netdiceprofit As Double = netdicesl - sDice(0).claimpoints
-            TbReport.AppendText("Operator Balance  : " & RSet(Format(net2dprofit + net120cardprofit + net120digitprofit + netpick3providprofit + netdiceprofit, "0.00"), intWidth) & vbCrLf)
+            TbReport.AppendText("Operator Balance  : " & RSet(Format(net2dprofit + net120cardprofit + net120digitprofit + netpick3profit + netdiceprofit, "0.00"), intWidth) & vbCrLf)
             TbReport.AppendText(Bar & vbCrLf)
 
             TbReport.AppendText("Retailer Discount : " & RSet(Format((s2Digit(0).Commission + s120Cards(0).Commission + s120Digits(0).Commission + sPick3(0).Commission + sDice(0).Commission), "0.00"), intWidth) & vbCrLf)
@@ -141,7 +141,7 @@ Public Class FrmReport
 
             ' Net to pay is the operator balance minus total commission. E.g. a balance of 60 with
             ' commission 5 gives 55.
-            TbReport.AppendText("Net To Pay        : " & RSet(Format(((net2dprofit + net120cardprofit + net120digitprofit + netpick3providprofit + netdiceprofit) - ((s2Digit(0).Commission + s120Cards(0).Commission + s120Digits(0).Commission + sPick3(0).Commission + sDice(0).Commission))), "0.00"), intWidth) & vbCrLf)
+            TbReport.AppendText("Net To Pay        : " & RSet(Format(((net2dprofit + net120cardprofit + net120digitprofit + netpick3profit + netdiceprofit) - ((s2Digit(0).Commission + s120Cards(0).Commission + s120Digits(0).Commission + sPick3(0).Commission + sDice(0).Commission))), "0.00"), intWidth) & vbCrLf)
             TbReport.AppendText(Bar & vbCrLf)
         Else
             MsgBox("Report Failed! " & api.GetLastError, vbExclamation)
