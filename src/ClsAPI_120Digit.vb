@@ -160,7 +160,7 @@ Public Class ClsAPI_120Digit
     Public Function Result(strdate As String, ByRef ResultApiResponse() As StructResult) As Boolean
         Try
             Dim methodName As String = "getResultbydate"
-            Dim arguments As String = "game_id=3&todatee=" & CStr(strdate)
+            Dim arguments As String = "game_id=3&todatee=" & strdate
             Dim Response As String = CallAPI(API_DOMAIN & methodName, HTTP_Methods.GET_Method, arguments)
             Dim API_JSON As JObject = JObject.Parse(Response)
             API_Reponse_Valid = Validate_API_Response(Response, API_JSON)

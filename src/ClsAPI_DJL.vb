@@ -41,10 +41,10 @@ Public Class ClsAPI_DJL
 
             ' The status match ignores case. Any value other than failure or success falls through
             ' to CADVAR:00000100.
-            If CStr(JSON.SelectToken("status").ToString.ToLower) = "failure" Then
+            If JSON.SelectToken("status").ToString.ToLower = "failure" Then
                 Prp_LastError = JSON.SelectToken("message")
                 Return False
-            ElseIf CStr(JSON.SelectToken("status").ToString.ToLower) = "success" Then
+            ElseIf JSON.SelectToken("status").ToString.ToLower = "success" Then
                 Return True
             End If
 

@@ -259,9 +259,9 @@ Partial Public Class FrmGame_Pick3
                 ' Advance receipts print the sale id where a current-draw receipt prints the
                 ' chosen draw time.
                 If CbDrawTime.Text.Contains("Next ") Then
-                    PrintBuyReceipt(DigitsAndValues, TransID, Digit_Pick3, CInt(TotalTickets.ToString), MRP_Pick3, CDbl((TotalTickets * 5).ToString), Format(Now, "hh:mm:ss"), CurrentTime, SaleID, GameMessage)
+                    PrintBuyReceipt(DigitsAndValues, TransID, Digit_Pick3, TotalTickets, MRP_Pick3, TotalTickets * 5, Format(Now, "hh:mm:ss"), CurrentTime, SaleID, GameMessage)
                 Else
-                    PrintBuyReceipt(DigitsAndValues, TransID, Digit_Pick3, CInt(TotalTickets.ToString), MRP_Pick3, CDbl((TotalTickets * 5).ToString), Format(Now, "hh:mm:ss"), CurrentTime, CbDrawTime.Text, GameMessage)
+                    PrintBuyReceipt(DigitsAndValues, TransID, Digit_Pick3, TotalTickets, MRP_Pick3, TotalTickets * 5, Format(Now, "hh:mm:ss"), CurrentTime, CbDrawTime.Text, GameMessage)
                 End If
             Else
                 MsgBox("Buy has been failed, " & objAPI.GetLastError, MsgBoxStyle.Exclamation)

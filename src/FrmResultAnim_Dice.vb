@@ -181,7 +181,7 @@ Public Class FrmResultAnim_Dice
         If img.HorizontalResolution > 0 Then bmp.SetResolution(img.HorizontalResolution, img.VerticalResolution)
 
         ' Declared As Graphics, so these calls are early-bound.
-        Using gr As Graphics = Graphics.FromImage(CType(bmp, Image))
+        Using gr As Graphics = Graphics.FromImage(bmp)
             gr.TranslateTransform(img.Width \ 2, img.Height \ 2)
             gr.RotateTransform(angle)
             gr.TranslateTransform(-img.Width \ 2, -img.Height \ 2)
@@ -197,7 +197,7 @@ Public Class FrmResultAnim_Dice
             Dim oldImg As Image = PictureBox2.Image
             If CatImg IsNot Nothing Then CatImg.Dispose()
             CatImg = New Bitmap(oldImg)
-            PictureBox2.Image = CType(RotateImage(CatImg, 1), Image)
+            PictureBox2.Image = RotateImage(CatImg, 1)
             oldImg.Dispose()
         End If
     End Sub
