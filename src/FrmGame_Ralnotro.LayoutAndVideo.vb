@@ -80,8 +80,8 @@ Partial Public Class FrmGame_Ralnotro
         If Me.ClientSize.Width = 0 OrElse Me.ClientSize.Height = 0 Then Exit Sub
 
         ' 1366x800 is the design size that all saved bounds refer to.
-        Dim scaleX As Single = Me.ClientSize.Width / 1366.0F
-        Dim scaleY As Single = Me.ClientSize.Height / 800.0F
+        Dim scaleX As Single = Me.ClientSize.Width / CSng(RALNOTRO_DESIGN_WIDTH)
+        Dim scaleY As Single = Me.ClientSize.Height / CSng(RALNOTRO_DESIGN_HEIGHT)
 
         Me.SuspendLayout()
         NabScaleControls(Me, scaleX, scaleY)

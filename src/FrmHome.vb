@@ -140,8 +140,8 @@ Public Class FrmHome
         ' A minimized window reports a zero client size. Scaling by zero would shrink every
         ' control to nothing.
         If ClientSize.Width = 0 OrElse ClientSize.Height = 0 Then Exit Sub
-        Dim scaleX As Single = ClientSize.Width / 1024.0F
-        Dim scaleY As Single = ClientSize.Height / 768.0F
+        Dim scaleX As Single = ClientSize.Width / CSng(HOME_DESIGN_WIDTH)
+        Dim scaleY As Single = ClientSize.Height / CSng(HOME_DESIGN_HEIGHT)
         ' Layout is suspended so it does not run once for every moved control.
         SuspendLayout()
         HomeScaleControls(Me, scaleX, scaleY)

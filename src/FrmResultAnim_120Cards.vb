@@ -52,15 +52,15 @@ Public Class FrmResultAnim_120Cards
     Private Sub ProcessShowResultAnimation()
         ' A frame is posted every 100 ms, and the real result appears once 9500 ms have been
         ' counted.
-        Do While AnimationTime < 15000
+        Do While AnimationTime < ANIMATION_DURATION_MS
             ' BeginInvoke runs the update on the UI thread without making this worker wait for it.
             Try
                 Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf Me.ShowResultAnimation), New Object() {DrawNumber, DrawCard, DrawTime, DrawBonus})
             Catch ex As InvalidOperationException
                 Exit Do
             End Try
-            AnimationTime += 100
-            Threading.Thread.Sleep(100)
+            AnimationTime += ANIMATION_REFRESH_MS
+            Threading.Thread.Sleep(ANIMATION_REFRESH_MS)
         Loop
     End Sub
 

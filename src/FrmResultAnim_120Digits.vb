@@ -37,7 +37,7 @@ Public Class FrmResultAnim_120Digits
 
         ' 15000 / 100 gives up to 150 ticks of 100 ms. The result screen closes the form around
         ' tick 95, so the remaining ticks are usually not reached.
-        While AnimationTime < 15000
+        While AnimationTime < ANIMATION_DURATION_MS
             ' The worker thread cannot touch controls directly, so each frame is marshalled to the
             ' UI thread.
             Try
@@ -45,8 +45,8 @@ Public Class FrmResultAnim_120Digits
             Catch ex As InvalidOperationException
                 Exit While
             End Try
-            AnimationTime += 100
-            Thread.Sleep(100)
+            AnimationTime += ANIMATION_REFRESH_MS
+            Thread.Sleep(ANIMATION_REFRESH_MS)
         End While
 
     End Sub

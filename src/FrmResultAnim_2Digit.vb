@@ -28,15 +28,15 @@ Public Class FrmResultAnim_2Digit
 
     Private Sub ProcessShowResultAnimation()
         ' Frames come every 100 ms, and the results replace them at 9500 ms, about frame 95.
-        While AnimationTime < 15000
+        While AnimationTime < ANIMATION_DURATION_MS
             ' Controls belong to the UI thread, so each frame is queued without waiting for it.
             Try
                 Me.BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DoubleResult, ThirdResult, FourthResult, DrawTime, DrawBonus)
             Catch ex As InvalidOperationException
                 Exit While
             End Try
-            AnimationTime += 100
-            Threading.Thread.Sleep(100)
+            AnimationTime += ANIMATION_REFRESH_MS
+            Threading.Thread.Sleep(ANIMATION_REFRESH_MS)
         End While
     End Sub
 

@@ -62,8 +62,8 @@ Public Class FrmResultAnim_Dice
                 Exit While
             End Try
 
-            AnimationTime += 100
-            Thread.Sleep(100)
+            AnimationTime += ANIMATION_REFRESH_MS
+            Thread.Sleep(ANIMATION_REFRESH_MS)
         End While
 
 

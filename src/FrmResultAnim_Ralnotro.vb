@@ -74,14 +74,14 @@ Public Class FrmResultAnim_Ralnotro
     ''' counts ticks (100 per tick, up to 150 ticks), not elapsed time.
     ''' </summary>
     Private Sub ProcessShowResultAnimation()
-        While (AnimationTime < 15000)
+        While (AnimationTime < ANIMATION_DURATION_MS)
             Try
                 BeginInvoke(New ShowResultAnimationDelegate(AddressOf ShowResultAnimation), DrawNumber, DoubleResult, ThirdResult, FourthResult, DrawTime, DrawBonus)
             Catch ex As InvalidOperationException
                 Exit While
             End Try
-            AnimationTime += 100
-            Thread.Sleep(100)
+            AnimationTime += ANIMATION_REFRESH_MS
+            Thread.Sleep(ANIMATION_REFRESH_MS)
         End While
     End Sub
 
