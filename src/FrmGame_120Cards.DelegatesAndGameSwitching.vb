@@ -43,13 +43,6 @@ Partial Public Class FrmGame_120Cards
     ''' </summary>
     Private Sub BtnDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDebug.Click
 
-        Dim tester As String = "Ticket has been cancelled successfully." & vbNewLine & vbNewLine & "---------------------------------------------------------" & vbNewLine & _
-                                   "Terminal Id : " & UserName & vbNewLine & vbNewLine & _
-                                   "Barcode No. : " & UserName & vbNewLine & _
-                                   "Cancelled Amt. : " & UserName & vbNewLine & _
-                                   "Cancelled Time : " & UserName & vbNewLine & _
-                                   "---------------------------------------------------------"
-
         ' These fields must be set before Show, because Load reads DrawTime and DrawBonus and
         ' starts the animation from them.
         FrmResultAnim_120Cards.DrawNumber = 9

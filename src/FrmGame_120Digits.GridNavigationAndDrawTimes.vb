@@ -395,7 +395,6 @@ Partial Public Class FrmGame_120Digits
     ''' ResultsCount_120Digit, which must lie within Prp_ResultLists.
     ''' </summary>
     Private Sub ShowResultAmimation()
-        Dim bn2Date = Now()
         If CkbNoAnimation.Checked Then Exit Sub
         FrmResultAnim_120Digits.DrawNumber = Prp_ResultLists(ResultsCount_120Digit).datanumber
         FrmResultAnim_120Digits.DrawColor = Color.FromName(Prp_ResultLists(ResultsCount_120Digit).color)

@@ -443,9 +443,6 @@ Public Class FrmGame_DJL
         Prp_UpdateBalanceInfo = False
 
 
-        Dim targetDilliDateTime As New Date(Now.Year, Now.Month, Now.Day, 19, 59, 0)
-        Dim timeDifference As TimeSpan = targetDilliDateTime - Now
-        Dim totalSeconds As Integer = CInt(timeDifference.Hours * 3600 + timeDifference.Minutes * 60 + timeDifference.Seconds)
         If API.Sale(IDs) Then
             Prp_UpdateBalanceInfo = True
             UpdateBalanceInformation()

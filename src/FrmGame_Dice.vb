@@ -827,7 +827,6 @@ Public Class FrmGame_Dice
     End Sub
 
     Private Sub ShowResultAnimation()
-        Dim sample As DateTime = Now
         ' Plays the latest result, at index ResultsCount_Dice. Its timeslot must parse as a date
         ' and datax as an integer.
         FrmResultAnim_Dice.DrawNumber = Prp_ResultLists(ResultsCount_Dice).datanumber
