@@ -2,9 +2,9 @@ Imports System.Reflection
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
-''' Issue 8: the DJL (Jackpot tickets) screen, opened with the Ralnotro screen's DJL button, against
-''' the stand-in draw server; then the rules the jobs rest on (search, the draw cut-off). Ticket
-''' prices are checked in the tick and buy jobs (6 a ticket: 30 a series-5 row, 60 a series-10 row).
+''' The DJL (Jackpot tickets) screen, opened with the Ralnotro screen's DJL button, against
+''' the stand-in draw server; then the rules it rests on (search, the draw cut-off). Ticket
+''' prices are checked in the tick and buy tests (6 a ticket: 30 a series-5 row, 60 a series-10 row).
 ''' </summary>
 Public Class DjlTests
 
@@ -233,14 +233,14 @@ Public Class DjlTests
             End Sub)
     End Sub
 
-    ''' <summary>Issue 13: the frames queued after the animation's close held the program four minutes.</summary>
+    ''' <summary>The frames queued after the animation's close held the program four minutes.</summary>
     <Fact>
     Public Sub DrawAnimationClosesAndTheProgramAnswers()
         Djl()
         Assert.True(ClosesInTime(Animation()))
     End Sub
 
-    ''' <summary>Issue 13: a draw that ends while a dialog is open closes too (under Mono the dialog disables it).</summary>
+    ''' <summary>A draw that ends while a dialog is open closes too (under Mono the dialog disables it).</summary>
     <Fact>
     Public Sub DrawAnimationEndingUnderADialogCloses()
         Dim F = Djl()

@@ -1,7 +1,7 @@
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
-''' Issues 2 and 3: the program starts at the home screen; Connect and Login; the sign-in against the
+''' The program starts at the home screen; Connect and Login; the sign-in against the
 ''' stand-in draw server; and the ClsAPI calls the sign-in rests on.
 ''' </summary>
 Public Class HomeAndSignInTests

@@ -3,7 +3,7 @@ Imports Ralnotro
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
-''' Issue 9: the 120 Cards and 120 Digits screens, reached from the first game after the sign-in,
+''' The 120 Cards and 120 Digits screens, reached from the first game after the sign-in,
 ''' against the stand-in draw server (retailer 1001); and the rules they rest on: draw ids from the
 ''' clock, bet titles per suit or colour, the row sums.
 ''' </summary>

@@ -3,7 +3,7 @@ Imports Ralnotro
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
-''' Issue 7: the Pick 3 and Dice screens, opened from the first game after the sign-in, against the
+''' The Pick 3 and Dice screens, opened from the first game after the sign-in, against the
 ''' stand-in draw server; and the rules they rest on: draw ids from the clock, the row quantity and the
 ''' bet JSON.
 ''' </summary>

@@ -3,8 +3,8 @@ Imports Ralnotro
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
-''' Issue 5: the Ralnotro screen the sign-in opens, job by job, against the stand-in draw server
-''' (retailer 1001); and the rules the jobs rest on: draw ids from the clock, the "Not Allowed!" and
+''' The Ralnotro screen the sign-in opens, against the stand-in draw server
+''' (retailer 1001); and the rules it rests on: draw ids from the clock, the "Not Allowed!" and
 ''' "Max over" limits, the bulk boxes' sums. Sales need a draw still open: before 09:05 the screen
 ''' always sells draw 1 (12:04 AM), which has passed, and the refusal is checked instead.
 ''' </summary>

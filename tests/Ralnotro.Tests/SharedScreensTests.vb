@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
-''' Issue 4: the screens every game opens (Result, Report, Bet Details) against the stand-in draw
+''' The screens every game opens (Result, Report, Bet Details) against the stand-in draw
 ''' server, and the receipts they print through FrmPrint to the CUPS PDF printer.
 ''' </summary>
 Public Class SharedScreensTests

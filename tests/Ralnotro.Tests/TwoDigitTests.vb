@@ -3,7 +3,7 @@ Imports Ralnotro
 Imports Ralnotro.My.MyProject
 
 ''' <summary>
-''' Issue 6: the 2 Digit screen, reached from the first game after the sign-in, against the stand-in
+''' The 2 Digit screen, reached from the first game after the sign-in, against the stand-in
 ''' draw server (retailer 1001); and the rules it rests on: draw ids from the clock, max_digits, the
 ''' sums of cells, column and row boxes.
 ''' </summary>
