@@ -66,9 +66,8 @@ Class ResolutionChanger
         ' height change.
         EnumDisplaySettings(Nothing, EnumCurrentSettings, _oldDevmode)
 
-        Dim newDevmode As New Devmode()
-        newDevmode.dmSize = CShort(Marshal.SizeOf(newDevmode))
-        EnumDisplaySettings(Nothing, EnumCurrentSettings, newDevmode)
+        ' A copy of the current mode: the saved one stays as it is for RestoreDisplaySettings.
+        Dim newDevmode As Devmode = _oldDevmode
 
         ' Change the resolution and get the result.
         newDevmode.dmPelsWidth = CUInt(width)
