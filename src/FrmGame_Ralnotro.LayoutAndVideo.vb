@@ -64,7 +64,7 @@ Partial Public Class FrmGame_Ralnotro
                         _nabScaledFonts.TryGetValue(ctrl, oldFont)
                         ctrl.Font = New Font("Times New Roman", newSize, ctrl.Font.Style)
                         _nabScaledFonts(ctrl) = ctrl.Font
-                        If oldFont IsNot Nothing AndAlso Not Object.ReferenceEquals(oldFont, ctrl.Font) Then oldFont.Dispose()
+                        If oldFont IsNot Nothing Then oldFont.Dispose()
                     Catch
                     End Try
                 End If
