@@ -7,7 +7,7 @@ Public Class ClsAPI_Pick3
     Inherits ClsAPI
 
 
-    Private ReadOnly API_DOMAIN As String = "http://draws.example/terminal_api/" 'Terminal API No https all API call will be thru HTTP, if some one wants to use https then we will have to import certificate to .Net
+    Private ReadOnly API_DOMAIN As String = "https://draws.example/terminal_api/" 'Terminal API, over HTTPS as the 2 Digit and Dice games reach this host
 
     Public Function GetGameOptions() As Boolean
 
