@@ -449,7 +449,7 @@ Partial Public Class FrmGame_120Digits
 
                         Dim LbBonus As Label = BtnControls(0)
 
-                        If ResultLists(j).datax <> "" And ResultLists(j).datax <> 0 Then
+                        If ResultLists(j).datax <> "" AndAlso ResultLists(j).datax <> 0 Then
 
                             LbBonus.Text = ResultLists(j).datax
 
