@@ -58,6 +58,8 @@ Partial Public Class FrmGame_120Digits
 
             Next ColorPanel
 
+            CalTotalTickets()
+
         Else
 
             ' The key packs colour and number into 0 to 119, e.g. black (1) number 05 gives 65, so

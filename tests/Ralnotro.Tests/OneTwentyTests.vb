@@ -99,6 +99,11 @@ Public Class OneTwentyTests
                 Raise(F, "OnKeyDown", New KeyEventArgs(Keys.L))
                 Assert.Equal(10, Cells(F).Count(Function(X) X.Text = "1"))
                 Assert.Equal("10", C(F, "LbTicket").Text)
+                ' 120, every cell, is counted too.
+                C(F, "TbLP").Text = "120"
+                Raise(F, "OnKeyDown", New KeyEventArgs(Keys.L))
+                Assert.Equal(120, Cells(F).Count(Function(X) X.Text = "1"))
+                Assert.Equal("120", C(F, "LbTicket").Text)
                 CType(C(F, "BtnClear"), Button).PerformClick()
                 Assert.Empty(Cells(F).Where(Function(X) X.Text <> ""))
                 Assert.Equal("", C(F, "LbTicket").Text)
