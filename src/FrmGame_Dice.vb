@@ -486,10 +486,10 @@ Public Class FrmGame_Dice
                         End If
 
                         ' At 0:00 this waits until the local and server result counts differ and
-                        ' both are nonzero; they are set outside this loop. Only then is the new
-                        ' result fetched, with animation.
+                        ' both are nonzero, or the screen is closed; the counts are set outside
+                        ' this loop. Only then is the new result fetched, with animation.
                         If Prp_FirstTime And Prp_NextDrawLeftTime.Hour = 0 And Prp_NextDrawLeftTime.Minute = 0 And Prp_NextDrawLeftTime.Second = 0 Then
-                            While ResultsCount_Dice <> 0 And ServerResultsCount_Dice <> 0 And ResultsCount_Dice = ServerResultsCount_Dice
+                            While ResultsCount_Dice <> 0 And ServerResultsCount_Dice <> 0 And ResultsCount_Dice = ServerResultsCount_Dice And Not Prp_StopNextDrawLeftTime
                                 Threading.Thread.Sleep(1000)
                             End While
                             Prp_ShowResultAnimation = True
