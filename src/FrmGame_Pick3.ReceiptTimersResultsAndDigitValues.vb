@@ -480,6 +480,12 @@ Partial Public Class FrmGame_Pick3
 
 
         Do
+            ' Each row starts afresh, so digits of a row left incomplete never join the next row's.
+            If j Mod 3 = 0 Then
+                SameValue = ""
+                Tag = ""
+                rcnt = 0
+            End If
             obj = PnlGame.Controls.Find("Tb" & Format(j, "00"), False)
             If obj.Length > 0 Then
                 Dim TbDigit As TextBox = obj(0)
@@ -550,6 +556,12 @@ Partial Public Class FrmGame_Pick3
 
 
         Do
+            ' Each row starts afresh, so digits of a row left incomplete never join the next row's.
+            If j Mod 3 = 0 Then
+                SameValue = ""
+                Tag = ""
+                rcnt = 0
+            End If
             obj = PnlGame.Controls.Find("Tb" & Format(j, "00"), False)
             If obj.Length > 0 Then
                 Dim TbDigit As TextBox = obj(0)

@@ -149,6 +149,10 @@ Public Class Pick3DiceTests
                 Assert.Equal("-1", CStr(Call_(F, "GetDigitsAndValuesForAPI")))
                 F.BtnPrint.PerformClick()
                 Assert.StartsWith("Buy has been failed", LastMessage)
+                ' A row left incomplete is left out; the rows after it are still bet.
+                F.Tb00.Text = "1" : F.Tb01.Text = "0" : F.Tb02.Text = "" : F.Tb03.Text = "2" : F.Tb04.Text = "3" : F.Tb05.Text = "4" : F.TbQty345.Text = "3"
+                Assert.Equal("[{""title"":""234"",""value"":""03"",""pick3_type"":""" & F.CbType0305.Text & """}]", CStr(Call_(F, "GetDigitsAndValuesForAPI")))
+                Assert.Equal(F.CbType0305.Text & " 234-3;", CStr(Call_(F, "GetDigitsAndValues", 0, 1)))
             End Sub)
     End Sub
 
