@@ -995,8 +995,9 @@ Public Class FrmGame_DJL
     End Sub
 
     Private Sub DgvSeries_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgvSeries5.CellClick, DgvSeries10_1.CellClick, DgvSeries10_2.CellClick
-        ' Only the Buy column toggles; RowIndex -1 is the header row.
-        If e.ColumnIndex = 2 And e.RowIndex <> -1 Then
+        ' Only the Buy column toggles; RowIndex -1 is the header row. A row without a ticket (its Tag
+        ' is empty) is not ticked.
+        If e.ColumnIndex = 2 And e.RowIndex <> -1 AndAlso sender.Item(0, e.RowIndex).Tag IsNot Nothing Then
             If sender.Item(e.ColumnIndex, e.RowIndex).value = "√" Then
                 sender.Item(e.ColumnIndex, e.RowIndex).value = ""
                 sender.ClearSelection()

@@ -137,6 +137,16 @@ Public Class DjlTests
                 Assert.Equal({"Barcode " & Ralnotro.SaleBarcode, "Total : 270"}, Lines.Skip(7).Take(2))
             End Sub, Function() Ralnotro.SaleBarcode)
         Assert.Contains("Jackpot : 1001", Pdf)
+        ' Shown again, the draw keeps empty rows for the tickets sold; ticking one buys nothing.
+        Run(Sub()
+                Dim Combo = DrawCombo(F), Was = Combo.Text
+                Combo.Text = If(Was = "06:00 PM", "08:00 PM", "06:00 PM")
+                Combo.Text = Was
+                Tick(F.DgvSeries5, F.DgvSeries5.RowCount - 1)
+                Assert.Equal("0", F.LbTicket.Text)
+                Raise(F, "OnKeyDown", New KeyEventArgs(Keys.F12))
+            End Sub)
+        Assert.Contains("Please place your Bet.", LastMessage())
     End Sub
 
     <Fact>
