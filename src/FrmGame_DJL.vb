@@ -853,6 +853,10 @@ Public Class FrmGame_DJL
         DgvSeries5.Rows.Clear()
         DgvSeries10_1.Rows.Clear()
         DgvSeries10_2.Rows.Clear()
+        ' The ticks went with the old rows.
+        TotalTickets_5 = 0
+        TotalTickets_10 = 0
+        LbTicket.Text = 0
         If CbDrawTime.Text = "01:00 PM" Then
             LoadTicketsDataFromTime("1", "5")
             LoadTicketsDataFromTime("1", "10")

@@ -98,8 +98,11 @@ Public Class DjlTests
         Dim F = Djl()
         Run(Sub()
                 Dim Combo = DrawCombo(F), Was = Combo.Text
+                Tick(F.DgvSeries5, FirstTicket(F.DgvSeries5))
                 Combo.Text = "06:00 PM"
                 Assert.Equal("Current Draw 06:00 PM", F.LbCurrentDraw.Text)
+                ' The ticks went with the rows of the other draw.
+                Assert.Equal("0", F.LbTicket.Text)
                 Assert.StartsWith("DJ6", CStr(F.DgvSeries5.Item(0, FirstTicket(F.DgvSeries5)).Value))
                 ' The draw buttons of past draws are disabled (see the cut-off test).
                 If F.Btn8PM.Enabled Then
