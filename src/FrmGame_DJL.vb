@@ -220,7 +220,7 @@ Public Class FrmGame_DJL
         If Series = "5" Then
             DgvSeries5.Rows.Clear()
             ' Blank rows are added up front for the full count and filled by index in ApplyTicket.
-            DgvSeries5.Rows.Add(CType(ticketsToken, JContainer).Count)
+            If CType(ticketsToken, JContainer).Count > 0 Then DgvSeries5.Rows.Add(CType(ticketsToken, JContainer).Count)
         ElseIf Series = "10" Then
             Total10Tickets = CType(ticketsToken, JContainer).Count
             ' The 10 series is split over two grids, each sized to half the count rounded up. For
@@ -229,8 +229,10 @@ Public Class FrmGame_DJL
             Total10Tickets = Math.Ceiling(Total10Tickets / 2)
             DgvSeries10_1.Rows.Clear()
             DgvSeries10_2.Rows.Clear()
-            DgvSeries10_1.Rows.Add(Total10Tickets)
-            DgvSeries10_2.Rows.Add(Total10Tickets)
+            If Total10Tickets > 0 Then
+                DgvSeries10_1.Rows.Add(Total10Tickets)
+                DgvSeries10_2.Rows.Add(Total10Tickets)
+            End If
         End If
 
 
